@@ -1,0 +1,6 @@
+''' <summary>
+''' Controls and window settings are defined in the Designer partial class.
+''' </summary>
+Public Class BarraCaricamentoRelazione
+
+End Class

@@ -1,0 +1,63 @@
+Partial Class RinforzoPilastro
+    Inherits DevComponents.DotNetBar.Office2007Form
+
+    Friend WithEvents sTB As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents alphaTB As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents AStaffeTB As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents AreaArmInfTB As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX46 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX41 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents AreaArmSupTB As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX73 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX71 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX60 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents ArmTesaLBL As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX51 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX49 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX72 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX75 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX63 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents mmLBL2 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX43 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents mmLBL1 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents fydTB As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX17 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents ArmCompLBL As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX44 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX42 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents EsTB As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents fymTB As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents GroupPanel5 As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents LabelX37 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX36 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX35 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX50 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX48 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX45 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX40 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX34 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents fcdTB As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents EcmTB As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents ftmTB As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents fcmTB As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX79 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX15 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX18 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX16 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents DetailsTaglioBT As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents GroupPanelConfin As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents GeomSezCB As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents cmLBL3 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cmLBL2 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents rcLBL As DevComponents.DotNetBar.LabelX
+    Friend WithEvents BaseLBL As DevComponents.DotNetBar.LabelX
+    Friend WithEvents RCurvConfinTB As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents HConfTB As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents BaseConfTB As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents HLBL As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX27 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cmLBL1 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents DiamTB As DevComponents.DotNetBar.Controls.TextBoxX
+
+    Friend WithEvents AcTB As DevComponents.DotNetBar.Controls.TextBoxX
+End Class
