@@ -36,6 +36,16 @@ Namespace DevComponents.DotNetBar.Controls
         Public ReadOnly Property Border As New ElementStyle
         Public Property FocusHighlightEnabled As Boolean
         Public Property FocusHighlightColor As Color
+
+        ''' <summary>Setting the text it already holds raises no TextChanged, as on Windows.</summary>
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                If value <> MyBase.Text Then MyBase.Text = value
+            End Set
+        End Property
     End Class
 
     Public Class ComboBoxEx

@@ -4,7 +4,7 @@ Public Class FormsTests
     Public Sub EveryFormOpens()
         Dim failures As New List(Of String)
         Ui.Run(Sub()
-                   For Each t In GetType(MainForm).Assembly.GetTypes().Where(Function(x) GetType(Form).IsAssignableFrom(x))
+                   For Each t In GetType(MainForm).Assembly.GetTypes().Where(Function(x) GetType(Form).IsAssignableFrom(x) AndAlso Not x.IsAbstract)
                        Try
                            Dim f = DirectCast(Activator.CreateInstance(t), Form)
                            f.Show()
