@@ -167,7 +167,7 @@ Partial Public Class RinforzoSolaio
 
     End Function
 
-    Private Sub RinforzoSolaio_Load(sender As Object, e As EventArgs)
+    Private Sub RinforzoSolaio_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         oRinforzoSolaio = True
 
         ' Only one of the slab, beam and column windows is kept open; Close failures are ignored.
@@ -213,7 +213,7 @@ Partial Public Class RinforzoSolaio
         CalcolaArmaturaInf.Show()
     End Sub
 
-    Private Sub RinforzoSolaio_Closed(sender As Object, e As EventArgs)
+    Private Sub RinforzoSolaio_Closed(sender As Object, e As EventArgs) Handles MyBase.Closed
         oRinforzoSolaio = False
         Me.Hide()
         MainForm.Show()

@@ -5,8 +5,8 @@ Partial Public Class RinforzoSolaio
     Inherits DevComponents.DotNetBar.Office2007Form
 
     Private Sub LvLConCB_SelectedIndexChanged(sender As Object, e As EventArgs) Handles LvLConCB.SelectedIndexChanged
-        ' FC divides the mean strengths below. An item other than LC1–LC3 leaves FC at its
-        ' previous value.
+        ' FC divides the mean strengths below and is the SFC_Global that the check and the
+        ' picker read. An item other than LC1–LC3 leaves FC at its previous value.
         If LvLConCB.SelectedItem = "LC1" Then
             FC = 1.35
         ElseIf LvLConCB.SelectedItem = "LC2" Then
@@ -14,6 +14,7 @@ Partial Public Class RinforzoSolaio
         ElseIf LvLConCB.SelectedItem = "LC3" Then
             FC = 1.0
         End If
+        SFC_Global = FC
         ' A parse failure in the fcm block also skips the fym block. The lines after End Try still
         ' run.
         Try
@@ -76,6 +77,7 @@ Partial Public Class RinforzoSolaio
 
     Private Sub BTravettoTB_Validated(sender As Object, e As EventArgs) Handles BTravettoTB.Validated
         Try
+            BTravettoTB.Text = Replace(BTravettoTB.Text, ".", ",")
             Sbt_Global = Convert.ToDouble(BTravettoTB.Text)
         Catch ex As Exception
 
