@@ -52,6 +52,16 @@ Namespace DevComponents.DotNetBar.Controls
         Inherits ComboBox
 
         Public Property Style As eDotNetBarStyle
+
+        ''' <summary>Draws each item's text, as the designers set an owner-drawn list.</summary>
+        Protected Overrides Sub OnDrawItem(e As DrawItemEventArgs)
+            e.DrawBackground()
+            If e.Index >= 0 Then
+                TextRenderer.DrawText(e.Graphics, GetItemText(Items(e.Index)), e.Font, e.Bounds, e.ForeColor, TextFormatFlags.Left Or TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine Or TextFormatFlags.EndEllipsis)
+            End If
+            e.DrawFocusRectangle()
+            MyBase.OnDrawItem(e)
+        End Sub
     End Class
 
     Public Class CheckBoxX

@@ -3,11 +3,14 @@ Imports System.Threading
 
 ''' <summary>
 ''' Runs test code on one thread that owns every form, as the program's own UI thread does, and
-''' closes the modal message boxes that the code opens, keeping their text in Messages.
+''' closes the modal message boxes that the code opens, keeping their text in Messages. A file
+''' dialog gets FileName (then cleared) and its Save or Open button is clicked, or is cancelled
+''' when FileName is not set.
 ''' </summary>
 Friend Module Ui
 
     Public ReadOnly Messages As New List(Of String)
+    Public FileName As String
     Private ReadOnly Work As New BlockingCollection(Of Action)
     Private ReadOnly UiThread As Thread = StartThread()
     Private Closer As System.Windows.Forms.Timer
@@ -32,7 +35,7 @@ Friend Module Ui
                          Try
                              If Closer Is Nothing Then
                                  Closer = New System.Windows.Forms.Timer With {.Interval = 50}
-                                 AddHandler Closer.Tick, AddressOf CloseMessageBoxes
+                                 AddHandler Closer.Tick, AddressOf CloseDialogs
                                  Closer.Start()
                              End If
                              body()
@@ -48,12 +51,20 @@ Friend Module Ui
         If failure IsNot Nothing Then Throw New Exception(failure.ToString(), failure)
     End Sub
 
-    ''' <summary>Closes each open message box and keeps its text.</summary>
-    Private Sub CloseMessageBoxes(sender As Object, e As EventArgs)
-        For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
-            Dim text = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-            Messages.Add(If(text Is Nothing, box.Text, CStr(text.GetValue(box))))
-            box.Close()
+    ''' <summary>Closes each open message box and keeps its text; answers a file dialog.</summary>
+    Private Sub CloseDialogs(sender As Object, e As EventArgs)
+        For Each box In Application.OpenForms.Cast(Of Form)().ToList()
+            If box.GetType().Name = "MessageBoxForm" Then
+                Dim text = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Messages.Add(If(text Is Nothing, box.Text, CStr(text.GetValue(box))))
+                box.Close()
+            ElseIf box.GetType().Name = "DialogForm" AndAlso FileName IsNot Nothing Then
+                box.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = FileName
+                FileName = Nothing
+                box.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
+            ElseIf box.GetType().Name = "DialogForm" Then
+                box.Close()
+            End If
         Next
     End Sub
 
