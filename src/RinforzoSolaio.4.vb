@@ -429,4 +429,60 @@ Partial Public Class RinforzoSolaio
             Exit Sub
         End If
     End Sub
+
+    ''' <summary>
+    ''' Writes the calculation report: the screen's data in the order it shows them, the chosen FRP
+    ''' and the flexure check with its verdict.
+    ''' </summary>
+    Private Sub RelazioneBT_Click(sender As Object, e As EventArgs) Handles RelazioneBT.Click
+        Try
+            ScritturaRelazione.Inizia("Relazione di calcolo - Solaio in c.a. rinforzato con FRP")
+            Sezione("Analisi dei carichi")
+            Voce("Vincoli", VincoliCB.SelectedItem)
+            Voce("Gk1", Gk1TB.Text, "kN/m²")
+            Voce("Gk2", Gk2TB.Text, "kN/m²")
+            Voce("Qk", QkTB.Text, "kN/m²")
+            Voce("QSLU", QSLUTB.Text, "kN/m²")
+            Sezione("Caratteristiche geometriche")
+            Voce("Luce solaio", LsolaioTB.Text, "cm")
+            Voce("Altezza travetto", HTravettoTB.Text, "cm")
+            Voce("Base travetto", BTravettoTB.Text, "cm")
+            Voce("Altezza soletta", HsolettaTB.Text, "cm")
+            Voce("Interasse travetti", ITravettiTB.Text, "cm")
+            Voce("Copriferro", CopriferroTB.Text, "cm")
+            Sezione("Materiali")
+            Voce("Livello di conoscenza", LvLConCB.SelectedItem)
+            Voce("Fattore di confidenza", FattConfTB.Text)
+            Voce("fcm", fcmTB.Text, "MPa")
+            Voce("fctm", ftmTB.Text, "MPa")
+            Voce("Ec", EcmTB.Text, "MPa")
+            Voce("fcd", fcdTB.Text, "MPa")
+            Voce("Area armatura superiore", AreaArmSUPTB.Text, "mm²")
+            Voce("Area armatura inferiore", AreaArmInfTB.Text, "mm²")
+            Voce("fym", fymTB.Text, "MPa")
+            Voce("Es", EsTB.Text, "MPa")
+            Voce("fyd", fydTB.Text, "MPa")
+            Sezione("Rinforzo a flessione")
+            Voce("Tipologia", TipologiaFLBL.Text)
+            Voce("Materiale", MaterialeFLBL.Text)
+            Voce("Prodotto", ProdFLBL.Text)
+            Voce("Ef", RinforzoFlessione.EfTB.Text, "MPa")
+            Voce("ffk", RinforzoFlessione.ffkTB.Text, "MPa")
+            Voce("εfk", RinforzoFlessione.epsfkTB.Text, "%")
+            Voce("ηa", SFeta_Global)
+            Voce("Larghezza bf", bfFTB.Text, "mm")
+            Voce("Spessore tf", tfFTB.Text, "mm")
+            Voce("Numero strati", nsFTB.Text)
+            Voce("Lunghezza di ancoraggio lb", LedFTB.Text, "mm")
+            Sezione("Verifica a flessione")
+            Voce("Msd", SFMsd_Global.ToString("N1"), "kN·m")
+            Voce("Mcr", SFMcr_Global.ToString("N1"), "kN·m")
+            Voce("Mrd", SFMrd_Global.ToString("N1"), "kN·m")
+            Voce("εfd", Sepsfd_Global.ToString("N5"))
+            Voce("Esito", FlessioneLBL.Text)
+            ScritturaRelazione.Mostra()
+        Catch ex As Exception
+            ScritturaRelazione.Errore(ex)
+        End Try
+    End Sub
 End Class
