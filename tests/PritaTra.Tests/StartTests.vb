@@ -11,13 +11,15 @@ Public Class StartTests
     End Class
 
     <Fact>
-    Public Sub StartCreatesMainFormWhoseFloorButtonOpensTheFloorScreen()
+    Public Sub StartCreatesMainFormWhoseFloorButtonOpensTheFloorScreenAndClosingItComesBack()
         Ui.Run(Sub()
                    Dim main = DirectCast(New Start().CreateMainForm(), MainForm)
                    main.Show()
                    main.SolaioBT.PerformClick()
                    Assert.True(My.Forms.RinforzoSolaio.Visible)
+                   Assert.False(main.Visible)
                    My.Forms.RinforzoSolaio.Close()
+                   Assert.True(main.Visible)
                End Sub)
     End Sub
 
