@@ -125,6 +125,8 @@ Public Class FRM_NE_Trave
                 MessageBoxEx.Show("Il raggio di curvatura non può essere inferiore a 2 cm.", "Attenzione")
                 TB_rc.Text = ""
                 TB_rc.Focus()
+            Else
+                NE_G_T_rc = Convert.ToDouble(TB_rc.Text)
             End If
         Catch ex As Exception
 

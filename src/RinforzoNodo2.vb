@@ -101,17 +101,17 @@ Public Class RinforzoNodo2
             Dim cat As Double
             Dim sfav As Double
             Dim aa As Double
-            ' The angle is Atan of the smaller of the two PI_H and PS_H values over T_H. Math.Atan
-            ' returns radians, so 400 over 500 gives Atan(0.8) = 0.67. If T_H is zero the ratio is
-            ' infinite and the result is 1.57. In the infill mode aa stays 0.
+            ' The angle, in degrees as the label and RinforzoNodo's 30, is Atan of the smaller of
+            ' the two PI_H and PS_H values over T_H: 400 over 500 gives 38.66. If T_H is zero the
+            ' ratio is infinite and the result is 90. In the infill mode aa stays 0.
             If oTaglioPannelloNodo Then
                 cat = NE_G_T_H
                 sfav = Min(NE_G_PI_H, NE_G_PS_H)
-                aa = Atan(sfav / cat)
+                aa = Atan(sfav / cat) * 180 / PI
             ElseIf oTaglioPannelloNodoI Then
                 cat = NI_G_T_H
                 sfav = Min(NI_G_PI_H, NI_G_PS_H)
-                aa = Atan(sfav / cat)
+                aa = Atan(sfav / cat) * 180 / PI
             End If
 
 
