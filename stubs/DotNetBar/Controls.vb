@@ -36,12 +36,32 @@ Namespace DevComponents.DotNetBar.Controls
         Public ReadOnly Property Border As New ElementStyle
         Public Property FocusHighlightEnabled As Boolean
         Public Property FocusHighlightColor As Color
+
+        ''' <summary>Setting the text it already holds raises no TextChanged, as on Windows.</summary>
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                If value <> MyBase.Text Then MyBase.Text = value
+            End Set
+        End Property
     End Class
 
     Public Class ComboBoxEx
         Inherits ComboBox
 
         Public Property Style As eDotNetBarStyle
+
+        ''' <summary>Draws each item's text, as the designers set an owner-drawn list.</summary>
+        Protected Overrides Sub OnDrawItem(e As DrawItemEventArgs)
+            e.DrawBackground()
+            If e.Index >= 0 Then
+                TextRenderer.DrawText(e.Graphics, GetItemText(Items(e.Index)), e.Font, e.Bounds, e.ForeColor, TextFormatFlags.Left Or TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine Or TextFormatFlags.EndEllipsis)
+            End If
+            e.DrawFocusRectangle()
+            MyBase.OnDrawItem(e)
+        End Sub
     End Class
 
     Public Class CheckBoxX
