@@ -150,6 +150,14 @@ Partial Public Class RinforzoNodi
         End If
     End Sub
 
+    Private Sub TerminiDiServizioToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TerminiDiServizioToolStripMenuItem.Click
+        ToS.Show()
+    End Sub
+
+    Private Sub InformazioniSuPritaTraToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InformazioniSuPritaTraToolStripMenuItem.Click
+        Info.Show()
+    End Sub
+
     Private Sub ChiudiToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ChiudiToolStripMenuItem.Click
         Application.Exit()
     End Sub
@@ -159,7 +167,7 @@ Partial Public Class RinforzoNodi
     ''' captions, buttons and results; the globals are written again as the sub-forms are saved.
     ''' </summary>
     Private Sub NuovoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NuovoToolStripMenuItem.Click
-        For Each f As Form In New Form() {FRM_NE_Materiali, FRM_NE_Trave, FRM_NE_PilastroINF, FRM_NE_PilastroSUP, RinforzoNodo, RinforzoNodo2, FRM_NE_DettagliVerificheNodi}
+        For Each f As Form In New Form() {FRM_NE_Materiali, FRM_NE_Trave, FRM_NE_PilastroINF, FRM_NE_PilastroSUP, FRM_NE_Tamponatura, RinforzoNodo, RinforzoNodo2, FRM_NE_DettagliVerificheNodi}
             Try
                 f.Close()
             Catch ex As Exception

@@ -99,6 +99,17 @@ Module VerificheNodi
     End Function
 
     ''' <summary>
+    ''' The saves folder the other screens use, created when missing.
+    ''' </summary>
+    Public Function CartellaSalvataggi() As String
+        Dim cartella As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Minoza\Velvodor Concrete\Salvataggi"
+        If Not Directory.Exists(cartella) Then
+            Directory.CreateDirectory(cartella)
+        End If
+        Return cartella
+    End Function
+
+    ''' <summary>
     ''' Writes the values of the boxes one a line: a check box as True/False, others as shown.
     ''' </summary>
     Public Sub ScriviCaselle(s As StreamWriter, ParamArray caselle() As Control)
