@@ -322,6 +322,7 @@ Public Class RinforzoNodo
                     gammaTB.Text = Replace(gammaTB.Text, ".", ",")
                     NI_G_PAR_gamma = Convert.ToDouble(gammaTB.Text)
 
+                    FRM_NodoInterno.AzTampBT.Visible = True
                 End If
 
 

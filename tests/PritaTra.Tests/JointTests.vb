@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' The joint screens. Example NodoEsterno_1: fcm 20 MPa, LC1 (FC 1,35): fcd = 20/(1,35·1,5) =
+''' The external (RinforzoNodi) and internal (FRM_NodoInterno) joint screens. Example NodoEsterno_1: fcm 20 MPa, LC1 (FC 1,35): fcd = 20/(1,35·1,5) =
 ''' 9,88, fctm = 0,3·20^⅔ = 2,21; fym 380: fyd = 380/(1,35·1,15) = 244,77 MPa. Beam 30×50 cm, c
 ''' 4, top 1257 mm², bottom 628 mm²; columns 30×40 cm, c 4, 3 m, lower 2×628 mm² with 500 kN,
 ''' upper 2×402 mm² with 400 kN.
@@ -123,6 +123,126 @@ Public Class JointTests
                          Assert.Equal({2, 400, 0.1, 2}, {NE_G_T_rc, NE_G_PS_NSd, NE_G_PA_tau, NE_G_RN_ns})
                          Assert.Equal({"Modifica", "Modifica", "Modifica"}, {joint.BTN_CPilSUP.Text, joint.BTN_CTamp.Text, joint.BTN_Materiali.Text})
                          Assert.True(joint.AzTampCB.Checked And joint.TagPannNodoCB.Checked)
+                         joint.VerifBT.PerformClick()
+                         Assert.Equal("VERIFICHE SODDISFATTE", joint.VerLBL.Text)
+                     End Sub)
+        File.Delete(saved)
+    End Sub
+
+    ''' <summary>
+    ''' Example NodoInterno_1: fcm 25 MPa, LC2 (FC 1,2): fcd = 25/1,8 = 13,89, fctm = 0,3·25^⅔ =
+    ''' 2,56; fyd = 380/(1,2·1,15) = 275,36 MPa. Beams 30×50 cm, c 4: left top 942 / bottom 402 mm²,
+    ''' right top 628 / bottom 402 mm²; columns 30×40 cm, 3 m, lower 2×402 mm² with 700 kN, upper
+    ''' 2×226 mm² with 500 kN.
+    ''' </summary>
+    Private Shared Sub WithInternal(body As Action(Of FRM_NodoInterno))
+        Ui.Run(Sub()
+                   Dim joint = My.Forms.FRM_NodoInterno
+                   joint.Show()
+                   Ui.Messages.Clear()
+                   Try
+                       body(joint)
+                   Finally
+                       joint.Close()
+                   End Try
+               End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' The larger pair, left top + right bottom = 942 + 402 mm², pulls with 1344·275,36 = 370,08 kN
+    ''' (one beam alone would give 942·275,36 = 259,39). Left beam bent by its top steel, the 402 mm²
+    ''' below it still elastic (700·(x − 40)/x MPa): 3333,6x² + (402·700 − 942·275,36)x −
+    ''' 402·700·40 = 0, x = 54,90, M = [3333,6x·0,6x + 275,36·(942·(460 − x) + 402·(x − 40))]/1e6 =
+    ''' 112,76 kN·m; right beam by its bottom steel: 3333,6x² + (628·700 − 402·275,36)x −
+    ''' 628·700·40 = 0, x = 38,47, M = 49,36. Mb = 162,11 kN·m is below the columns' Mc =
+    ''' [700000·(400 − 0,8·209,98)/2 + 275,36·402·320]/1e6 + [500000·(400 − 0,8·149,99)/2 +
+    ''' 275,36·226·320]/1e6 = 116,63 + 89,92, so Vc = 2·162,11/6 = 54,04 kN and Vn = 316,05 kN.
+    ''' Ag = 300·400, N = 500 kN: N/2Ag = 2,083, Vn/Ag = 2,634, √(2,083² + 2,634²) = 3,358.
+    ''' </summary>
+    <Fact>
+    Public Sub InternalExampleIsPulledByBothBeams()
+        WithInternal(Sub(joint)
+                         joint.NodoN1ToolStripMenuItem.PerformClick()
+                         joint.VerifBT.PerformClick()
+                         Assert.Equal(54.04, Vc_Global, 2)
+                         ' σnt = 3,358 − 2,083 = 1,27 > 0,3·√13,89 = 1,12; σnc = 5,44 ≤ 6,95.
+                         Assert.Equal(1.27, NI_G_pt, 2)
+                         Assert.Equal(5.44, NI_G_pc, 2)
+                         ' ΓFd = 0,037/1,2·√(25·2,56) = 0,2467: the panel's 2 × 0,053 mm debond at
+                         ' (1/1,2)·√(2·230000·0,2467/0,106) = 862,2 MPa, 2·0,106·862,2·0,4878/300 =
+                         ' 0,297, vjh = 1,118 + 0,297 = 1,42.
+                         Assert.Equal(1.42, NI_G_vjh, 2)
+                         ' Infill 450×250×12 cm: its strut crushes first. θ = atan(250/450) =
+                         ' 29,05°, λ1 = (1000·120·sin58,1°/(4·31476·1,6e9·2500))^¼ = 6,71e-4 /mm, a
+                         ' = 0,175·(6,71e-4·3000)^−0,4·5148 = 681 mm, 1,0·681·120·cosθ = 71,45 kN <
+                         ' 0,3·120·4500 = 162 kN. FRP 300 × 2·0,166 mm: (1/1,2)·√(2·230000·0,2467/
+                         ' 0,332) = 487,2 MPa, Hrd = 2·300·0,332·487,2·cos30° = 84,04 kN.
+                         Assert.Equal(71.45, NI_G_PA_Hed, 2)
+                         Assert.Equal(84.04, NI_G_PAR_Hrd, 2)
+                         Assert.Equal("VERIFICHE SODDISFATTE", joint.VerLBL.Text)
+                         joint.DetailsVerificheNodiBT.PerformClick()
+                         Dim details = My.Forms.FRM_NI_DettagliVerificheNodi
+                         Assert.Equal({"1,27", "5,44", "1,42", "71,4", "84,0"}, {details.TB_NR_pt.Text, details.TB_pc.Text, details.TB_R_ptr.Text, details.HxTB.Text, details.HrdTB.Text})
+                         details.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub InternalJointTakesTheLargerPairWhicheverSide()
+        WithInternal(Sub(joint)
+                         joint.NodoN1ToolStripMenuItem.PerformClick()
+                         ' The beams' top bars swapped: right top + left bottom = 942 + 402 is now
+                         ' the larger pair, the mirror of the example, so the same 1,27 MPa.
+                         joint.BTN_CTrave.PerformClick()
+                         Dim beams = My.Forms.FRM_NI_Trave
+                         beams.TB_As2.Text = "628"
+                         beams.TB_As2.Focus()
+                         beams.TB_As22.Text = "942"
+                         beams.TB_As22.Focus()
+                         beams.BT_Save.PerformClick()
+                         Assert.Equal(942, NI_G_T_As22)
+                         joint.VerifBT.PerformClick()
+                         Assert.Equal(54.04, Vc_Global, 2)
+                         Assert.Equal(1.27, NI_G_pt, 2)
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub InternalChecksNeedTheirData()
+        WithInternal(Sub(joint)
+                         joint.NuovoToolStripMenuItem.PerformClick()
+                         joint.AzTampCB.Checked = True
+                         My.Forms.RinforzoNodo.bfTB.Text = "100"
+                         My.Forms.RinforzoNodo.nsTB.Text = "1"
+                         My.Forms.RinforzoNodo.SaveRinfBT.PerformClick()
+                         ' The saved infill FRP can be reopened.
+                         Assert.True(joint.AzTampBT.Visible)
+                         Assert.Equal(100, NI_G_PAR_bf)
+                         joint.VerifBT.PerformClick()
+                         Assert.Equal("Compilare i campi vuoti.", Ui.Messages.Last())
+                         Assert.False(joint.VerLBL.Visible)
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub InternalSaveThenOpenRestoresTheJoint()
+        Dim saved = Path.Combine(Path.GetTempPath(), "nodo_interno_" & Guid.NewGuid().ToString("N") & ".velvodor")
+        WithInternal(Sub(joint)
+                         joint.NodoN1ToolStripMenuItem.PerformClick()
+                         Ui.FileName = saved
+                         joint.SalvaConNomeToolStripMenuItem.PerformClick()
+                         Dim example = Path.Combine(Path.GetDirectoryName(GetType(RinforzoNodi).Assembly.Location), "bin", "examples", "NodoInterno_1.velvodor")
+                         Assert.Equal(File.ReadAllLines(example), File.ReadAllLines(saved))
+
+                         NI_G_T_As22 = 0
+                         NI_G_PI_L = 0
+                         NI_G_PAR_ns = 0
+                         NI_G_RN_gamma = 0
+                         Ui.FileName = saved
+                         joint.ApriToolStripMenuItem.PerformClick()
+                         Assert.Equal({628, 300, 2}, {NI_G_T_As22, NI_G_PI_L, NI_G_PAR_ns})
+                         Assert.Equal(38.66, NI_G_RN_gamma, 2)
+                         Assert.Equal("LC2", joint.LvLConCB.SelectedItem)
                          joint.VerifBT.PerformClick()
                          Assert.Equal("VERIFICHE SODDISFATTE", joint.VerLBL.Text)
                      End Sub)
