@@ -194,4 +194,51 @@ Partial Public Class FRM_NodoInterno
         NascondiRisultati()
     End Sub
 
+    ''' <summary>
+    ''' Writes the calculation report: the joint's data, the FRP of the ticked options and their
+    ''' checks with the verdicts.
+    ''' </summary>
+    Private Sub GenRelBT_Click(sender As Object, e As EventArgs) Handles GenRelBT.Click
+        Try
+            ScritturaRelazione.Inizia("Relazione di calcolo - Nodo trave-pilastro interno rinforzato con FRP")
+            With FRM_NI_Materiali
+                RelazioneMateriali(LvLConCB.SelectedItem, FattConfTB, CB_Piano.SelectedItem, .TB_fcm, .TB_fctm, .TB_Ecm, .TB_fcd, .TB_fym, .TB_Es, .TB_fyd)
+            End With
+            With FRM_NI_Trave
+                RelazioneElemento("Trave sinistra", .TB_Base, .TB_Altezza, .TB_Copriferro, .TB_rc, .TB_As1, .TB_As2, .TB_Ast, .TB_alpha, .TB_Sst)
+                RelazioneElemento("Trave destra", .TB_Base2, .TB_Altezza2, .TB_Copriferro2, .TB_rc2, .TB_As12, .TB_As22, .TB_ASt2, .TB_alpha2, .TB_Sst2)
+            End With
+            With FRM_NI_PilastroINF
+                RelazioneElemento("Pilastro inferiore", .TB_Base, .TB_Altezza, .TB_Copriferro, .TB_rc, .TB_As1, .TB_As2, .TB_Ast, .TB_alpha, .TB_Sst, .TB_Lunghezza, .TB_Nsd)
+            End With
+            If CB_Piano.SelectedItem <> "Ultimo" Then
+                With FRM_NI_PilastroSUP
+                    RelazioneElemento("Pilastro superiore", .TB_Base, .TB_Altezza, .TB_Copriferro, .TB_rc, .TB_As1, .TB_As2, .TB_Ast, .TB_alpha, .TB_Sst, .TB_Lunghezza, .TB_Nsd)
+                End With
+            End If
+            If AzTampCB.Checked Then
+                With FRM_NI_Tamponatura
+                    RelazioneTamponatura(.LPannTB, .HPannTB, .SPannTB, .tauTB, .fcMurTB, .EMurTB)
+                End With
+                With RinforzoNodo
+                    RelazioneFRP("Rinforzo per l'azione della tamponatura", .TipRinfCB, .MatRinfCB, .ProdCB, .EsposCB, .EfTB, .ffkTB, .tfTB, .epsfkTB, .bfTB, .nsTB, .gammaTB)
+                End With
+            End If
+            If TagPannNodoCB.Checked Then
+                With RinforzoNodo2
+                    RelazioneFRP("Rinforzo a taglio del pannello di nodo", .TipRinfCB, .MatRinfCB, .ProdCB, .EsposCB, .EfTB, .ffkTB, .tfTB, .epsfkTB, .bfTB, .nsTB, .gammaTB)
+                End With
+                RelazionePannello(NI_G_pc, NI_G_prc, NI_G_pt, NI_G_prt, NI_G_vjb, NI_G_vjh, NI_G_ptf)
+            End If
+            If AzTampCB.Checked Then
+                RelazioneAzioneTamponatura(NI_G_PA_Hed, NI_G_PAR_Hrd)
+            End If
+            Sezione("Esito")
+            Voce("Esito complessivo", VerLBL.Text)
+            ScritturaRelazione.Mostra()
+        Catch ex As Exception
+            ScritturaRelazione.Errore(ex)
+        End Try
+    End Sub
+
 End Class

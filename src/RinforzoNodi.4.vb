@@ -187,4 +187,50 @@ Partial Public Class RinforzoNodi
         NascondiRisultati()
     End Sub
 
+    ''' <summary>
+    ''' Writes the calculation report: the joint's data, the FRP of the ticked options and their
+    ''' checks with the verdicts.
+    ''' </summary>
+    Private Sub GenRelBT_Click(sender As Object, e As EventArgs) Handles GenRelBT.Click
+        Try
+            ScritturaRelazione.Inizia("Relazione di calcolo - Nodo trave-pilastro esterno rinforzato con FRP")
+            With FRM_NE_Materiali
+                RelazioneMateriali(LvLConCB.SelectedItem, FattConfTB, CB_Piano.SelectedItem, .TB_fcm, .TB_fctm, .TB_Ecm, .TB_fcd, .TB_fym, .TB_Es, .TB_fyd)
+            End With
+            With FRM_NE_Trave
+                RelazioneElemento("Trave", .TB_Base, .TB_Altezza, .TB_Copriferro, .TB_rc, .TB_As1, .TB_As2, .TB_Ast, .TB_alpha, .TB_Sst)
+            End With
+            With FRM_NE_PilastroINF
+                RelazioneElemento("Pilastro inferiore", .TB_Base, .TB_Altezza, .TB_Copriferro, .TB_rc, .TB_As1, .TB_As2, .TB_Ast, .TB_alpha, .TB_Sst, .TB_Lunghezza, .TB_Nsd)
+            End With
+            If CB_Piano.SelectedItem <> "Ultimo" Then
+                With FRM_NE_PilastroSUP
+                    RelazioneElemento("Pilastro superiore", .TB_Base, .TB_Altezza, .TB_Copriferro, .TB_rc, .TB_As1, .TB_As2, .TB_Ast, .TB_alpha, .TB_Sst, .TB_Lunghezza, .TB_Nsd)
+                End With
+            End If
+            If AzTampCB.Checked Then
+                With FRM_NE_Tamponatura
+                    RelazioneTamponatura(.LPannTB, .HPannTB, .SPannTB, .tauTB, .fcMurTB, .EMurTB)
+                End With
+                With RinforzoNodo
+                    RelazioneFRP("Rinforzo per l'azione della tamponatura", .TipRinfCB, .MatRinfCB, .ProdCB, .EsposCB, .EfTB, .ffkTB, .tfTB, .epsfkTB, .bfTB, .nsTB, .gammaTB)
+                End With
+            End If
+            If TagPannNodoCB.Checked Then
+                With RinforzoNodo2
+                    RelazioneFRP("Rinforzo a taglio del pannello di nodo", .TipRinfCB, .MatRinfCB, .ProdCB, .EsposCB, .EfTB, .ffkTB, .tfTB, .epsfkTB, .bfTB, .nsTB, .gammaTB)
+                End With
+                RelazionePannello(NE_G_pc, NE_G_prc, NE_G_pt, NE_G_prt, NE_G_vjb, NE_G_vjh, NE_G_ptf)
+            End If
+            If AzTampCB.Checked Then
+                RelazioneAzioneTamponatura(NE_G_PA_Hed, NE_G_PAR_Hrd)
+            End If
+            Sezione("Esito")
+            Voce("Esito complessivo", VerLBL.Text)
+            ScritturaRelazione.Mostra()
+        Catch ex As Exception
+            ScritturaRelazione.Errore(ex)
+        End Try
+    End Sub
+
 End Class

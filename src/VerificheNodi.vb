@@ -141,4 +141,91 @@ Module VerificheNodi
         Return inizio
     End Function
 
+    ''' <summary>
+    ''' The report of a joint screen (GenRelBT on RinforzoNodi and FRM_NodoInterno): the joint and
+    ''' its materials, then each element that frames in, the infill and the FRP, written from the
+    ''' boxes of the screen's own sub-forms and pickers.
+    ''' </summary>
+    Public Sub RelazioneMateriali(livello As Object, fattore As Control, piano As Object, fcm As Control, fctm As Control, Ec As Control, fcd As Control, fym As Control, Es As Control, fyd As Control)
+        Sezione("Nodo e materiali")
+        Voce("Livello di conoscenza", livello)
+        Voce("Fattore di confidenza", fattore.Text)
+        Voce("Piano", piano)
+        Voce("fcm", fcm.Text, "MPa")
+        Voce("fctm", fctm.Text, "MPa")
+        Voce("Ec", Ec.Text, "MPa")
+        Voce("fcd", fcd.Text, "MPa")
+        Voce("fym", fym.Text, "MPa")
+        Voce("Es", Es.Text, "MPa")
+        Voce("fyd", fyd.Text, "MPa")
+    End Sub
+
+    ''' <summary>A beam or a column: its section and steel, and for a column its length and axial load.</summary>
+    Public Sub RelazioneElemento(titolo As String, B As Control, H As Control, c As Control, rc As Control, As1 As Control, As2 As Control, Ast As Control, alpha As Control, Sst As Control, Optional L As Control = Nothing, Optional Nsd As Control = Nothing)
+        Sezione(titolo)
+        If L IsNot Nothing Then Voce("Lunghezza", L.Text, "cm")
+        Voce("Base", B.Text, "cm")
+        Voce("Altezza", H.Text, "cm")
+        Voce("Copriferro", c.Text, "cm")
+        Voce("Raggio di curvatura spigoli", rc.Text, "cm")
+        Voce("Area armatura " & If(L Is Nothing, "inferiore", "lato sinistro"), As1.Text, "mm²")
+        Voce("Area armatura " & If(L Is Nothing, "superiore", "lato destro"), As2.Text, "mm²")
+        Voce("Area armatura trasversale", Ast.Text, "mm²")
+        Voce("Inclinazione armatura trasversale", alpha.Text, "°")
+        Voce("Passo armatura trasversale", Sst.Text, "cm")
+        If Nsd IsNot Nothing Then Voce("Nsd", Nsd.Text, "kN")
+    End Sub
+
+    Public Sub RelazioneTamponatura(l As Control, h As Control, t As Control, tau0 As Control, fm As Control, E As Control)
+        Sezione("Tamponatura")
+        Voce("Lunghezza pannello", l.Text, "cm")
+        Voce("Altezza pannello", h.Text, "cm")
+        Voce("Spessore pannello", t.Text, "cm")
+        Voce("τ0", tau0.Text, "MPa")
+        Voce("fm", fm.Text, "MPa")
+        Voce("E", E.Text, "MPa")
+    End Sub
+
+    ''' <summary>The FRP chosen in RinforzoNodo or RinforzoNodo2.</summary>
+    Public Sub RelazioneFRP(titolo As String, tipologia As ComboBox, materiale As ComboBox, prodotto As ComboBox, esposizione As ComboBox, Ef As Control, ffk As Control, tf As Control, epsfk As Control, bf As Control, ns As Control, gamma As Control)
+        Sezione(titolo)
+        Voce("Tipologia", tipologia.SelectedItem)
+        Voce("Materiale", materiale.SelectedItem)
+        Voce("Prodotto", prodotto.SelectedItem)
+        Voce("Esposizione", esposizione.SelectedItem)
+        Voce("Ef", Ef.Text, "MPa")
+        Voce("ffk", ffk.Text, "MPa")
+        Voce("tf", tf.Text, "mm")
+        Voce("εfk", epsfk.Text, "%")
+        Voce("Larghezza bf", bf.Text, "mm")
+        Voce("Numero strati", ns.Text)
+        Voce("Inclinazione fibre", gamma.Text, "°")
+    End Sub
+
+    ''' <summary>The joint-panel check with its three verdicts, stresses in MPa.</summary>
+    Public Sub RelazionePannello(pc As Double, prc As Double, pt As Double, prt As Double, vjb As Double, vjh As Double, ptf As Double)
+        Sezione("Verifica del pannello di nodo (Circolare 617/2009 §C8.7.2.5)")
+        Voce("σnc", pc.ToString("N2"), "MPa")
+        Voce("0,5·fc", prc.ToString("N2"), "MPa")
+        Voce("Compressione", Esito(pc <= prc))
+        Voce("σnt", pt.ToString("N2"), "MPa")
+        Voce("0,3·√fc", prt.ToString("N2"), "MPa")
+        Voce("Trazione senza rinforzo", Esito(pt <= prt))
+        Voce("Tensione portata dal rinforzo", ptf.ToString("N2"), "MPa")
+        Voce("vjb", vjb.ToString("N2"), "MPa")
+        Voce("vjh", vjh.ToString("N2"), "MPa")
+        Voce("Trazione con rinforzo", Esito(vjb <= vjh))
+    End Sub
+
+    Public Sub RelazioneAzioneTamponatura(Hed As Double, Hrd As Double)
+        Sezione("Verifica all'azione della tamponatura")
+        Voce("Hed", Hed.ToString("N1"), "kN")
+        Voce("Hrd", Hrd.ToString("N1"), "kN")
+        Voce("Esito", Esito(Hed <= Hrd))
+    End Sub
+
+    Private Function Esito(soddisfatta As Boolean) As String
+        Return If(soddisfatta, "VERIFICA SODDISFATTA", "VERIFICA NON SODDISFATTA")
+    End Function
+
 End Module

@@ -28,4 +28,27 @@ Public Class ReportTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub JointReportHoldsTheJointTheFrpAndTheChecks()
+        Ui.Run(Sub()
+                   Dim joint = My.Forms.RinforzoNodi
+                   joint.Show()
+                   Try
+                       joint.NodoN1ToolStripMenuItem.PerformClick()
+                       Assert.False(joint.GenRelBT.Enabled)
+                       joint.VerifBT.PerformClick()
+                       joint.RelazioneToolStripMenuItem.PerformClick()
+                       Dim text = ReportText()
+                       Assert.StartsWith("Relazione di calcolo - Nodo trave-pilastro esterno rinforzato con FRP", text)
+                       Assert.Contains("Nsd: 500 kN", text)
+                       Assert.Contains("Prodotto: Tessuto quadriassiale carbonio 380 g/m2", text)
+                       Assert.Contains("σnc: 4,43 MPa", text)
+                       Assert.Contains("Hrd: 42,6 kN", text)
+                       Assert.Contains("Esito complessivo: VERIFICHE SODDISFATTE", text)
+                   Finally
+                       joint.Close()
+                   End Try
+               End Sub)
+    End Sub
+
 End Class
