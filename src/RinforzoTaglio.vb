@@ -884,6 +884,8 @@ Public Class RinforzoTaglio
                 PassoTB.Enabled = True
                 PassoTB.Text = ""
             End If
+            ' kb is 1 for a continuous sheet and follows bf otherwise, so led changes too.
+            CalcoloLunghezzaOttimale()
 
         Catch ex As Exception
 
