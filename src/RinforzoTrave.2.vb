@@ -9,7 +9,7 @@ Partial Public Class RinforzoTrave
     Inherits DevComponents.DotNetBar.Office2007Form
 
 #Region "Carica esempio file"
-    Private Sub TraveN1ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub TraveN1ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TraveN1ToolStripMenuItem.Click
         Try
             Dim righe As String()
             righe = Nothing
@@ -137,7 +137,7 @@ Partial Public Class RinforzoTrave
     ''' This is the same loader as the one above apart from the file name, so both must follow the
     ''' same line layout.
     ''' </summary>
-    Private Sub TraveN2ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub TraveN2ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TraveN2ToolStripMenuItem.Click
         Try
             Dim righe As String()
             righe = Nothing
@@ -252,7 +252,7 @@ Partial Public Class RinforzoTrave
 #End Region
 
 #Region "AutoQTRSLU"
-    Private Sub AutoQTRSLU_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub AutoQTRSLU_CheckedChanged(sender As Object, e As EventArgs) Handles AutoQTRSLU.CheckedChanged
         If AutoQTRSLU.Checked = True Then
             QTRSLUTB.Enabled = False
             ' Any conversion failure is swallowed, and QTRSLUTB then keeps its previous text.
@@ -281,11 +281,11 @@ Partial Public Class RinforzoTrave
     End Sub
 #End Region
 
-    Private Sub QTRSLUTB_Validated(sender As Object, e As EventArgs)
+    Private Sub QTRSLUTB_Validated(sender As Object, e As EventArgs) Handles QTRSLUTB.Validated
         QTRSLUTB.Text = Replace(QTRSLUTB.Text, ".", ",")
     End Sub
 #Region "Verifica M negativo"
-    Private Sub VerMNEG_Click(sender As Object, e As EventArgs)
+    Private Sub VerMNEG_Click(sender As Object, e As EventArgs) Handles VerMNEG.Click
         ' Any parsing or calculation error ends in the generic message below.
         Try
             ' Array order matters: the first empty box in this order gets focus after the warning.
@@ -449,12 +449,12 @@ Partial Public Class RinforzoTrave
     End Sub
 #End Region
 
-    Private Sub DetailsMNEG_Click(sender As Object, e As EventArgs)
+    Private Sub DetailsMNEG_Click(sender As Object, e As EventArgs) Handles DetailsMNEG.Click
         DettagliMNEGTrave.Show()
     End Sub
 
 #Region "Crea relazione da barra comandi"
-    Private Sub RelazioneToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub RelazioneToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RelazioneToolStripMenuItem.Click
         ' The report is only forwarded once a check has enabled RelazioneBT.
         If RelazioneBT.Enabled Then
             RelazioneBT.PerformClick()
