@@ -399,10 +399,10 @@ Partial Public Class RinforzoTrave
                     Loop Until Math.Abs(fSup2) <= tol
                 End If
 
-                If MrdCLSN_Local <> Double.NaN Then
+                If Not Double.IsNaN(MrdCLSN_Local) Then
                     VariabiliGlobali.TFMrdN_Global = Math.Min(MrdFRPN_Local, MrdCLSN_Local)
                 Else
-                    VariabiliGlobali.TFMrdN_Global = MrdFRP_Local
+                    VariabiliGlobali.TFMrdN_Global = MrdFRPN_Local
                 End If
 
                 Console.WriteLine("Mrd: " & VariabiliGlobali.TFMrdN_Global)
