@@ -1,3 +1,5 @@
+Imports DevComponents.DotNetBar
+
 Partial Public Class RinforzoTrave
     Inherits DevComponents.DotNetBar.Office2007Form
 
@@ -54,6 +56,177 @@ Partial Public Class RinforzoTrave
         Return Residuo(xn, False, TAs2_Global, TAs1_Global, MrdCLSN_Local)
     End Function
 
+#End Region
+
+#Region "Verifica M positivo"
+    Private Sub FlessioneBT_Click(sender As Object, e As EventArgs) Handles FlessioneBT.Click
+        Try
+            ' The same boxes, count and guard as VerMNEG_Click.
+            Dim txtBoxArray As Array = New DevComponents.DotNetBar.Controls.TextBoxX() {Gk1TB, Gk2TB, QkTB, QSLUTB, QTRSLUTB, LtraveTB, BaseTB, AltezzaTB, CopriferroTB, fcmTB, AreaArmSUPTB, AreaArmInfTB, fymTB, EsTB}
+            Dim cont As Integer = 0
+            For i = 0 To UBound(txtBoxArray)
+                If String.IsNullOrEmpty(txtBoxArray(i).Text) Then
+                    cont = cont - 1
+                Else
+                    cont = cont + 1
+                End If
+            Next
+
+            If cont = UBound(txtBoxArray) + 1 And ModRinfFlessione.Visible = True Then
+                Const Namax As Double = 10000
+                Const tol As Double = 0.05
+                Dim gammac As Double = 1.1
+
+                ' Design strain as VerMNEG_Click: min(ηa·εfk/γ, ffdd,2/Ef) with the intermediate
+                ' debonding stress ffdd,2 = kq/γ·√(Ef/tf·2·kb·kG2/FC·√(fcm·fctm)), kq 1,25,
+                ' kG2 0,1 (CNR-DT 200 R1/2013 §4.1.4).
+                Dim GFdFRP As Double = 1.25 / gammac * Math.Sqrt(TFEf_Global / TFtf_Global * (2 * TFkb_Global * 0.1 / TFC_Global) * Math.Sqrt(Tfcm_Global * Tfctm_Global))
+                TFepsfd_Global = Math.Min(TFeta_Global * TFepsfk_Global / gammac, GFdFRP / TFEf_Global)
+
+                ' Span moment by restraint, as the floor: qL²/8, qL²/24, 9qL²/128, the span in cm.
+                Dim Q As Double = Convert.ToDouble(QTRSLUTB.Text)
+                Dim L As Double = Tl_Global / 100
+                If VincoliCB.SelectedItem = "Appoggio-appoggio" Then
+                    TFMsd_Global = Q * L ^ 2 / 8
+                ElseIf VincoliCB.SelectedItem = "Incastro-incastro" Then
+                    TFMsd_Global = Q * L ^ 2 / 24
+                ElseIf VincoliCB.SelectedItem = "Incastro-appoggio" Then
+                    TFMsd_Global = 9 * Q * L ^ 2 / 128
+                End If
+
+                ' Neutral axis by the same search as VerMNEG_Click, FRP side then concrete side.
+                Dim fLow, fSup, Low, Sup, conta As Double
+                Dim h As Double = Th_Global * 10
+                Low = 0
+                Sup = h - 1
+                fLow = fFRP(Low)
+                fSup = fFRP(Sup)
+                conta = 0
+                If fLow * fSup < 0 Then
+                    Do
+                        Sup = Low - (Sup - Low) / (fSup - fLow) * fLow
+                        fSup = fFRP(Sup)
+                        conta += 1
+                        If conta > Namax Then
+                            Exit Do
+                        End If
+                    Loop Until Math.Abs(fSup) <= tol
+                End If
+
+                Low = 0.1
+                Sup = h
+                fLow = fCLS(Low)
+                fSup = fCLS(Sup)
+                conta = 0
+                If fLow * fSup < 0 Then
+                    Do
+                        Sup = Low - (Sup - Low) / (fSup - fLow) * fLow
+                        fSup = fCLS(Sup)
+                        conta += 1
+                        If conta > Namax Then
+                            Exit Do
+                        End If
+                    Loop Until Math.Abs(fSup) <= tol
+                End If
+
+                If Not Double.IsNaN(MrdCLS_Local) Then
+                    TFMrd_Global = Math.Min(MrdFRP_Local, MrdCLS_Local)
+                Else
+                    TFMrd_Global = MrdFRP_Local
+                End If
+
+                DetailsFlessione.Visible = True
+                FlessioneLBL.Visible = True
+                If TFMsd_Global < TFMrd_Global Then
+                    FlessioneLBL.Text = "VERIFICA SODDISFATTA"
+                    FlessioneLBL.ForeColor = Color.Green
+                    FlessioneLBL.Location = New Point(19, 53)
+                Else
+                    FlessioneLBL.Text = "VERIFICA NON SODDISFATTA"
+                    FlessioneLBL.ForeColor = Color.Red
+                    FlessioneLBL.Location = New Point(6, 53)
+                End If
+                RelazioneBT.Enabled = True
+            Else
+                MessageBoxEx.EnableGlass = False
+                MessageBoxEx.ButtonsDividerVisible = False
+                MessageBoxEx.Show("Compilare i campi vuoti.", "ATTENZIONE")
+                For i = 0 To UBound(txtBoxArray)
+                    If String.IsNullOrEmpty(txtBoxArray(i).Text) Then
+                        txtBoxArray(i).Focus()
+                        Exit For
+                    End If
+                Next
+            End If
+        Catch ex As Exception
+            MessageBoxEx.EnableGlass = False
+            MessageBoxEx.ButtonsDividerVisible = False
+            MessageBoxEx.Show("Impossibile eseguire la verifica.")
+        End Try
+    End Sub
+#End Region
+
+#Region "Verifica a taglio"
+    Private Sub TaglioBT_Click(sender As Object, e As EventArgs) Handles TaglioBT.Click
+        Try
+            Dim txtBoxArray As Array = New DevComponents.DotNetBar.Controls.TextBoxX() {Gk1TB, Gk2TB, QkTB, QSLUTB, QTRSLUTB, LtraveTB, BaseTB, AltezzaTB, CopriferroTB, fcmTB, AStaffeTB, alphaTB, SStaffeTB, fymTB, EsTB}
+            Dim cont As Integer = 0
+            For i = 0 To UBound(txtBoxArray)
+                If String.IsNullOrEmpty(txtBoxArray(i).Text) Then
+                    cont = cont - 1
+                Else
+                    cont = cont + 1
+                End If
+            Next
+
+            If cont = UBound(txtBoxArray) + 1 And ModRinfTaglio.Visible = True Then
+                ' Support shear by restraint: qL/2, qL/2, and 5qL/8 at the fixed end.
+                Dim Q As Double = Convert.ToDouble(QTRSLUTB.Text)
+                Dim L As Double = Tl_Global / 100
+                If VincoliCB.SelectedItem = "Appoggio-appoggio" Or VincoliCB.SelectedItem = "Incastro-incastro" Then
+                    TTVsd_Global = Q * L / 2
+                ElseIf VincoliCB.SelectedItem = "Incastro-appoggio" Then
+                    TTVsd_Global = 5 * Q * L / 8
+                End If
+
+                ' Sizes in cm × 10 to mm, stirrup pitch too; no axial load. A full wrap covers the
+                ' whole height, and the beam has no corner radius: φR takes its least value 0,2.
+                Dim h As Double = Th_Global * 10
+                Dim hw As Double = If(TTadU_Global, TThw_Global, h)
+                TTVrd_Global = TaglioResistente(Tbase_Global * 10, h, h - Tcop_Global * 10, Tfcd_Global, Tfyd_Global,
+                                                TTAs_Global, TTs_Global * 10, TTalpha_Global, 0,
+                                                TTbf_Global, TTpf_Global, TTns_Global, TTtf_Global, TTEf_Global, TTffk_Global,
+                                                TTeta_Global, TTGFD_Global, TTled_Global, TTbeta_Global, hw, TTadU_Global, 0)
+
+                DetailsTaglioBT.Visible = True
+                TaglioLBL.Visible = True
+                If TTVsd_Global <= TTVrd_Global Then
+                    TaglioLBL.Text = "VERIFICA SODDISFATTA"
+                    TaglioLBL.ForeColor = Color.Green
+                    TaglioLBL.Location = New Point(19, 53)
+                Else
+                    TaglioLBL.Text = "VERIFICA NON SODDISFATTA"
+                    TaglioLBL.ForeColor = Color.Red
+                    TaglioLBL.Location = New Point(7, 53)
+                End If
+                RelazioneBT.Enabled = True
+            Else
+                MessageBoxEx.EnableGlass = False
+                MessageBoxEx.ButtonsDividerVisible = False
+                MessageBoxEx.Show("Compilare i campi vuoti.", "ATTENZIONE")
+                For i = 0 To UBound(txtBoxArray)
+                    If String.IsNullOrEmpty(txtBoxArray(i).Text) Then
+                        txtBoxArray(i).Focus()
+                        Exit For
+                    End If
+                Next
+            End If
+        Catch ex As Exception
+            MessageBoxEx.EnableGlass = False
+            MessageBoxEx.ButtonsDividerVisible = False
+            MessageBoxEx.Show("Impossibile eseguire la verifica.")
+        End Try
+    End Sub
 #End Region
 
 End Class
