@@ -181,4 +181,49 @@ Public Class BeamTests
                  End Sub)
     End Sub
 
+    <Fact>
+    Public Sub EmptyFieldsStopTheChecksAndThePickers()
+        WithBeam(Sub(beam)
+                     beam.TraveN1ToolStripMenuItem.PerformClick()
+                     beam.CopriferroTB.Text = ""
+                     beam.TaglioBT.PerformClick()
+                     Assert.Equal({"Compilare i campi vuoti."}, Ui.Messages)
+                     Assert.True(beam.CopriferroTB.Focused)
+                     Assert.False(beam.TaglioLBL.Visible)
+
+                     ' Nuovo clears the boxes and the FRP: no picker without the section.
+                     beam.NuovoToolStripMenuItem.PerformClick()
+                     Assert.False(beam.FlessioneBT.Enabled Or beam.ModRinfTaglio.Visible)
+                     beam.SelRinfFlessione.Checked = True
+                     Assert.Equal("E' necessario inserire prima le caratteristiche geometriche e meccaniche della trave.", Ui.Messages.Last())
+                     Assert.False(beam.SelRinfFlessione.Checked)
+                     Assert.False(My.Forms.RinforzoFlessione.Visible)
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SaveThenOpenRestoresTheValues()
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".velvodor")
+        WithBeam(Sub(beam)
+                     beam.TraveN2ToolStripMenuItem.PerformClick()
+                     Ui.FileName = file
+                     beam.SalvaConNomeToolStripMenuItem.PerformClick()
+                     ' The saved file has the example's own layout, line by line.
+                     Dim esempio = IO.Path.Combine(My.Application.Info.DirectoryPath, "bin", "examples", "Trave_2.velvodor")
+                     Assert.Equal(IO.File.ReadAllLines(esempio), IO.File.ReadAllLines(file))
+
+                     beam.NuovoToolStripMenuItem.PerformClick()
+                     Assert.Equal({"", "", ""}, {beam.LtraveTB.Text, beam.bfFTB.Text, beam.ProdVLBL.Text})
+                     Ui.FileName = file
+                     beam.ApriToolStripMenuItem.PerformClick()
+                     Assert.Equal({"LC1", "Incastro-appoggio", "600", "1257", "100", "In avvolgimento"}, {beam.LvLConCB.SelectedItem, beam.VincoliCB.SelectedItem, beam.LtraveTB.Text, beam.AreaArmInfTB.Text, beam.bfFTB.Text, My.Forms.RinforzoTaglio.DisposCB.SelectedItem})
+                     Assert.Equal("Lamina pultrusa carbonio 100x1,4 mm", beam.ProdFLBL.Text)
+                     Assert.Equal({600.0, 1257, 1.35, 1.4, 100}, {Tl_Global, TAs1_Global, TFC_Global, TFtf_Global, TTbf_Global})
+                     Assert.False(TTadU_Global)
+                     beam.TaglioBT.PerformClick()
+                     Assert.Equal(207.5, TTVrd_Global, 1)
+                 End Sub)
+        IO.File.Delete(file)
+    End Sub
+
 End Class
