@@ -59,6 +59,8 @@ Partial Public Class RinforzoTrave
             AnalisiCarichi.Close()
         Catch ex As Exception
         End Try
+        oDoc = Nothing
+        oWord = Nothing
     End Sub
 
     ''' <summary>Earlier verdicts no longer match the inputs: hidden, and no report for them.</summary>
@@ -372,6 +374,96 @@ Partial Public Class RinforzoTrave
 
     Private Sub ChiudiToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ChiudiToolStripMenuItem.Click
         Application.Exit()
+    End Sub
+
+    ''' <summary>
+    ''' Writes the calculation report: the screen's data in the order it shows them, the chosen FRP
+    ''' and each check that has been run, with its verdict.
+    ''' </summary>
+    Private Sub RelazioneBT_Click(sender As Object, e As EventArgs) Handles RelazioneBT.Click
+        Try
+            ScritturaRelazione.Inizia("Relazione di calcolo - Trave in c.a. rinforzata con FRP")
+            Sezione("Analisi dei carichi")
+            Voce("Vincoli", VincoliCB.SelectedItem)
+            Voce("Gk1", Gk1TB.Text, "kN/m²")
+            Voce("Gk2", Gk2TB.Text, "kN/m²")
+            Voce("Qk", QkTB.Text, "kN/m²")
+            Voce("QSLU", QSLUTB.Text, "kN/m²")
+            Voce("Area di influenza", AreaInfluenzaTB.Text, "m")
+            Voce("Carico sulla trave QSLU", QTRSLUTB.Text, "kN/m")
+            Sezione("Caratteristiche geometriche")
+            Voce("Luce trave", LtraveTB.Text, "cm")
+            Voce("Base", BaseTB.Text, "cm")
+            Voce("Altezza", AltezzaTB.Text, "cm")
+            Voce("Copriferro", CopriferroTB.Text, "cm")
+            Sezione("Materiali")
+            Voce("Livello di conoscenza", LvLConCB.SelectedItem)
+            Voce("Fattore di confidenza", FattConfTB.Text)
+            Voce("fcm", fcmTB.Text, "MPa")
+            Voce("fctm", ftmTB.Text, "MPa")
+            Voce("Ec", EcmTB.Text, "MPa")
+            Voce("fcd", fcdTB.Text, "MPa")
+            Voce("Area armatura superiore", AreaArmSUPTB.Text, "mm²")
+            Voce("Area armatura inferiore", AreaArmInfTB.Text, "mm²")
+            Voce("Area armatura trasversale", AStaffeTB.Text, "mm²")
+            Voce("Inclinazione armatura trasversale", alphaTB.Text, "°")
+            Voce("Passo armatura trasversale", SStaffeTB.Text, "cm")
+            Voce("fym", fymTB.Text, "MPa")
+            Voce("Es", EsTB.Text, "MPa")
+            Voce("fyd", fydTB.Text, "MPa")
+            If ModRinfFlessione.Visible Then
+                Sezione("Rinforzo a flessione")
+                Voce("Tipologia", TipologiaFLBL.Text)
+                Voce("Materiale", MaterialeFLBL.Text)
+                Voce("Prodotto", ProdFLBL.Text)
+                Voce("Ef", TFEf_Global, "MPa")
+                Voce("ffk", TFffk_Global, "MPa")
+                Voce("εfk", TFepsfk_Global, "%")
+                Voce("ηa", TFeta_Global)
+                Voce("Larghezza bf", bfFTB.Text, "mm")
+                Voce("Spessore tf", tfFTB.Text, "mm")
+                Voce("Numero strati", nsFTB.Text)
+                Voce("Lunghezza di ancoraggio lb", LedFTB.Text, "mm")
+            End If
+            If ModRinfTaglio.Visible Then
+                Sezione("Rinforzo a taglio")
+                Voce("Tipologia", TipologiaVLBL.Text)
+                Voce("Materiale", MaterialeVLBL.Text)
+                Voce("Prodotto", ProdVLBL.Text)
+                Voce("Disposizione", If(TTadU_Global, "Ad U", "In avvolgimento"))
+                Voce("Ef", TTEf_Global, "MPa")
+                Voce("ffk", TTffk_Global, "MPa")
+                Voce("ηa", TTeta_Global)
+                Voce("Larghezza bf", bfVTB.Text, "mm")
+                Voce("Passo pf", TTpf_Global, "mm")
+                Voce("Spessore tf", tfVTB.Text, "mm")
+                Voce("Numero strati", nsVTB.Text)
+                Voce("Inclinazione fibre β", TTbeta_Global, "°")
+                Voce("Lunghezza di ancoraggio lb", LedVTB.Text, "mm")
+            End If
+            If FlessioneLBL.Visible Then
+                Sezione("Verifica a flessione, momento positivo")
+                Voce("Msd", TFMsd_Global.ToString("N1"), "kN·m")
+                Voce("Mrd", TFMrd_Global.ToString("N1"), "kN·m")
+                Voce("εfd", TFepsfd_Global.ToString("N5"))
+                Voce("Esito", FlessioneLBL.Text)
+            End If
+            If MNegLBL.Visible Then
+                Sezione("Verifica a flessione, momento negativo")
+                Voce("Msd", TFMsdN_Global.ToString("N1"), "kN·m")
+                Voce("Mrd", TFMrdN_Global.ToString("N1"), "kN·m")
+                Voce("Esito", MNegLBL.Text)
+            End If
+            If TaglioLBL.Visible Then
+                Sezione("Verifica a taglio")
+                Voce("Vsd", TTVsd_Global.ToString("N1"), "kN")
+                Voce("Vrd", TTVrd_Global.ToString("N1"), "kN")
+                Voce("Esito", TaglioLBL.Text)
+            End If
+            ScritturaRelazione.Mostra()
+        Catch ex As Exception
+            ScritturaRelazione.Errore(ex)
+        End Try
     End Sub
 
 End Class
