@@ -233,7 +233,7 @@ Partial Public Class RinforzoPilastro
 
 #End Region
 
-    Private Sub RinforzoPilastro_Load(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub RinforzoPilastro_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
 
         VariabiliGlobali.oRinforzoPilastro = True
 

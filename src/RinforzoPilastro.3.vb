@@ -132,7 +132,7 @@ Partial Public Class RinforzoPilastro
     ''' Each sub-form is closed in its own Try, so one failing Close does not stop the others from
     ''' closing.
     ''' </summary>
-    Private Sub RinforzoPilastro_Closed(sender As Object, e As EventArgs)
+    Private Sub RinforzoPilastro_Closed(sender As Object, e As EventArgs) Handles MyBase.Closed
         VariabiliGlobali.oRinforzoPilastro = False
         Me.Hide()
         MainForm.Show()
@@ -267,7 +267,7 @@ Partial Public Class RinforzoPilastro
                     If GeomSezCB.SelectedItem = "Rettangolare" Then
                         gammaFd = 1.1
                         gammaRd = 1.1
-                        MsdTB.Text = Replace(MsdTB.Text, ".", ", ")
+                        MsdTB.Text = Replace(MsdTB.Text, ".", ",")
                         VariabiliGlobali.PFMsd_Global = Convert.ToDouble(MsdTB.Text)
                         ' Debonding strength from the FRP modulus, the fracture energy and the
                         ' thickness, divided by gammaFd.
@@ -431,6 +431,107 @@ Partial Public Class RinforzoPilastro
             TaglioLBL.Visible = False
             RelazioneBT.Enabled = False
         Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub sTB_Validated(sender As Object, e As EventArgs) Handles sTB.Validated
+        Try
+            sTB.Text = Replace(sTB.Text, ".", ",")
+            VariabiliGlobali.PTs_Global = Convert.ToDouble(sTB.Text)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>The axial load enters all three checks, so each verdict is hidden.</summary>
+    Private Sub NsdTB_TextChanged(sender As Object, e As EventArgs) Handles NsdTB.TextChanged
+        DetailsFlessioneBT.Visible = False
+        FlessioneLBL.Visible = False
+        DetailsTaglioBT.Visible = False
+        TaglioLBL.Visible = False
+        DetailsConfinBT.Visible = False
+        ConfinLBL.Visible = False
+        RelazioneBT.Enabled = False
+    End Sub
+
+    Private Sub MsdTB_TextChanged(sender As Object, e As EventArgs) Handles MsdTB.TextChanged
+        DetailsFlessioneBT.Visible = False
+        FlessioneLBL.Visible = False
+        RelazioneBT.Enabled = False
+    End Sub
+
+    Private Sub VsdTB_TextChanged(sender As Object, e As EventArgs) Handles VsdTB.TextChanged
+        DetailsTaglioBT.Visible = False
+        TaglioLBL.Visible = False
+        RelazioneBT.Enabled = False
+    End Sub
+
+    Private Sub DetailsFlessioneBT_Click(sender As Object, e As EventArgs) Handles DetailsFlessioneBT.Click
+        DettagliFlessionePilastro.Show()
+    End Sub
+
+    Private Sub DetailsTaglioBT_Click(sender As Object, e As EventArgs) Handles DetailsTaglioBT.Click
+        DettagliTaglioPilastro.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Shear check: every box of the chosen shape filled and the shear wrap chosen, else the
+    ''' "Compilare i campi vuoti." message and focus on the first empty box. VRd comes from
+    ''' CalcoliFRP.TaglioResistente (NTC 2008 §4.1.2.1.3.2, CNR-DT 200 R1/2013 §4.3.3), which
+    ''' the beam's check shares.
+    ''' </summary>
+    Private Sub TaglioBT_Click(sender As Object, e As EventArgs) Handles TaglioBT.Click
+        Try
+            Dim campiRett() As DevComponents.DotNetBar.Controls.TextBoxX = {BaseConfTB, HConfTB, RCurvConfinTB, CopTB, NsdTB, VsdTB, fcmTB, AStaffeTB, alphaTB, sTB, fymTB, EsTB}
+            Dim campiCirc() As DevComponents.DotNetBar.Controls.TextBoxX = {DiamTB, CopTB, NsdTB, VsdTB, fcmTB, AStaffeTB, alphaTB, sTB, fymTB, EsTB}
+            Dim circolare As Boolean = GeomSezCB.SelectedItem = "Circolare"
+            Dim vuoto = If(circolare, campiCirc, campiRett).FirstOrDefault(Function(c) c.Text = "")
+            If vuoto Is Nothing And ModRinfTaglio.Visible Then
+                VsdTB.Text = Replace(VsdTB.Text, ".", ",")
+                VariabiliGlobali.PTVsd_Global = Convert.ToDouble(VsdTB.Text)
+                Dim N As Double = Convert.ToDouble(Replace(NsdTB.Text, ".", ","))
+                ' Sizes in cm × 10 = mm. A circle takes its diameter as width and depth, and a
+                ' wrap round it the corner radius D/2 (φR = 1).
+                Dim b, h, rc As Double
+                If circolare Then
+                    b = VariabiliGlobali.PCDiam_Global * 10
+                    h = b
+                    rc = b / 2
+                Else
+                    b = VariabiliGlobali.Pbase_Global * 10
+                    h = VariabiliGlobali.Ph_Global * 10
+                    rc = VariabiliGlobali.PCrc_Global * 10
+                End If
+                Dim d As Double = h - VariabiliGlobali.PCop_Global * 10
+                ' A U wrap covers the height hw chosen in RinforzoTaglio, a full wrap the whole
+                ' section height.
+                Dim hw As Double = If(VariabiliGlobali.PTadU_Global, VariabiliGlobali.PThw_Global, h)
+                VariabiliGlobali.PTVrd_Global = TaglioResistente(b, h, d, VariabiliGlobali.Pfcd_Global, VariabiliGlobali.Pfyd_Global,
+                    VariabiliGlobali.PTAs_Global, VariabiliGlobali.PTs_Global * 10, VariabiliGlobali.PTalpha_Global, N,
+                    VariabiliGlobali.PTbf_Global, VariabiliGlobali.PTpf_Global, VariabiliGlobali.PTns_Global, VariabiliGlobali.PTtf_Global,
+                    VariabiliGlobali.PTEf_Global, VariabiliGlobali.PTffk_Global, VariabiliGlobali.PTeta_Global, VariabiliGlobali.PTGFD_Global,
+                    VariabiliGlobali.PTled_Global, VariabiliGlobali.PTbeta_Global, hw, VariabiliGlobali.PTadU_Global, rc)
+                TaglioLBL.Visible = True
+                If VariabiliGlobali.PTVsd_Global <= VariabiliGlobali.PTVrd_Global Then
+                    TaglioLBL.Text = "VERIFICA SODDISFATTA"
+                    TaglioLBL.ForeColor = Color.Green
+                    TaglioLBL.Location = New Point(22, 52)
+                Else
+                    TaglioLBL.Text = "VERIFICA NON SODDISFATTA"
+                    TaglioLBL.ForeColor = Color.Red
+                    TaglioLBL.Location = New Point(7, 52)
+                End If
+                DetailsTaglioBT.Visible = True
+                RelazioneBT.Enabled = True
+            Else
+                MessageBoxEx.EnableGlass = False
+                MessageBoxEx.ButtonsDividerVisible = False
+                MessageBoxEx.Show("Compilare i campi vuoti.", "ATTENZIONE")
+                If vuoto IsNot Nothing Then vuoto.Focus()
+            End If
+        Catch ex As Exception
+            MessageBoxEx.EnableGlass = False
+            MessageBoxEx.ButtonsDividerVisible = False
+            MessageBoxEx.Show("Impossibile eseguire la verifica. Controllare i dati immessi.", "ATTENZIONE")
         End Try
     End Sub
 

@@ -259,6 +259,68 @@ Partial Public Class RinforzoPilastro
     End Sub
 #End Region
 
+    ''' <summary>
+    ''' The designer stacks each box of the rectangular section on one of the circular section:
+    ''' only the chosen shape's boxes and labels are shown, and earlier results are hidden.
+    ''' </summary>
+    Private Sub GeomSezCB_SelectedIndexChanged(sender As Object, e As EventArgs) Handles GeomSezCB.SelectedIndexChanged
+        Dim rett As Boolean = GeomSezCB.SelectedItem = "Rettangolare"
+        For Each c As Control In {BaseLBL, BaseConfTB, HLBL, HConfTB, cmLBL2, rcLBL, RCurvConfinTB, cmLBL3, ArmCompLBL, AreaArmSupTB, mmLBL1, ArmTesaLBL, AreaArmInfTB, mmLBL2}
+            c.Visible = rett
+        Next
+        For Each c As Control In {DiametroLBL, DiamTB, AreaSezTrLBL, AcTB, AreaMisLBL, AslLBL, AslTB, Aslmm2}
+            c.Visible = Not rett
+        Next
+        DetailsFlessioneBT.Visible = False
+        FlessioneLBL.Visible = False
+        DetailsTaglioBT.Visible = False
+        TaglioLBL.Visible = False
+        DetailsConfinBT.Visible = False
+        ConfinLBL.Visible = False
+        RelazioneBT.Enabled = False
+    End Sub
+
+    Private Sub DiamTB_Validated(sender As Object, e As EventArgs) Handles DiamTB.Validated
+        Try
+            DiamTB.Text = Replace(DiamTB.Text, ".", ",")
+            VariabiliGlobali.PCDiam_Global = Convert.ToDouble(DiamTB.Text)
+            ' Area of the circle in cm²: π·D²/4.
+            VariabiliGlobali.PCCAc_Global = Math.PI * VariabiliGlobali.PCDiam_Global ^ 2 / 4
+            AcTB.Text = VariabiliGlobali.PCCAc_Global.ToString("N2")
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub DiamTB_TextChanged(sender As Object, e As EventArgs) Handles DiamTB.TextChanged
+        DetailsFlessioneBT.Visible = False
+        FlessioneLBL.Visible = False
+        DetailsTaglioBT.Visible = False
+        TaglioLBL.Visible = False
+        DetailsConfinBT.Visible = False
+        ConfinLBL.Visible = False
+        RelazioneBT.Enabled = False
+    End Sub
+
+    Private Sub ModRinfConfin_Click(sender As Object, e As EventArgs) Handles ModRinfConfin.Click
+        If GeomSezCB.SelectedItem = "Rettangolare" Then
+            If BaseConfTB.Text <> "" And fcmTB.Text <> "" Then
+                RinforzoConfinamento.Show()
+            Else
+                DevComponents.DotNetBar.MessageBoxEx.EnableGlass = False
+                DevComponents.DotNetBar.MessageBoxEx.ButtonsDividerVisible = False
+                DevComponents.DotNetBar.MessageBoxEx.Show("Inserire dimensioni della sezione e caratteristiche meccaniche del CLS.", "ATTENZIONE")
+            End If
+        ElseIf GeomSezCB.SelectedItem = "Circolare" Then
+            If DiamTB.Text <> "" And fcmTB.Text <> "" Then
+                RinforzoConfinamento.Show()
+            Else
+                DevComponents.DotNetBar.MessageBoxEx.EnableGlass = False
+                DevComponents.DotNetBar.MessageBoxEx.ButtonsDividerVisible = False
+                DevComponents.DotNetBar.MessageBoxEx.Show("Inserire dimensioni della sezione e caratteristiche meccaniche del CLS.", "ATTENZIONE")
+            End If
+        End If
+    End Sub
+
     Private Sub AreaArmLongTB_Click(sender As Object, e As EventArgs)
         CalcolaArmaturaLong.Show()
     End Sub
