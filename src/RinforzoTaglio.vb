@@ -885,6 +885,9 @@ Public Class RinforzoTaglio
                 PassoTB.Text = ""
             End If
 
+            ' kb depends on the layout, so led is recomputed as after a width change.
+            CalcoloLunghezzaOttimale()
+
         Catch ex As Exception
 
         End Try
