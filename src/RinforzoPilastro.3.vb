@@ -152,6 +152,16 @@ Partial Public Class RinforzoPilastro
             CalcolaArmaturaSup.Close()
         Catch ex As Exception
         End Try
+        Try
+            CalcolaArmaturaLong.Close()
+        Catch ex As Exception
+        End Try
+        Try
+            RinforzoConfinamento.Close()
+        Catch ex As Exception
+        End Try
+        oDoc = Nothing
+        oWord = Nothing
     End Sub
 
     Private Sub CambiaElementoDaRinforzareToolStripMenuItem_Click(sender As Object, e As EventArgs)

@@ -231,4 +231,110 @@ Partial Public Class RinforzoPilastro
         End If
     End Sub
 
+    ''' <summary>
+    ''' Writes the calculation report: the screen's data in the order it shows them, the chosen FRP
+    ''' and each check that has been run, with its verdict.
+    ''' </summary>
+    Private Sub RelazioneBT_Click(sender As Object, e As EventArgs) Handles RelazioneBT.Click
+        Try
+            ScritturaRelazione.Inizia("Relazione di calcolo - Pilastro in c.a. rinforzato con FRP")
+            Sezione("Conoscenza e sollecitazioni")
+            Voce("Livello di conoscenza", LvLConCB.SelectedItem)
+            Voce("Fattore di confidenza", FattConfTB.Text)
+            Voce("Nsd", NsdTB.Text, "kN")
+            Voce("Msd", MsdTB.Text, "kN·m")
+            Voce("Vsd", VsdTB.Text, "kN")
+            Sezione("Caratteristiche geometriche")
+            Voce("Forma sezione", GeomSezCB.SelectedItem)
+            If GeomSezCB.SelectedItem = "Circolare" Then
+                Voce("Diametro", DiamTB.Text, "cm")
+                Voce("Area sezione trasversale", AcTB.Text, "cm²")
+            Else
+                Voce("Base", BaseConfTB.Text, "cm")
+                Voce("Altezza", HConfTB.Text, "cm")
+                Voce("Raggio di curvatura spigolo", RCurvConfinTB.Text, "cm")
+            End If
+            Voce("Copriferro", CopTB.Text, "cm")
+            Sezione("Materiali")
+            Voce("fcm", fcmTB.Text, "MPa")
+            Voce("fctm", ftmTB.Text, "MPa")
+            Voce("Ec", EcmTB.Text, "MPa")
+            Voce("fcd", fcdTB.Text, "MPa")
+            If GeomSezCB.SelectedItem = "Circolare" Then
+                Voce("Area armatura longitudinale", AslTB.Text, "mm²")
+            Else
+                Voce("Area armatura superiore", AreaArmSupTB.Text, "mm²")
+                Voce("Area armatura inferiore", AreaArmInfTB.Text, "mm²")
+            End If
+            Voce("Area armatura trasversale", AStaffeTB.Text, "mm²")
+            Voce("Inclinazione armatura trasversale", alphaTB.Text, "°")
+            Voce("Passo armatura trasversale", sTB.Text, "cm")
+            Voce("fym", fymTB.Text, "MPa")
+            Voce("Es", EsTB.Text, "MPa")
+            Voce("fyd", fydTB.Text, "MPa")
+            If ModRinfFlessione.Visible Then
+                With RinforzoFlessione
+                    Sezione("Rinforzo a pressoflessione")
+                    Voce("Prodotto", .TipRinfCB.SelectedItem & ", " & .MatRinfCB.SelectedItem & ", " & .ProdCB.SelectedItem)
+                    Voce("Ef", PFEf_Global, "MPa")
+                    Voce("ffk", PFffk_Global, "MPa")
+                    Voce("ηa", PFeta_Global)
+                    Voce("Larghezza bf", PFbf_Global, "mm")
+                    Voce("Spessore tf", PFtf_Global, "mm")
+                    Voce("Numero strati", PFns_Global)
+                    Voce("Lunghezza di ancoraggio lb", PFlb_Global, "mm")
+                End With
+            End If
+            If ModRinfTaglio.Visible Then
+                With RinforzoTaglio
+                    Sezione("Rinforzo a taglio")
+                    Voce("Prodotto", .TipRinfCB.SelectedItem & ", " & .MatRinfCB.SelectedItem & ", " & .ProdCB.SelectedItem)
+                    Voce("Disposizione", If(PTadU_Global, "Ad U", "In avvolgimento"))
+                    Voce("Ef", PTEf_Global, "MPa")
+                    Voce("ffk", PTffk_Global, "MPa")
+                    Voce("ηa", PTeta_Global)
+                    Voce("Larghezza bf", PTbf_Global, "mm")
+                    Voce("Passo pf", PTpf_Global, "mm")
+                    Voce("Spessore tf", PTtf_Global, "mm")
+                    Voce("Numero strati", PTns_Global)
+                    Voce("Inclinazione fibre β", PTbeta_Global, "°")
+                End With
+            End If
+            If ModRinfConfin.Visible Then
+                With RinforzoConfinamento
+                    Sezione("Rinforzo di confinamento")
+                    Voce("Prodotto", .TipRinfCB.SelectedItem & ", " & .MatRinfCB.SelectedItem & ", " & .ProdCB.SelectedItem)
+                    Voce("Disposizione", If(PCContinuo, "Continua", "Discontinua"))
+                    Voce("Ef", PCEf_Global, "MPa")
+                    Voce("ηa", PCeta_Global)
+                    Voce("Larghezza bf", PCbf_Global, "mm")
+                    Voce("Passo pf", PCpf_Global, "mm")
+                    Voce("Spessore tf", PCtf_Global, "mm")
+                    Voce("Numero strati", PCns_Global)
+                End With
+            End If
+            If FlessioneLBL.Visible Then
+                Sezione("Verifica a pressoflessione")
+                Voce("Msd", PFMsd_Global.ToString("N1"), "kN·m")
+                Voce("Mrd", PFMrd_Global.ToString("N1"), "kN·m")
+                Voce("Esito", FlessioneLBL.Text)
+            End If
+            If TaglioLBL.Visible Then
+                Sezione("Verifica a taglio")
+                Voce("Vsd", PTVsd_Global.ToString("N1"), "kN")
+                Voce("Vrd", PTVrd_Global.ToString("N1"), "kN")
+                Voce("Esito", TaglioLBL.Text)
+            End If
+            If ConfinLBL.Visible Then
+                Sezione("Verifica di confinamento")
+                Voce("Nsd", PCNsd_Global.ToString("N1"), "kN")
+                Voce("Nrd", PCNrd_Global.ToString("N1"), "kN")
+                Voce("Esito", ConfinLBL.Text)
+            End If
+            ScritturaRelazione.Mostra()
+        Catch ex As Exception
+            ScritturaRelazione.Errore(ex)
+        End Try
+    End Sub
+
 End Class
