@@ -74,4 +74,36 @@ Module CalcoliFRP
         Return Math.Min(VRds + VRdf, VRdmax) / 1000
     End Function
 
+    ''' <summary>Fills a picker's list from a bin\system catalogue and selects its first line.</summary>
+    Public Sub RiempiCatalogo(lista As ComboBox, catalogo As String)
+        lista.Items.Clear()
+        lista.Items.AddRange(IO.File.ReadAllLines(My.Application.Info.DirectoryPath & "\bin\system\" & catalogo & ".velvodor"))
+        lista.SelectedItem = lista.Items(0)
+    End Sub
+
+    ''' <summary>
+    ''' The products of a type and material: fabric catalogues carry an "N" suffix, pultruded ones
+    ''' none, as in RinforzoTaglio.
+    ''' </summary>
+    Public Sub RiempiProdotti(lista As ComboBox, tipo As String, materiale As String)
+        If tipo = "Tessuto" Then
+            RiempiCatalogo(lista, "tessuti_" & materiale & "N")
+        ElseIf tipo = "Pultruso" Then
+            RiempiCatalogo(lista, "pultrusi_" & materiale)
+        End If
+    End Sub
+
+    ''' <summary>Shows a product's properties, each line of propmeccrinf being name|Ef|ffk|tf|epsfk.</summary>
+    Public Sub MostraProprieta(prodotto As String, Ef As Control, ffk As Control, tf As Control, epsfk As Control)
+        For Each riga In IO.File.ReadAllLines(My.Application.Info.DirectoryPath & "\bin\system\propmeccrinf.velvodor")
+            Dim campi() = riga.Split("|"c)
+            If prodotto = campi(0) Then
+                Ef.Text = campi(1)
+                ffk.Text = campi(2)
+                tf.Text = campi(3)
+                epsfk.Text = campi(4)
+            End If
+        Next
+    End Sub
+
 End Module

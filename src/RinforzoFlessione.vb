@@ -1,4 +1,3 @@
-Imports System.IO
 Imports DevComponents.DotNetBar
 
 ''' <summary>
@@ -9,13 +8,6 @@ Imports DevComponents.DotNetBar
 ''' </summary>
 Public Class RinforzoFlessione
 
-    ''' <summary>Fills a list from a bin\system catalogue and selects its first line.</summary>
-    Private Sub Riempi(lista As ComboBox, catalogo As String)
-        lista.Items.Clear()
-        lista.Items.AddRange(File.ReadAllLines(My.Application.Info.DirectoryPath & "\bin\system\" & catalogo & ".velvodor"))
-        lista.SelectedItem = lista.Items(0)
-    End Sub
-
     Private Sub RinforzoFlessione_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             EsposCB.Items.Add("Interna")
@@ -23,26 +15,21 @@ Public Class RinforzoFlessione
             EsposCB.Items.Add("Ambiente aggressivo")
             EsposCB.SelectedItem = EsposCB.Items(0)
             ' Each selection fills the next list at once: type, materials, products, properties.
-            Riempi(TipRinfCB, "tiprinfT")
+            RiempiCatalogo(TipRinfCB, "tiprinfT")
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub TipRinfCB_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TipRinfCB.SelectedIndexChanged
         Try
-            Riempi(MatRinfCB, "matrinf_" & TipRinfCB.Text)
+            RiempiCatalogo(MatRinfCB, "matrinf_" & TipRinfCB.Text)
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub MatRinfCB_SelectedIndexChanged(sender As Object, e As EventArgs) Handles MatRinfCB.SelectedIndexChanged
         Try
-            ' Fabric catalogues carry an "N" suffix, pultruded ones none, as in RinforzoTaglio.
-            If TipRinfCB.SelectedItem = "Tessuto" Then
-                Riempi(ProdCB, "tessuti_" & MatRinfCB.Text & "N")
-            ElseIf TipRinfCB.SelectedItem = "Pultruso" Then
-                Riempi(ProdCB, "pultrusi_" & MatRinfCB.Text)
-            End If
+            RiempiProdotti(ProdCB, TipRinfCB.SelectedItem, MatRinfCB.Text)
         Catch ex As Exception
         End Try
     End Sub
@@ -53,15 +40,7 @@ Public Class RinforzoFlessione
     ''' </summary>
     Private Sub ProdCB_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ProdCB.SelectedIndexChanged
         Try
-            For Each riga In File.ReadAllLines(My.Application.Info.DirectoryPath & "\bin\system\propmeccrinf.velvodor")
-                Dim campi() = riga.Split("|"c)
-                If ProdCB.SelectedItem = campi(0) Then
-                    EfTB.Text = campi(1)
-                    ffkTB.Text = campi(2)
-                    tfTB.Text = campi(3)
-                    epsfkTB.Text = campi(4)
-                End If
-            Next
+            MostraProprieta(ProdCB.SelectedItem, EfTB, ffkTB, tfTB, epsfkTB)
             If oRinforzoSolaio = True Then
                 Proprieta(SFEf_Global, SFffk_Global, SFtf_Global, SFepsfk_Global)
             ElseIf oRinforzoTrave = True Then
