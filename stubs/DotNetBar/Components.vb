@@ -111,7 +111,7 @@ Namespace DevComponents.DotNetBar
         Implements ISupportInitialize
 
         Private Const StripHeight As Integer = 25
-        Private ReadOnly Strip As New FlowLayoutPanel With {.Location = Point.Empty, .AutoSize = True, .WrapContents = False}
+        Private ReadOnly Strip As New FlowLayoutPanel With {.Location = Point.Empty, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .MaximumSize = New Size(0, StripHeight), .WrapContents = False}
         Private SelectedIndex As Integer
 
         Public Sub New()
@@ -150,6 +150,8 @@ Namespace DevComponents.DotNetBar
                     item.AttachedControl.Visible = (i = SelectedIndex)
                 End If
                 Dim button = DirectCast(Strip.Controls(i), RadioButton)
+                ' The designer sets the items' captions after it adds them.
+                button.Text = item.Text
                 button.Checked = (i = SelectedIndex)
                 button.Font = If(i = SelectedIndex, If(SelectedTabFont, Font), If(TabFont, Font))
             Next
@@ -157,7 +159,7 @@ Namespace DevComponents.DotNetBar
 
         Friend Sub AddTab(item As SuperTabItem)
             item.Owner = Me
-            Dim button As New RadioButton With {.Appearance = Appearance.Button, .AutoSize = True, .Text = item.Text, .Margin = New Padding(0)}
+            Dim button As New RadioButton With {.Appearance = Appearance.Button, .AutoSize = True, .Margin = New Padding(0)}
             AddHandler button.Click, Sub() SelectedTabIndex = Tabs.IndexOf(item)
             Strip.Controls.Add(button)
             ShowSelected()
