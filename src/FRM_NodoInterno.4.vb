@@ -206,7 +206,12 @@ Partial Public Class FRM_NodoInterno
             End With
             With FRM_NI_Trave
                 RelazioneElemento("Trave sinistra", .TB_Base, .TB_Altezza, .TB_Copriferro, .TB_rc, .TB_As1, .TB_As2, .TB_Ast, .TB_alpha, .TB_Sst)
-                RelazioneElemento("Trave destra", .TB_Base2, .TB_Altezza2, .TB_Copriferro2, .TB_rc2, .TB_As12, .TB_As22, .TB_ASt2, .TB_alpha2, .TB_Sst2)
+                ' With the copy option the right beam is the left one, and its own boxes stay empty.
+                If .CB_CopiaDX.Checked Then
+                    RelazioneElemento("Trave destra", .TB_Base, .TB_Altezza, .TB_Copriferro, .TB_rc, .TB_As1, .TB_As2, .TB_Ast, .TB_alpha, .TB_Sst)
+                Else
+                    RelazioneElemento("Trave destra", .TB_Base2, .TB_Altezza2, .TB_Copriferro2, .TB_rc2, .TB_As12, .TB_As22, .TB_ASt2, .TB_alpha2, .TB_Sst2)
+                End If
             End With
             With FRM_NI_PilastroINF
                 RelazioneElemento("Pilastro inferiore", .TB_Base, .TB_Altezza, .TB_Copriferro, .TB_rc, .TB_As1, .TB_As2, .TB_Ast, .TB_alpha, .TB_Sst, .TB_Lunghezza, .TB_Nsd)

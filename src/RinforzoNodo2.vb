@@ -102,15 +102,16 @@ Public Class RinforzoNodo2
             Dim sfav As Double
             Dim aa As Double
             ' The angle, in degrees as the label and RinforzoNodo's 30, is Atan of the smaller of
-            ' the two PI_H and PS_H values over T_H: 400 over 500 gives 38.66. If T_H is zero the
-            ' ratio is infinite and the result is 90. In the infill mode aa stays 0.
+            ' the two PI_H and PS_H values over T_H: 400 over 500 gives 38.66. A top-floor
+            ' ("Ultimo") joint has no upper column, so the lower column's PI_H alone is taken. If
+            ' T_H is zero the ratio is infinite and the result is 90. In the infill mode aa stays 0.
             If oTaglioPannelloNodo Then
                 cat = NE_G_T_H
-                sfav = Min(NE_G_PI_H, NE_G_PS_H)
+                sfav = If(RinforzoNodi.CB_Piano.SelectedItem = "Ultimo", NE_G_PI_H, Min(NE_G_PI_H, NE_G_PS_H))
                 aa = Atan(sfav / cat) * 180 / PI
             ElseIf oTaglioPannelloNodoI Then
                 cat = NI_G_T_H
-                sfav = Min(NI_G_PI_H, NI_G_PS_H)
+                sfav = If(FRM_NodoInterno.CB_Piano.SelectedItem = "Ultimo", NI_G_PI_H, Min(NI_G_PI_H, NI_G_PS_H))
                 aa = Atan(sfav / cat) * 180 / PI
             End If
 

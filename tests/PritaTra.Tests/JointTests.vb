@@ -84,6 +84,46 @@ Public Class JointTests
     End Sub
 
     <Fact>
+    Public Sub TopFloorPanelFrpTakesItsAngleFromTheLowerColumn()
+        WithExternal(Sub(joint)
+                         joint.NuovoToolStripMenuItem.PerformClick()
+                         ' As at a new start: no upper column has been saved.
+                         NE_G_PS_H = 0
+                         joint.LvLConCB.SelectedItem = "LC3"
+                         joint.CB_Piano.SelectedItem = "Ultimo"
+                         joint.BTN_Materiali.PerformClick()
+                         With My.Forms.FRM_NE_Materiali
+                             LeggiCaselle({"20", "380", "200000"}, 0, .TB_fcm, .TB_fym, .TB_Es)
+                             .BN_SaveEdit.PerformClick()
+                         End With
+                         joint.BTN_CTrave.PerformClick()
+                         With My.Forms.FRM_NE_Trave
+                             LeggiCaselle({"30", "50", "4", "2", "600", "400", "100", "90", "20"}, 0, .TB_Base, .TB_Altezza, .TB_Copriferro, .TB_rc, .TB_As2, .TB_As1, .TB_Ast, .TB_alpha, .TB_Sst)
+                             .BT_Save.PerformClick()
+                         End With
+                         joint.BTN_CPilINF.PerformClick()
+                         With My.Forms.FRM_NE_PilastroINF
+                             LeggiCaselle({"300", "30", "40", "4", "2", "600", "600", "100", "90", "20", "300"}, 0, .TB_Lunghezza, .TB_Base, .TB_Altezza, .TB_Copriferro, .TB_rc, .TB_As1, .TB_As2, .TB_Ast, .TB_alpha, .TB_Sst, .TB_Nsd)
+                             .BN_SaveEdit.PerformClick()
+                         End With
+                         joint.TagPannNodoCB.Checked = True
+                         Dim panel = My.Forms.RinforzoNodo2
+                         ' atan(400/500): the lower column alone.
+                         Assert.Equal("38,66", panel.gammaTB.Text)
+                         panel.nsTB.Text = "3"
+                         panel.SaveRinfBT.PerformClick()
+                         joint.VerifBT.PerformClick()
+                         Assert.Equal(1.1681, NE_G_pt, 4)
+                         ' fcd = 20/1,5: 0,3·√13,33 = 1,0954. ΓFd = 0,037·√(20·2,21) = 0,2460, 3 × 0,053 mm
+                         ' debond at (1/1,2)·√(2·230000·0,2460/0,159) = 703,1 MPa: 2·0,159·703,1·sin·cos
+                         ' (38,66°)/300 = 0,3635, vjh = 1,4588 ≥ σnt.
+                         Assert.Equal(0.3635, NE_G_ptf, 4)
+                         Assert.Equal(1.4588, NE_G_vjh, 4)
+                         Assert.Equal("VERIFICHE SODDISFATTE", joint.VerLBL.Text)
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ExternalChecksNeedTheirData()
         WithExternal(Sub(joint)
                          joint.NuovoToolStripMenuItem.PerformClick()
@@ -204,6 +244,48 @@ Public Class JointTests
                          joint.VerifBT.PerformClick()
                          Assert.Equal(54.04, Vc_Global, 2)
                          Assert.Equal(1.27, NI_G_pt, 2)
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TopFloorInternalJointWithTheLeftBeamCopied()
+        WithInternal(Sub(joint)
+                         joint.NuovoToolStripMenuItem.PerformClick()
+                         NI_G_PS_H = 0
+                         joint.LvLConCB.SelectedItem = "LC3"
+                         joint.CB_Piano.SelectedItem = "Ultimo"
+                         joint.BTN_Materiali.PerformClick()
+                         With My.Forms.FRM_NI_Materiali
+                             LeggiCaselle({"20", "380", "200000"}, 0, .TB_fcm, .TB_fym, .TB_Es)
+                             .BN_SaveEdit.PerformClick()
+                         End With
+                         joint.BTN_CTrave.PerformClick()
+                         With My.Forms.FRM_NI_Trave
+                             .CB_CopiaDX.Checked = True
+                             LeggiCaselle({"30", "50", "4", "2", "1257", "402", "100", "90", "20"}, 0, .TB_Base, .TB_Altezza, .TB_Copriferro, .TB_rc, .TB_As2, .TB_As1, .TB_Ast, .TB_alpha, .TB_Sst)
+                             .BT_Save.PerformClick()
+                         End With
+                         joint.BTN_CPilINF.PerformClick()
+                         With My.Forms.FRM_NI_PilastroINF
+                             LeggiCaselle({"300", "30", "30", "4", "2", "603", "603", "100", "90", "20", "500"}, 0, .TB_Lunghezza, .TB_Base, .TB_Altezza, .TB_Copriferro, .TB_rc, .TB_As1, .TB_As2, .TB_Ast, .TB_alpha, .TB_Sst, .TB_Nsd)
+                             .BN_SaveEdit.PerformClick()
+                         End With
+                         joint.TagPannNodoCB.Checked = True
+                         Dim panel = My.Forms.RinforzoNodo2
+                         ' atan(300/500).
+                         Assert.Equal("30,96", panel.gammaTB.Text)
+                         panel.nsTB.Text = "8"
+                         panel.SaveRinfBT.PerformClick()
+                         joint.VerifBT.PerformClick()
+                         ' 8 × 0,053 mm debond at (1/1,2)·√(2·230000·0,2460/0,424) = 430,5 MPa: 2·0,424·430,5·
+                         ' sin·cos(30,96°)/300 = 0,537, vjh = 1,095 + 0,537 = 1,632 ≥ σnt = 1,624.
+                         Assert.Equal(1.624, NI_G_pt, 3)
+                         Assert.Equal(1.632, NI_G_vjh, 3)
+                         Assert.Equal("VERIFICHE SODDISFATTE", joint.VerLBL.Text)
+                         ' The report's right beam is the copied left one, as in the check.
+                         joint.GenRelBT.PerformClick()
+                         Dim text = File.ReadAllText(Path.Combine(Path.GetTempPath(), oDoc.Name & ".txt"))
+                         Assert.Equal(2, System.Text.RegularExpressions.Regex.Matches(text, "Area armatura superiore: 1257 mm²").Count)
                      End Sub)
     End Sub
 
