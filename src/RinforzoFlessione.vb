@@ -117,9 +117,10 @@ Public Class RinforzoFlessione
         End Try
     End Sub
 
-    Private Sub bfTB_TextChanged(sender As Object, e As EventArgs) Handles bfTB.TextChanged
-        ' kb depends on the width.
-        CalcoloLunghezzaOttimale()
+    Private Sub bfTB_TextChanged(sender As Object, e As EventArgs) Handles bfTB.TextChanged, nsTB.TextChanged
+        ' kb depends on the width, led on the number of layers too. A layer box being retyped is
+        ' left empty, not refilled with 1.
+        If sender Is bfTB Or nsTB.Text <> "" Then CalcoloLunghezzaOttimale()
     End Sub
 
     ''' <summary>

@@ -80,9 +80,9 @@ Partial Public Class RinforzoPilastro
         Dim Mrd As Double
 
 
-        ' When N1Sd lies between 0.5 and 0.6 of fcd·b·h neither branch runs, so the function
-        ' returns 0 and MrdFRP_Local is set to 0.
-        If N1Sd <= VariabiliGlobali.Pfcd_Global * b * h * 0.5 Then
+        ' Up to 0.6·fcd·b·h the section is in equilibrium with N1Sd; above it, the second branch
+        ' lets the capacity decline from there.
+        If N1Sd <= VariabiliGlobali.Pfcd_Global * b * h * 0.6 Then
 
             'equilibrio alla traslazione
             Mrd_Input = -N1Sd + (0.8 * xn * b * fcd - VariabiliGlobali.PAs1_Global * sigmas1 + VariabiliGlobali.PAs2_Global * sigmas2 - Af * ffd)

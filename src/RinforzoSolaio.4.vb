@@ -204,9 +204,10 @@ Partial Public Class RinforzoSolaio
                     Gk2TB.Focus()
                     QkTB.Text = arr(2)
                     QkTB.Focus()
+                    ' Auto before its text: unticking it clears the box.
+                    AutoQSLU.Checked = CBool(arr(4))
                     QSLUTB.Text = arr(3)
                     QSLUTB.Focus()
-                    AutoQSLU.Checked = CBool(arr(4))
                     LsolaioTB.Text = arr(5)
                     LsolaioTB.Focus()
                     HTravettoTB.Text = arr(6)

@@ -9,8 +9,8 @@ Public Class RinforzoTaglio
 
     ''' <summary>
     ''' Computes the optimal anchorage length led and the chosen length lb, shows both and stores
-    ''' them in globals. It runs after product and width changes. Input errors are swallowed and the
-    ''' boxes are left unchanged.
+    ''' them in globals. It runs after product, width and layer changes. Input errors are swallowed
+    ''' and the boxes are left unchanged.
     ''' </summary>
     Public Function CalcoloLunghezzaOttimale()
 
@@ -895,9 +895,10 @@ Public Class RinforzoTaglio
 
     ''' <summary>
     ''' Keeps the pitch equal to the width in the continuous layout. It also recomputes led, because
-    ''' kb depends on bf in the discontinuous layout.
+    ''' kb depends on bf in the discontinuous layout and led on the number of layers. A layer box
+    ''' being retyped is left empty, not refilled with 1.
     ''' </summary>
-    Private Sub bfTB_TextChanged(sender As Object, e As EventArgs) Handles bfTB.TextChanged
+    Private Sub bfTB_TextChanged(sender As Object, e As EventArgs) Handles bfTB.TextChanged, nsTB.TextChanged
 
         Try
 
@@ -906,7 +907,7 @@ Public Class RinforzoTaglio
                 PassoTB.Text = bfTB.Text
             End If
 
-            CalcoloLunghezzaOttimale()
+            If sender Is bfTB Or nsTB.Text <> "" Then CalcoloLunghezzaOttimale()
 
         Catch ex As Exception
 

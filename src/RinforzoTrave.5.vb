@@ -121,14 +121,15 @@ Partial Public Class RinforzoTrave
                     Gk2TB.Focus()
                     QkTB.Text = righe(4)
                     QkTB.Focus()
+                    ' Each Auto box before its text: unticking one clears its box.
+                    AutoQSLU.Checked = CBool(righe(6))
                     QSLUTB.Text = righe(5)
                     QSLUTB.Focus()
-                    AutoQSLU.Checked = CBool(righe(6))
                     AreaInfluenzaTB.Text = righe(7)
                     AreaInfluenzaTB.Focus()
+                    AutoQTRSLU.Checked = CBool(righe(9))
                     QTRSLUTB.Text = righe(8)
                     QTRSLUTB.Focus()
-                    AutoQTRSLU.Checked = CBool(righe(9))
 
                     LtraveTB.Text = righe(10)
                     LtraveTB.Focus()

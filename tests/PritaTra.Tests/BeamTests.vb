@@ -222,6 +222,20 @@ Public Class BeamTests
                      Assert.False(TTadU_Global)
                      beam.TaglioBT.PerformClick()
                      Assert.Equal(207.5, TTVrd_Global, 1)
+
+                     ' Loads typed by hand come back after a new start, which ticks both Auto boxes.
+                     beam.AutoQSLU.Checked = False
+                     beam.AutoQTRSLU.Checked = False
+                     Digita(beam.QSLUTB, "18,3", beam.QTRSLUTB)
+                     Digita(beam.QTRSLUTB, "91,5", beam.LtraveTB)
+                     IO.File.Delete(file)
+                     Ui.FileName = file
+                     beam.SalvaConNomeToolStripMenuItem.PerformClick()
+                     beam.AutoQSLU.Checked = True
+                     beam.AutoQTRSLU.Checked = True
+                     Ui.FileName = file
+                     beam.ApriToolStripMenuItem.PerformClick()
+                     Assert.Equal({"18,3", "91,5"}, {beam.QSLUTB.Text, beam.QTRSLUTB.Text})
                  End Sub)
         IO.File.Delete(file)
     End Sub

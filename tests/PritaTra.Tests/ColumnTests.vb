@@ -57,6 +57,13 @@ Public Class ColumnTests
                        column.DetailsConfinBT.PerformClick()
                        Assert.Equal({"120,5", "110,0", "124,4", "3538,6"}, {My.Forms.DettagliFlessionePilastro.MsdTB.Text, My.Forms.DettagliTaglioPilastro.VsdTB.Text, My.Forms.DettagliTaglioPilastro.VrdTB.Text, My.Forms.DettagliConfinamentoPilastro.NrdTB.Text})
 
+                       ' N = 1700 kN, between 0,5 and 0,6 of fcd·b·h = 3125 kN: the concrete side, 5000·x
+                       ' + 603,2·(375 − σs(x)) − Ff = 1700000, gives x = 330,9, σs = 284 MPa; Mrd = 5000·x·
+                       ' (460 − 0,4x) + 603,2·375·420 + 6,8 kN/1,1·40 = 542,0 + 95,0 + 0,2 = 637,2 kN·m.
+                       column.NsdTB.Text = "1700"
+                       column.FlessioneBT.PerformClick()
+                       Assert.Equal(637.2, PFMrd_Global, 1)
+
                        column.PilastroN2ToolStripMenuItem.PerformClick()
                        Assert.Equal({False, True, True, False}, {column.BaseConfTB.Visible, column.DiamTB.Visible, column.AslTB.Visible, column.TaglioLBL.Visible})
                        column.TaglioBT.PerformClick()

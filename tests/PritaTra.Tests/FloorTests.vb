@@ -110,6 +110,12 @@ Public Class FloorTests
                       picker.bfTB.Text = "20"
                       Assert.Equal(1.18, SFkb_Global)
                       Assert.Equal({"266", "300"}, {picker.ledTB.Text, picker.lbTB.Text})
+                      ' Two layers, retyped: the emptied box is not refilled with 1. tf·ns = 2,8 mm, led =
+                      ' 266·√2 = 377, lb = 400.
+                      picker.nsTB.Text = ""
+                      Assert.Equal("", picker.nsTB.Text)
+                      picker.nsTB.Text = "2"
+                      Assert.Equal({"377", "400"}, {picker.ledTB.Text, picker.lbTB.Text})
 
                       picker.bfTB.Text = ""
                       picker.SaveFlessBT.PerformClick()
@@ -120,9 +126,9 @@ Public Class FloorTests
                       picker.EsposCB.SelectedItem = "Esterna"
                       picker.SaveFlessBT.PerformClick()
                       Assert.False(picker.Visible)
-                      Assert.Equal({"Modifica", "20", "300", "Pultruso"}, {floor.SelRinforzo.Text, floor.bfFTB.Text, floor.LedFTB.Text, floor.TipologiaFLBL.Text})
+                      Assert.Equal({"Modifica", "20", "400", "Pultruso"}, {floor.SelRinforzo.Text, floor.bfFTB.Text, floor.LedFTB.Text, floor.TipologiaFLBL.Text})
                       Assert.True(floor.FlessioneBT.Enabled)
-                      Assert.Equal({20.0, 1.4, 266, 300, 0.85}, {SFbf_Global, SFtf_Global, SFled_Global, SFlb_Global, SFeta_Global})
+                      Assert.Equal({20.0, 1.4, 377, 400, 0.85}, {SFbf_Global, SFtf_Global, SFled_Global, SFlb_Global, SFeta_Global})
                   End Sub)
     End Sub
 
@@ -131,6 +137,9 @@ Public Class FloorTests
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".velvodor")
         WithFloor(Sub(floor)
                       floor.SolaioN2ToolStripMenuItem.PerformClick()
+                      ' A load typed by hand, Auto off.
+                      floor.AutoQSLU.Checked = False
+                      floor.QSLUTB.Text = "12,5"
                       Ui.FileName = file
                       floor.SalvaConNomeToolStripMenuItem.PerformClick()
 
@@ -141,9 +150,11 @@ Public Class FloorTests
                       Assert.Equal({"Compilare i campi vuoti."}, Ui.Messages)
                       Assert.True(floor.Gk1TB.Focused)
 
+                      ' A new start ticks Auto.
+                      floor.AutoQSLU.Checked = True
                       Ui.FileName = file
                       floor.ApriToolStripMenuItem.PerformClick()
-                      Assert.Equal({"600", "157", "LC2", "50", "250"}, {floor.LsolaioTB.Text, floor.AreaArmInfTB.Text, floor.LvLConCB.SelectedItem, floor.bfFTB.Text, floor.LedFTB.Text})
+                      Assert.Equal({"600", "157", "LC2", "50", "250", "12,5"}, {floor.LsolaioTB.Text, floor.AreaArmInfTB.Text, floor.LvLConCB.SelectedItem, floor.bfFTB.Text, floor.LedFTB.Text, floor.QSLUTB.Text})
                       Assert.Equal("Tessuto unidirezionale carbonio alta resistenza 200 g/m2", My.Forms.RinforzoFlessione.ProdCB.SelectedItem)
                       Assert.Equal({600.0, 157, 50, 0.85}, {Sl_Global, SAs1_Global, SFbf_Global, SFeta_Global})
                   End Sub)
