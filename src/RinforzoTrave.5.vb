@@ -100,7 +100,7 @@ Partial Public Class RinforzoTrave
 
     ''' <summary>
     ''' Opens a file written by Salva con nome, after Nuovo so that an FRP left out of the file
-    ''' keeps nothing of the previous beam; the lines are read as the example loaders read them.
+    ''' keeps nothing of the previous beam; the lines are read by CaricaTrave, as the examples are.
     ''' </summary>
     Private Sub ApriToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ApriToolStripMenuItem.Click
         Try
@@ -113,94 +113,7 @@ Partial Public Class RinforzoTrave
                 If Not MyOpenFileDialog.FileName = "" Then
                     Dim righe As String() = File.ReadAllLines(System.IO.Path.GetFullPath(MyOpenFileDialog.FileName))
                     NuovoToolStripMenuItem.PerformClick()
-                    LvLConCB.SelectedItem = righe(0)
-                    VincoliCB.SelectedItem = righe(1)
-                    Gk1TB.Text = righe(2)
-                    Gk1TB.Focus()
-                    Gk2TB.Text = righe(3)
-                    Gk2TB.Focus()
-                    QkTB.Text = righe(4)
-                    QkTB.Focus()
-                    ' Each Auto box before its text: unticking one clears its box.
-                    AutoQSLU.Checked = CBool(righe(6))
-                    QSLUTB.Text = righe(5)
-                    QSLUTB.Focus()
-                    AreaInfluenzaTB.Text = righe(7)
-                    AreaInfluenzaTB.Focus()
-                    AutoQTRSLU.Checked = CBool(righe(9))
-                    QTRSLUTB.Text = righe(8)
-                    QTRSLUTB.Focus()
-
-                    LtraveTB.Text = righe(10)
-                    LtraveTB.Focus()
-                    BaseTB.Text = righe(11)
-                    BaseTB.Focus()
-                    AltezzaTB.Text = righe(12)
-                    AltezzaTB.Focus()
-                    CopriferroTB.Text = righe(13)
-                    CopriferroTB.Focus()
-                    fcmTB.Text = righe(14)
-                    fcmTB.Focus()
-                    AreaArmSUPTB.Text = righe(15)
-                    AreaArmSUPTB.Focus()
-                    AreaArmInfTB.Text = righe(16)
-                    AreaArmInfTB.Focus()
-                    AStaffeTB.Text = righe(17)
-                    AStaffeTB.Focus()
-                    alphaTB.Text = righe(18)
-                    alphaTB.Focus()
-                    SStaffeTB.Text = righe(19)
-                    SStaffeTB.Focus()
-                    fymTB.Text = righe(20)
-                    fymTB.Focus()
-                    EsTB.Text = righe(21)
-                    EsTB.Focus()
-
-                    If righe(22) = "1" Then
-                        SelRinfFlessione.Checked = True
-                        RinforzoFlessione.TipRinfCB.SelectedItem = righe(24)
-                        RinforzoFlessione.MatRinfCB.SelectedItem = righe(25)
-                        RinforzoFlessione.ProdCB.SelectedItem = righe(26)
-                        RinforzoFlessione.EsposCB.SelectedItem = righe(27)
-                        RinforzoFlessione.bfTB.Text = righe(28)
-                        RinforzoFlessione.nsTB.Text = righe(29)
-                        RinforzoFlessione.lbTB.Text = righe(30)
-                        RinforzoFlessione.SaveFlessBT.PerformClick()
-
-                        If righe(23) = "1" Then
-                            SelRinfTaglio.Checked = True
-                            RinforzoTaglio.TipRinfCB.SelectedItem = righe(31)
-                            RinforzoTaglio.MatRinfCB.SelectedItem = righe(32)
-                            RinforzoTaglio.ProdCB.SelectedItem = righe(33)
-                            RinforzoTaglio.EsposCB.SelectedItem = righe(34)
-                            RinforzoTaglio.DisposCB.SelectedItem = righe(35)
-                            RinforzoTaglio.Dispos2CB.SelectedItem = righe(36)
-                            RinforzoTaglio.bfTB.Text = righe(37)
-                            RinforzoTaglio.nsTB.Text = righe(38)
-                            RinforzoTaglio.lbTB.Text = righe(39)
-                            RinforzoTaglio.betaTB.Text = righe(40)
-                            RinforzoTaglio.hwTBB.Text = righe(41)
-                            RinforzoTaglio.PassoTB.Text = righe(42)
-                            RinforzoTaglio.SaveVBT.PerformClick()
-                        End If
-                    Else
-                        If righe(23) = "1" Then
-                            SelRinfTaglio.Checked = True
-                            RinforzoTaglio.TipRinfCB.SelectedItem = righe(24)
-                            RinforzoTaglio.MatRinfCB.SelectedItem = righe(25)
-                            RinforzoTaglio.ProdCB.SelectedItem = righe(26)
-                            RinforzoTaglio.EsposCB.SelectedItem = righe(27)
-                            RinforzoTaglio.DisposCB.SelectedItem = righe(28)
-                            RinforzoTaglio.Dispos2CB.SelectedItem = righe(29)
-                            RinforzoTaglio.bfTB.Text = righe(30)
-                            RinforzoTaglio.nsTB.Text = righe(31)
-                            RinforzoTaglio.lbTB.Text = righe(32)
-                            RinforzoTaglio.betaTB.Text = righe(33)
-                            RinforzoTaglio.hwTBB.Text = righe(34)
-                            RinforzoTaglio.PassoTB.Text = righe(35)
-                            RinforzoTaglio.SaveVBT.PerformClick()
-                        End If
-                    End If
+                    CaricaTrave(righe)
                 End If
             End If
         Catch ex As Exception
