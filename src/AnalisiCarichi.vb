@@ -41,7 +41,7 @@ Public Class AnalisiCarichi
                 DataGridViewX1.Rows(i).Cells(2).Value = Replace(DataGridViewX1.Rows(i).Cells(2).Value, ".", ",")
                 DataGridViewX1.Rows(i).Cells(3).Value = Replace(DataGridViewX1.Rows(i).Cells(3).Value, ".", ",")
                 ' Each row adds H × B × P, e.g. 0,2 m × 1 m × 25 kN/m3 = 5 kN/m.
-                SommaParziale = Convert.ToDouble(DataGridViewX1.Rows(i).Cells(1).Value) * Convert.ToDouble(DataGridViewX1.Rows(i).Cells(2).Value) * Convert.ToDouble(DataGridViewX1.Rows(i).Cells(3).Value)
+                SommaParziale = ValoreCella(DataGridViewX1.Rows(i).Cells(1).Value) * ValoreCella(DataGridViewX1.Rows(i).Cells(2).Value) * ValoreCella(DataGridViewX1.Rows(i).Cells(3).Value)
                 Somma = Somma + SommaParziale
                 ' The target box is rewritten on every row, so after the loop it holds the total
                 ' of all rows, shown with two decimals.
@@ -70,7 +70,7 @@ Public Class AnalisiCarichi
 
                 DataGridViewX2.Rows(i).Cells(3).Value = Replace(DataGridViewX2.Rows(i).Cells(3).Value, ".", ",")
 
-                SommaParziale = Convert.ToDouble(DataGridViewX2.Rows(i).Cells(1).Value) * Convert.ToDouble(DataGridViewX2.Rows(i).Cells(2).Value) * Convert.ToDouble(DataGridViewX2.Rows(i).Cells(3).Value)
+                SommaParziale = ValoreCella(DataGridViewX2.Rows(i).Cells(1).Value) * ValoreCella(DataGridViewX2.Rows(i).Cells(2).Value) * ValoreCella(DataGridViewX2.Rows(i).Cells(3).Value)
 
                 Somma = Somma + SommaParziale
                 If oRinforzoSolaio Then
@@ -87,4 +87,10 @@ Public Class AnalisiCarichi
         End If
 
     End Sub
+
+    Private Function ValoreCella(v As Object) As Double
+        Dim d As Double
+        Double.TryParse(Convert.ToString(v), d)
+        Return d
+    End Function
 End Class
