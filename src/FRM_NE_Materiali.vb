@@ -26,7 +26,7 @@ Public Class FRM_NE_Materiali
             ' the one set in TextChanged.
             NE_G_M_fyd = Convert.ToDouble(TB_fyd.Text)
         Catch ex As Exception
-
+            TB_fym.Text = ""
         End Try
     End Sub
 
@@ -34,7 +34,7 @@ Public Class FRM_NE_Materiali
         Try
             NE_G_M_Es = Convert.ToDouble(TB_Es.Text)
         Catch ex As Exception
-
+            TB_Es.Text = ""
         End Try
     End Sub
 
@@ -82,7 +82,7 @@ Public Class FRM_NE_Materiali
                 KC = 0
             End If
 
-            If KC = 44 And TB_fcm.Text.IndexOf(",") > 0 Then
+            If KC = 44 And TB_fcm.Text.IndexOf(",") >= 0 Then
                 KC = 0
             End If
             e.KeyChar = Chr(KC)
@@ -144,7 +144,7 @@ Public Class FRM_NE_Materiali
             NE_G_M_Ec = Convert.ToDouble(TB_Ecm.Text)
             NE_G_M_fcd = Convert.ToDouble(TB_fcd.Text)
         Catch ex As Exception
-
+            TB_fcm.Text = ""
         End Try
     End Sub
 End Class
