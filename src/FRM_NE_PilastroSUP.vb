@@ -43,9 +43,8 @@ Public Class FRM_NE_PilastroSUP
             If TB_Lunghezza.TextLength = 0 And iAsc = 44 Then
                 iAsc = 0
             End If
-            ' A comma already in the text only counts from index 1 on, because of "> 0". A comma
-            ' at index 0 does not block a second one.
-            If iAsc = 44 And TB_Lunghezza.Text.IndexOf(",") > 0 Then
+            ' A comma already anywhere in the text, index 0 included, blocks a second one.
+            If iAsc = 44 And TB_Lunghezza.Text.IndexOf(",") >= 0 Then
                 iAsc = 0
             End If
 
@@ -81,7 +80,7 @@ Public Class FRM_NE_PilastroSUP
             If TB_Base.TextLength = 0 And iAsc = 44 Then
                 iAsc = 0
             End If
-            If iAsc = 44 And TB_Base.Text.IndexOf(",") > 0 Then
+            If iAsc = 44 And TB_Base.Text.IndexOf(",") >= 0 Then
                 iAsc = 0
             End If
 
@@ -115,7 +114,7 @@ Public Class FRM_NE_PilastroSUP
             If TB_Altezza.TextLength = 0 And iAsc = 44 Then
                 iAsc = 0
             End If
-            If iAsc = 44 And TB_Altezza.Text.IndexOf(",") > 0 Then
+            If iAsc = 44 And TB_Altezza.Text.IndexOf(",") >= 0 Then
                 iAsc = 0
             End If
 
@@ -149,7 +148,7 @@ Public Class FRM_NE_PilastroSUP
             If TB_Copriferro.TextLength = 0 And iAsc = 44 Then
                 iAsc = 0
             End If
-            If iAsc = 44 And TB_Copriferro.Text.IndexOf(",") > 0 Then
+            If iAsc = 44 And TB_Copriferro.Text.IndexOf(",") >= 0 Then
                 iAsc = 0
             End If
 
@@ -183,7 +182,7 @@ Public Class FRM_NE_PilastroSUP
             If TB_rc.TextLength = 0 And iAsc = 44 Then
                 iAsc = 0
             End If
-            If iAsc = 44 And TB_rc.Text.IndexOf(",") > 0 Then
+            If iAsc = 44 And TB_rc.Text.IndexOf(",") >= 0 Then
                 iAsc = 0
             End If
 
@@ -217,7 +216,7 @@ Public Class FRM_NE_PilastroSUP
             If TB_As2.TextLength = 0 And iAsc = 44 Then
                 iAsc = 0
             End If
-            If iAsc = 44 And TB_As2.Text.IndexOf(",") > 0 Then
+            If iAsc = 44 And TB_As2.Text.IndexOf(",") >= 0 Then
                 iAsc = 0
             End If
 
@@ -251,7 +250,7 @@ Public Class FRM_NE_PilastroSUP
             If TB_As1.TextLength = 0 And iAsc = 44 Then
                 iAsc = 0
             End If
-            If iAsc = 44 And TB_As1.Text.IndexOf(",") > 0 Then
+            If iAsc = 44 And TB_As1.Text.IndexOf(",") >= 0 Then
                 iAsc = 0
             End If
 
@@ -285,7 +284,7 @@ Public Class FRM_NE_PilastroSUP
             If TB_Ast.TextLength = 0 And iAsc = 44 Then
                 iAsc = 0
             End If
-            If iAsc = 44 And TB_Ast.Text.IndexOf(",") > 0 Then
+            If iAsc = 44 And TB_Ast.Text.IndexOf(",") >= 0 Then
                 iAsc = 0
             End If
 
@@ -319,7 +318,7 @@ Public Class FRM_NE_PilastroSUP
             If TB_alpha.TextLength = 0 And iAsc = 44 Then
                 iAsc = 0
             End If
-            If iAsc = 44 And TB_alpha.Text.IndexOf(",") > 0 Then
+            If iAsc = 44 And TB_alpha.Text.IndexOf(",") >= 0 Then
                 iAsc = 0
             End If
 
@@ -353,7 +352,7 @@ Public Class FRM_NE_PilastroSUP
             If TB_Sst.TextLength = 0 And iAsc = 44 Then
                 iAsc = 0
             End If
-            If iAsc = 44 And TB_Sst.Text.IndexOf(",") > 0 Then
+            If iAsc = 44 And TB_Sst.Text.IndexOf(",") >= 0 Then
                 iAsc = 0
             End If
 
@@ -385,7 +384,7 @@ Public Class FRM_NE_PilastroSUP
             If TB_Nsd.TextLength = 0 And iAsc = 44 Then
                 iAsc = 0
             End If
-            If iAsc = 44 And TB_Nsd.Text.IndexOf(",") > 0 Then
+            If iAsc = 44 And TB_Nsd.Text.IndexOf(",") >= 0 Then
                 iAsc = 0
             End If
 
@@ -400,37 +399,37 @@ Public Class FRM_NE_PilastroSUP
         Try
             NE_G_PS_L = Convert.ToDouble(TB_Lunghezza.Text)
         Catch ex As Exception
-
+            TB_Lunghezza.Text = ""
         End Try
     End Sub
     'Base
     Private Sub TB_Base_Validated(sender As Object, e As EventArgs) Handles TB_Base.Validated
         Try
-            ' Parsed as in TB_Lunghezza_Validated. Empty or unparsable text leaves NE_G_PS_B
-            ' unchanged.
+            ' Parsed as in TB_Lunghezza_Validated. Empty text leaves NE_G_PS_B unchanged and
+            ' unparsable text is cleared.
             NE_G_PS_B = Convert.ToDouble(TB_Base.Text)
         Catch ex As Exception
-
+            TB_Base.Text = ""
         End Try
     End Sub
     'Altezza
     Private Sub TB_Altezza_Validated(sender As Object, e As EventArgs) Handles TB_Altezza.Validated
         Try
-            ' Parsed as in TB_Lunghezza_Validated. Empty or unparsable text leaves NE_G_PS_H
-            ' unchanged.
+            ' Parsed as in TB_Lunghezza_Validated. Empty text leaves NE_G_PS_H unchanged and
+            ' unparsable text is cleared.
             NE_G_PS_H = Convert.ToDouble(TB_Altezza.Text)
         Catch ex As Exception
-
+            TB_Altezza.Text = ""
         End Try
     End Sub
     'Copriferro
     Private Sub TB_Copriferro_Validated(sender As Object, e As EventArgs) Handles TB_Copriferro.Validated
         Try
-            ' Parsed as in TB_Lunghezza_Validated. Empty or unparsable text leaves NE_G_PS_c
-            ' unchanged.
+            ' Parsed as in TB_Lunghezza_Validated. Empty text leaves NE_G_PS_c unchanged and
+            ' unparsable text is cleared.
             NE_G_PS_c = Convert.ToDouble(TB_Copriferro.Text)
         Catch ex As Exception
-
+            TB_Copriferro.Text = ""
         End Try
     End Sub
     'Raggio di curvatura
@@ -438,7 +437,7 @@ Public Class FRM_NE_PilastroSUP
         Try
             NE_G_PS_rc = Convert.ToDouble(TB_rc.Text)
         Catch ex As Exception
-
+            TB_rc.Text = ""
         End Try
     End Sub
     'Area armatura 1
@@ -446,7 +445,7 @@ Public Class FRM_NE_PilastroSUP
         Try
             NE_G_PS_As1 = Convert.ToDouble(TB_As1.Text)
         Catch ex As Exception
-
+            TB_As1.Text = ""
         End Try
     End Sub
     'Area armatura 2
@@ -454,7 +453,7 @@ Public Class FRM_NE_PilastroSUP
         Try
             NE_G_PS_As2 = Convert.ToDouble(TB_As2.Text)
         Catch ex As Exception
-
+            TB_As2.Text = ""
         End Try
     End Sub
     'Area armatura trasversale
@@ -462,7 +461,7 @@ Public Class FRM_NE_PilastroSUP
         Try
             NE_G_PS_Ast = Convert.ToDouble(TB_Ast.Text)
         Catch ex As Exception
-
+            TB_Ast.Text = ""
         End Try
     End Sub
     'Inclinazione armatura trasversale
@@ -470,7 +469,7 @@ Public Class FRM_NE_PilastroSUP
         Try
             NE_G_PS_alpha = Convert.ToDouble(TB_alpha.Text)
         Catch ex As Exception
-
+            TB_alpha.Text = ""
         End Try
     End Sub
     'Passo armatura trasversale
@@ -478,17 +477,17 @@ Public Class FRM_NE_PilastroSUP
         Try
             NE_G_PS_Sst = Convert.ToDouble(TB_Sst.Text)
         Catch ex As Exception
-
+            TB_Sst.Text = ""
         End Try
     End Sub
     'Sforzo normale di base
     Private Sub TB_Nsd_Validated(sender As Object, e As EventArgs) Handles TB_Nsd.Validated
         Try
-            ' Parsed as in TB_Lunghezza_Validated. Empty or unparsable text leaves NE_G_PS_NSd
-            ' unchanged.
+            ' Parsed as in TB_Lunghezza_Validated. Empty text leaves NE_G_PS_NSd unchanged and
+            ' unparsable text is cleared.
             NE_G_PS_NSd = Convert.ToDouble(TB_Nsd.Text)
         Catch ex As Exception
-
+            TB_Nsd.Text = ""
         End Try
     End Sub
 
