@@ -51,6 +51,7 @@ Public Class FRM_NE_Tamponatura
             LPannTB.Text = Replace(LPannTB.Text, ".", ",")
             NE_G_PA_B = Convert.ToDouble(LPannTB.Text)
         Catch ex As Exception
+            LPannTB.Text = ""
 
         End Try
     End Sub
@@ -59,7 +60,7 @@ Public Class FRM_NE_Tamponatura
             HPannTB.Text = Replace(HPannTB.Text, ".", ",")
             NE_G_PA_H = Convert.ToDouble(HPannTB.Text)
         Catch ex As Exception
-
+            HPannTB.Text = ""
         End Try
     End Sub
     Private Sub SPannTB_Validated(sender As Object, e As EventArgs) Handles SPannTB.Validated
@@ -67,7 +68,7 @@ Public Class FRM_NE_Tamponatura
             SPannTB.Text = Replace(SPannTB.Text, ".", ",")
             NE_G_PA_S = Convert.ToDouble(SPannTB.Text)
         Catch ex As Exception
-
+            SPannTB.Text = ""
         End Try
     End Sub
     Private Sub tauTB_Validated(sender As Object, e As EventArgs) Handles tauTB.Validated
@@ -75,7 +76,7 @@ Public Class FRM_NE_Tamponatura
             tauTB.Text = Replace(tauTB.Text, ".", ",")
             NE_G_PA_tau = Convert.ToDouble(tauTB.Text)
         Catch ex As Exception
-
+            tauTB.Text = ""
         End Try
     End Sub
     Private Sub fcMurTB_Validated(sender As Object, e As EventArgs) Handles fcMurTB.Validated
@@ -83,7 +84,7 @@ Public Class FRM_NE_Tamponatura
             fcMurTB.Text = Replace(fcMurTB.Text, ".", ",")
             NE_G_PA_fc = Convert.ToDouble(fcMurTB.Text)
         Catch ex As Exception
-
+            fcMurTB.Text = ""
         End Try
     End Sub
     Private Sub EMurTB_Validated(sender As Object, e As EventArgs) Handles EMurTB.Validated
@@ -91,7 +92,7 @@ Public Class FRM_NE_Tamponatura
             EMurTB.Text = Replace(EMurTB.Text, ".", ",")
             NE_G_PA_EMur = Convert.ToDouble(EMurTB.Text)
         Catch ex As Exception
-
+            EMurTB.Text = ""
         End Try
     End Sub
     Private Sub LPannTB_TextChanged(sender As Object, e As EventArgs) Handles LPannTB.TextChanged
@@ -175,9 +176,8 @@ Public Class FRM_NE_Tamponatura
             ' A comma cannot be the first character of an empty box.
             If LPannTB.TextLength = 0 And newKey = 44 Then newKey = 0 'INPUT VIRGOLA NON CONSENTITO 
 
-            ' Only one comma is allowed, and an existing comma is never at index 0 because of the
-            ' previous check.
-            If newKey = 44 And LPannTB.Text.IndexOf(",") > 0 Then newKey = 0 'INPUT VIRGOLA NON CONSENTITO 
+            ' Only one comma is allowed, wherever the existing comma is.
+            If newKey = 44 And LPannTB.Text.IndexOf(",") >= 0 Then newKey = 0 'INPUT VIRGOLA NON CONSENTITO 
 
 
             e.KeyChar = Chr(newKey)
@@ -207,7 +207,7 @@ Public Class FRM_NE_Tamponatura
 
             If HPannTB.TextLength = 0 And newKey = 44 Then newKey = 0 'INPUT VIRGOLA NON CONSENTITO 
 
-            If newKey = 44 And HPannTB.Text.IndexOf(",") > 0 Then newKey = 0 'INPUT VIRGOLA NON CONSENTITO 
+            If newKey = 44 And HPannTB.Text.IndexOf(",") >= 0 Then newKey = 0 'INPUT VIRGOLA NON CONSENTITO 
 
 
             e.KeyChar = Chr(newKey)
@@ -237,7 +237,7 @@ Public Class FRM_NE_Tamponatura
 
             If SPannTB.TextLength = 0 And newKey = 44 Then newKey = 0 'INPUT VIRGOLA NON CONSENTITO 
 
-            If newKey = 44 And SPannTB.Text.IndexOf(",") > 0 Then newKey = 0 'INPUT VIRGOLA NON CONSENTITO 
+            If newKey = 44 And SPannTB.Text.IndexOf(",") >= 0 Then newKey = 0 'INPUT VIRGOLA NON CONSENTITO 
 
 
             e.KeyChar = Chr(newKey)
@@ -267,7 +267,7 @@ Public Class FRM_NE_Tamponatura
 
             If tauTB.TextLength = 0 And newKey = 44 Then newKey = 0 'INPUT VIRGOLA NON CONSENTITO 
 
-            If newKey = 44 And tauTB.Text.IndexOf(",") > 0 Then newKey = 0 'INPUT VIRGOLA NON CONSENTITO 
+            If newKey = 44 And tauTB.Text.IndexOf(",") >= 0 Then newKey = 0 'INPUT VIRGOLA NON CONSENTITO 
 
 
             e.KeyChar = Chr(newKey)
@@ -297,7 +297,7 @@ Public Class FRM_NE_Tamponatura
 
             If fcMurTB.TextLength = 0 And newKey = 44 Then newKey = 0 'INPUT VIRGOLA NON CONSENTITO 
 
-            If newKey = 44 And fcMurTB.Text.IndexOf(",") > 0 Then newKey = 0 'INPUT VIRGOLA NON CONSENTITO 
+            If newKey = 44 And fcMurTB.Text.IndexOf(",") >= 0 Then newKey = 0 'INPUT VIRGOLA NON CONSENTITO 
 
 
             e.KeyChar = Chr(newKey)
@@ -327,7 +327,7 @@ Public Class FRM_NE_Tamponatura
 
             If EMurTB.TextLength = 0 And newKey = 44 Then newKey = 0 'INPUT VIRGOLA NON CONSENTITO 
 
-            If newKey = 44 And EMurTB.Text.IndexOf(",") > 0 Then newKey = 0 'INPUT VIRGOLA NON CONSENTITO 
+            If newKey = 44 And EMurTB.Text.IndexOf(",") >= 0 Then newKey = 0 'INPUT VIRGOLA NON CONSENTITO 
 
 
             e.KeyChar = Chr(newKey)
