@@ -48,76 +48,84 @@ Public Class FRM_NE_Trave
         Try
             NE_G_T_B = Convert.ToDouble(TB_Base.Text)
         Catch ex As Exception
+            TB_Base.Text = ""
 
         End Try
     End Sub
 
     Private Sub HTravTB_Validated(sender As Object, e As EventArgs) Handles TB_Altezza.Validated
         Try
-            ' Same as TB_Base: a failed parse keeps the previous NE_G_T_H.
+            ' Same as TB_Base: a failed parse clears the box.
             NE_G_T_H = Convert.ToDouble(TB_Altezza.Text)
         Catch ex As Exception
+            TB_Altezza.Text = ""
 
         End Try
     End Sub
 
     Private Sub CopTravTB_Validated(sender As Object, e As EventArgs) Handles TB_Copriferro.Validated
         Try
-            ' Same as TB_Base: a failed parse keeps the previous NE_G_T_c.
+            ' Same as TB_Base: a failed parse clears the box.
             NE_G_T_c = Convert.ToDouble(TB_Copriferro.Text)
         Catch ex As Exception
+            TB_Copriferro.Text = ""
 
         End Try
     End Sub
 
     Private Sub As2TB_Validated(sender As Object, e As EventArgs) Handles TB_As2.Validated
         Try
-            ' Same as TB_Base: a failed parse keeps the previous NE_G_T_As2.
+            ' Same as TB_Base: a failed parse clears the box.
             NE_G_T_As2 = Convert.ToDouble(TB_As2.Text)
         Catch ex As Exception
+            TB_As2.Text = ""
 
         End Try
     End Sub
 
     Private Sub As1TB_Validated(sender As Object, e As EventArgs) Handles TB_As1.Validated
         Try
-            ' Same as TB_Base: a failed parse keeps the previous NE_G_T_As1.
+            ' Same as TB_Base: a failed parse clears the box.
             NE_G_T_As1 = Convert.ToDouble(TB_As1.Text)
         Catch ex As Exception
+            TB_As1.Text = ""
 
         End Try
     End Sub
 
     Private Sub AstTB_Validated(sender As Object, e As EventArgs) Handles TB_Ast.Validated
         Try
-            ' Same as TB_Base: a failed parse keeps the previous NE_G_T_Ast.
+            ' Same as TB_Base: a failed parse clears the box.
             NE_G_T_Ast = Convert.ToDouble(TB_Ast.Text)
         Catch ex As Exception
+            TB_Ast.Text = ""
 
         End Try
     End Sub
 
     Private Sub alphaTB_Validated(sender As Object, e As EventArgs) Handles TB_alpha.Validated
         Try
-            ' Same as TB_Base: a failed parse keeps the previous NE_G_T_alpha.
+            ' Same as TB_Base: a failed parse clears the box.
             NE_G_T_alpha = Convert.ToDouble(TB_alpha.Text)
         Catch ex As Exception
+            TB_alpha.Text = ""
 
         End Try
     End Sub
 
     Private Sub SstTB_Validated(sender As Object, e As EventArgs) Handles TB_Sst.Validated
         Try
-            ' Same as TB_Base: a failed parse keeps the previous NE_G_T_Sst.
+            ' Same as TB_Base: a failed parse clears the box.
             NE_G_T_Sst = Convert.ToDouble(TB_Sst.Text)
         Catch ex As Exception
+            TB_Sst.Text = ""
 
         End Try
     End Sub
 
     Private Sub rcTB_Validated(sender As Object, e As EventArgs) Handles TB_rc.Validated
         Try
-            ' Empty or unparsable text throws here and is swallowed, so no warning appears. A
+            ' Empty or unparsable text throws here and clears the box, with no warning. A
             ' radius under 2 cm is cleared and focus is sent back to the box.
             If Convert.ToDouble(TB_rc.Text) < 2 Then
                 MessageBoxEx.ButtonsDividerVisible = False
@@ -129,7 +137,7 @@ Public Class FRM_NE_Trave
                 NE_G_T_rc = Convert.ToDouble(TB_rc.Text)
             End If
         Catch ex As Exception
-
+            TB_rc.Text = ""
         End Try
     End Sub
 
@@ -155,9 +163,8 @@ Public Class FRM_NE_Trave
             If TB_Base.TextLength = 0 And gd = 44 Then
                 gd = 0
             End If
-            ' A second separator is refused. Typing cannot put a comma at index 0, so > 0 means
-            ' one is already present.
-            If gd = 44 And TB_Base.Text.IndexOf(",") > 0 Then
+            ' A second separator is refused, wherever the first one is.
+            If gd = 44 And TB_Base.Text.IndexOf(",") >= 0 Then
                 gd = 0
             End If
             e.KeyChar = Chr(gd)
@@ -182,7 +189,7 @@ Public Class FRM_NE_Trave
             If TB_Altezza.TextLength = 0 And gd = 44 Then
                 gd = 0
             End If
-            If gd = 44 And TB_Altezza.Text.IndexOf(",") > 0 Then
+            If gd = 44 And TB_Altezza.Text.IndexOf(",") >= 0 Then
                 gd = 0
             End If
             e.KeyChar = Chr(gd)
@@ -207,7 +214,7 @@ Public Class FRM_NE_Trave
             If TB_Copriferro.TextLength = 0 And gd = 44 Then
                 gd = 0
             End If
-            If gd = 44 And TB_Copriferro.Text.IndexOf(",") > 0 Then
+            If gd = 44 And TB_Copriferro.Text.IndexOf(",") >= 0 Then
                 gd = 0
             End If
             e.KeyChar = Chr(gd)
@@ -232,7 +239,7 @@ Public Class FRM_NE_Trave
             If TB_rc.TextLength = 0 And gd = 44 Then
                 gd = 0
             End If
-            If gd = 44 And TB_rc.Text.IndexOf(",") > 0 Then
+            If gd = 44 And TB_rc.Text.IndexOf(",") >= 0 Then
                 gd = 0
             End If
             e.KeyChar = Chr(gd)
@@ -258,7 +265,7 @@ Public Class FRM_NE_Trave
             If TB_As2.TextLength = 0 And gd = 44 Then
                 gd = 0
             End If
-            If gd = 44 And TB_As2.Text.IndexOf(",") > 0 Then
+            If gd = 44 And TB_As2.Text.IndexOf(",") >= 0 Then
                 gd = 0
             End If
             e.KeyChar = Chr(gd)
@@ -283,7 +290,7 @@ Public Class FRM_NE_Trave
             If TB_As1.TextLength = 0 And gd = 44 Then
                 gd = 0
             End If
-            If gd = 44 And TB_As1.Text.IndexOf(",") > 0 Then
+            If gd = 44 And TB_As1.Text.IndexOf(",") >= 0 Then
                 gd = 0
             End If
             e.KeyChar = Chr(gd)
@@ -308,7 +315,7 @@ Public Class FRM_NE_Trave
             If TB_Ast.TextLength = 0 And gd = 44 Then
                 gd = 0
             End If
-            If gd = 44 And TB_Ast.Text.IndexOf(",") > 0 Then
+            If gd = 44 And TB_Ast.Text.IndexOf(",") >= 0 Then
                 gd = 0
             End If
             e.KeyChar = Chr(gd)
@@ -333,7 +340,7 @@ Public Class FRM_NE_Trave
             If TB_alpha.TextLength = 0 And gd = 44 Then
                 gd = 0
             End If
-            If gd = 44 And TB_alpha.Text.IndexOf(",") > 0 Then
+            If gd = 44 And TB_alpha.Text.IndexOf(",") >= 0 Then
                 gd = 0
             End If
             e.KeyChar = Chr(gd)
@@ -358,7 +365,7 @@ Public Class FRM_NE_Trave
             If TB_Sst.TextLength = 0 And gd = 44 Then
                 gd = 0
             End If
-            If gd = 44 And TB_Sst.Text.IndexOf(",") > 0 Then
+            If gd = 44 And TB_Sst.Text.IndexOf(",") >= 0 Then
                 gd = 0
             End If
             e.KeyChar = Chr(gd)
