@@ -26,12 +26,14 @@ Public Class FRM_NI_Materiali
             ' Stores fyd as shown, rounded to two decimals.
             NI_G_M_fyd = Convert.ToDouble(TB_fyd.Text)
         Catch ex As Exception
+            TB_fym.Clear()
         End Try
     End Sub
     Private Sub TB_Es_Validated(sender As Object, e As EventArgs) Handles TB_Es.Validated
         Try
             NI_G_M_Es = Convert.ToDouble(TB_Es.Text)
         Catch ex As Exception
+            TB_Es.Text = ""
         End Try
     End Sub
 
@@ -83,7 +85,7 @@ Public Class FRM_NI_Materiali
                 nascii = 0
             End If
 
-            If nascii = 44 And TB_fcm.Text.IndexOf(",") > 0 Then nascii = 0
+            If nascii = 44 And TB_fcm.Text.IndexOf(",") >= 0 Then nascii = 0
 
             e.KeyChar = Chr(nascii)
         Catch ex As Exception
@@ -143,6 +145,7 @@ Public Class FRM_NI_Materiali
             NI_G_M_Ec = Convert.ToDouble(TB_Ecm.Text)
             NI_G_M_fcd = Convert.ToDouble(TB_fcd.Text)
         Catch ex As Exception
+            TB_fcm.Text = ""
         End Try
     End Sub
 
