@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Input window for the lower column at an interior joint. Each box accepts only a number and
-''' writes it to its NI_G_PI_ field when validated. The save button checks that all ten boxes are
+''' writes it to its NI_G_PI_ field when validated. The save button checks that all eleven boxes are
 ''' filled.
 ''' </summary>
 Public Class FRM_NI_PilastroINF
@@ -22,9 +22,8 @@ Public Class FRM_NI_PilastroINF
             If e.KeyChar = "." Then KeyAscii = 44
             ' A separator cannot be the first character.
             If TB_Base.TextLength = 0 And KeyAscii = 44 Then KeyAscii = 0
-            ' A second comma is refused. A first comma can never sit at index 0 because of the
-            ' check above.
-            If KeyAscii = 44 And TB_Base.Text.IndexOf(",") > 0 Then KeyAscii = 0
+            ' A second comma is refused, wherever the first one sits.
+            If KeyAscii = 44 And TB_Base.Text.IndexOf(",") >= 0 Then KeyAscii = 0
             ' Writing the code back replaces the typed character, which is how a period arrives in
             ' the box as a comma.
             e.KeyChar = Chr(KeyAscii)
@@ -44,7 +43,7 @@ Public Class FRM_NI_PilastroINF
             End If
             If e.KeyChar = "." Then KeyAscii = 44
             If TB_Altezza.TextLength = 0 And KeyAscii = 44 Then KeyAscii = 0
-            If KeyAscii = 44 And TB_Altezza.Text.IndexOf(",") > 0 Then KeyAscii = 0
+            If KeyAscii = 44 And TB_Altezza.Text.IndexOf(",") >= 0 Then KeyAscii = 0
             e.KeyChar = Chr(KeyAscii)
         Catch ex As Exception
         End Try
@@ -62,7 +61,7 @@ Public Class FRM_NI_PilastroINF
             End If
             If e.KeyChar = "." Then KeyAscii = 44
             If TB_Copriferro.TextLength = 0 And KeyAscii = 44 Then KeyAscii = 0
-            If KeyAscii = 44 And TB_Copriferro.Text.IndexOf(",") > 0 Then KeyAscii = 0
+            If KeyAscii = 44 And TB_Copriferro.Text.IndexOf(",") >= 0 Then KeyAscii = 0
             e.KeyChar = Chr(KeyAscii)
         Catch ex As Exception
         End Try
@@ -80,7 +79,7 @@ Public Class FRM_NI_PilastroINF
             End If
             If e.KeyChar = "." Then KeyAscii = 44
             If TB_rc.TextLength = 0 And KeyAscii = 44 Then KeyAscii = 0
-            If KeyAscii = 44 And TB_rc.Text.IndexOf(",") > 0 Then KeyAscii = 0
+            If KeyAscii = 44 And TB_rc.Text.IndexOf(",") >= 0 Then KeyAscii = 0
             e.KeyChar = Chr(KeyAscii)
         Catch ex As Exception
         End Try
@@ -98,7 +97,7 @@ Public Class FRM_NI_PilastroINF
             End If
             If e.KeyChar = "." Then KeyAscii = 44
             If TB_As2.TextLength = 0 And KeyAscii = 44 Then KeyAscii = 0
-            If KeyAscii = 44 And TB_As2.Text.IndexOf(",") > 0 Then KeyAscii = 0
+            If KeyAscii = 44 And TB_As2.Text.IndexOf(",") >= 0 Then KeyAscii = 0
             e.KeyChar = Chr(KeyAscii)
         Catch ex As Exception
         End Try
@@ -116,7 +115,7 @@ Public Class FRM_NI_PilastroINF
             End If
             If e.KeyChar = "." Then KeyAscii = 44
             If TB_As1.TextLength = 0 And KeyAscii = 44 Then KeyAscii = 0
-            If KeyAscii = 44 And TB_As1.Text.IndexOf(",") > 0 Then KeyAscii = 0
+            If KeyAscii = 44 And TB_As1.Text.IndexOf(",") >= 0 Then KeyAscii = 0
             e.KeyChar = Chr(KeyAscii)
         Catch ex As Exception
         End Try
@@ -134,7 +133,7 @@ Public Class FRM_NI_PilastroINF
             End If
             If e.KeyChar = "." Then KeyAscii = 44
             If TB_Ast.TextLength = 0 And KeyAscii = 44 Then KeyAscii = 0
-            If KeyAscii = 44 And TB_Ast.Text.IndexOf(",") > 0 Then KeyAscii = 0
+            If KeyAscii = 44 And TB_Ast.Text.IndexOf(",") >= 0 Then KeyAscii = 0
             e.KeyChar = Chr(KeyAscii)
         Catch ex As Exception
         End Try
@@ -152,7 +151,7 @@ Public Class FRM_NI_PilastroINF
             End If
             If e.KeyChar = "." Then KeyAscii = 44
             If TB_alpha.TextLength = 0 And KeyAscii = 44 Then KeyAscii = 0
-            If KeyAscii = 44 And TB_alpha.Text.IndexOf(",") > 0 Then KeyAscii = 0
+            If KeyAscii = 44 And TB_alpha.Text.IndexOf(",") >= 0 Then KeyAscii = 0
             e.KeyChar = Chr(KeyAscii)
         Catch ex As Exception
         End Try
@@ -170,7 +169,7 @@ Public Class FRM_NI_PilastroINF
             End If
             If e.KeyChar = "." Then KeyAscii = 44
             If TB_Sst.TextLength = 0 And KeyAscii = 44 Then KeyAscii = 0
-            If KeyAscii = 44 And TB_Sst.Text.IndexOf(",") > 0 Then KeyAscii = 0
+            If KeyAscii = 44 And TB_Sst.Text.IndexOf(",") >= 0 Then KeyAscii = 0
             e.KeyChar = Chr(KeyAscii)
         Catch ex As Exception
         End Try
@@ -180,6 +179,7 @@ Public Class FRM_NI_PilastroINF
         Try
             NI_G_PI_B = Convert.ToDouble(TB_Base.Text)
         Catch ex As Exception
+            TB_Base.Text = ""
         End Try
     End Sub
 
@@ -187,6 +187,7 @@ Public Class FRM_NI_PilastroINF
         Try
             NI_G_PI_H = Convert.ToDouble(TB_Altezza.Text)
         Catch ex As Exception
+            TB_Altezza.Text = ""
         End Try
     End Sub
 
@@ -194,6 +195,7 @@ Public Class FRM_NI_PilastroINF
         Try
             NI_G_PI_c = Convert.ToDouble(TB_Copriferro.Text)
         Catch ex As Exception
+            TB_Copriferro.Text = ""
         End Try
     End Sub
 
@@ -201,6 +203,7 @@ Public Class FRM_NI_PilastroINF
         Try
             NI_G_PI_rc = Convert.ToDouble(TB_rc.Text)
         Catch ex As Exception
+            TB_rc.Text = ""
         End Try
     End Sub
 
@@ -208,6 +211,7 @@ Public Class FRM_NI_PilastroINF
         Try
             NI_G_PI_As1 = Convert.ToDouble(TB_As1.Text)
         Catch ex As Exception
+            TB_As1.Text = ""
         End Try
     End Sub
 
@@ -215,6 +219,7 @@ Public Class FRM_NI_PilastroINF
         Try
             NI_G_PI_As2 = Convert.ToDouble(TB_As2.Text)
         Catch ex As Exception
+            TB_As2.Text = ""
         End Try
     End Sub
 
@@ -222,6 +227,7 @@ Public Class FRM_NI_PilastroINF
         Try
             NI_G_PI_Ast = Convert.ToDouble(TB_Ast.Text)
         Catch ex As Exception
+            TB_Ast.Text = ""
         End Try
     End Sub
 
@@ -229,6 +235,7 @@ Public Class FRM_NI_PilastroINF
         Try
             NI_G_PI_alpha = Convert.ToDouble(TB_alpha.Text)
         Catch ex As Exception
+            TB_alpha.Text = ""
         End Try
     End Sub
 
@@ -236,13 +243,14 @@ Public Class FRM_NI_PilastroINF
         Try
             NI_G_PI_Sst = Convert.ToDouble(TB_Sst.Text)
         Catch ex As Exception
+            TB_Sst.Text = ""
         End Try
     End Sub
 
     Private Sub BN_SaveEdit_Click(sender As Object, e As EventArgs) Handles BN_SaveEdit.Click
         Try
             ' The array order decides which empty box gets focus first when the check fails.
-            Dim TextB As Array = {TB_Base, TB_Altezza, TB_Copriferro, TB_rc, TB_As1, TB_As2, TB_Ast, TB_alpha, TB_Sst, TB_Nsd}
+            Dim TextB As Array = {TB_Base, TB_Altezza, TB_Copriferro, TB_rc, TB_As1, TB_As2, TB_Ast, TB_alpha, TB_Sst, TB_Nsd, TB_Lunghezza}
             Dim blank As Integer
             Dim i As Integer
             For i = 0 To UBound(TextB)
@@ -250,8 +258,8 @@ Public Class FRM_NI_PilastroINF
                 ' typed values reach their fields before the check.
                 TextB(i).focus
                 If String.IsNullOrEmpty(TextB(i).Text) Then
-                    ' Empty boxes count -1 and filled ones +1, so the total reaches 10 only when
-                    ' all boxes are filled. Nine filled and one empty give 8.
+                    ' Empty boxes count -1 and filled ones +1, so the total reaches 11 only when
+                    ' all boxes are filled. Ten filled and one empty give 9.
                     blank = blank - 1
                 Else
                     blank = blank + 1
@@ -297,7 +305,7 @@ Public Class FRM_NI_PilastroINF
             End If
             If e.KeyChar = "." Then KeyAscii = 44
             If TB_Nsd.TextLength = 0 And KeyAscii = 44 Then KeyAscii = 0
-            If KeyAscii = 44 And TB_Nsd.Text.IndexOf(",") > 0 Then KeyAscii = 0
+            If KeyAscii = 44 And TB_Nsd.Text.IndexOf(",") >= 0 Then KeyAscii = 0
             e.KeyChar = Chr(KeyAscii)
         Catch ex As Exception
         End Try
@@ -307,6 +315,7 @@ Public Class FRM_NI_PilastroINF
         Try
             NI_G_PI_Nsd = Convert.ToDouble(TB_Nsd.Text)
         Catch ex As Exception
+            TB_Nsd.Text = ""
         End Try
     End Sub
 
@@ -314,6 +323,7 @@ Public Class FRM_NI_PilastroINF
         Try
             NI_G_PI_L = Convert.ToDouble(TB_Lunghezza.Text)
         Catch ex As Exception
+            TB_Lunghezza.Text = ""
         End Try
     End Sub
 
@@ -329,7 +339,7 @@ Public Class FRM_NI_PilastroINF
             End If
             If e.KeyChar = "." Then KeyAscii = 44
             If TB_Lunghezza.TextLength = 0 And KeyAscii = 44 Then KeyAscii = 0
-            If KeyAscii = 44 And TB_Lunghezza.Text.IndexOf(",") > 0 Then KeyAscii = 0
+            If KeyAscii = 44 And TB_Lunghezza.Text.IndexOf(",") >= 0 Then KeyAscii = 0
             e.KeyChar = Chr(KeyAscii)
         Catch ex As Exception
         End Try
