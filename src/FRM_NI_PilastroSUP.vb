@@ -31,7 +31,7 @@ Public Class FRM_NI_PilastroSUP
             End If
             ' This also runs after the mapping, so a period cannot add a second separator past
             ' this check.
-            If key = 44 And Me.TB_Lunghezza.Text.IndexOf(",") > 0 Then    'non consente di inserire piu di una virgola
+            If key = 44 And Me.TB_Lunghezza.Text.IndexOf(",") >= 0 Then    'non consente di inserire piu di una virgola
                 key = 0
             End If
             ' An exception earlier in the body is swallowed and leaves e.KeyChar as typed.
@@ -56,7 +56,7 @@ Public Class FRM_NI_PilastroSUP
             If Me.TB_Base.TextLength = 0 And key = 44 Then       'non parte con la virgola
                 key = 0
             End If
-            If key = 44 And Me.TB_Base.Text.IndexOf(",") > 0 Then    'non consente di inserire piu di una virgola
+            If key = 44 And Me.TB_Base.Text.IndexOf(",") >= 0 Then    'non consente di inserire piu di una virgola
                 key = 0
             End If
             e.KeyChar = Chr(key)
@@ -80,7 +80,7 @@ Public Class FRM_NI_PilastroSUP
             If Me.TB_Altezza.TextLength = 0 And key = 44 Then       'non parte con la virgola
                 key = 0
             End If
-            If key = 44 And Me.TB_Altezza.Text.IndexOf(",") > 0 Then    'non consente di inserire piu di una virgola
+            If key = 44 And Me.TB_Altezza.Text.IndexOf(",") >= 0 Then    'non consente di inserire piu di una virgola
                 key = 0
             End If
             e.KeyChar = Chr(key)
@@ -104,7 +104,7 @@ Public Class FRM_NI_PilastroSUP
             If Me.TB_Copriferro.TextLength = 0 And key = 44 Then       'non parte con la virgola
                 key = 0
             End If
-            If key = 44 And Me.TB_Copriferro.Text.IndexOf(",") > 0 Then    'non consente di inserire piu di una virgola
+            If key = 44 And Me.TB_Copriferro.Text.IndexOf(",") >= 0 Then    'non consente di inserire piu di una virgola
                 key = 0
             End If
             e.KeyChar = Chr(key)
@@ -128,7 +128,7 @@ Public Class FRM_NI_PilastroSUP
             If Me.TB_rc.TextLength = 0 And key = 44 Then       'non parte con la virgola
                 key = 0
             End If
-            If key = 44 And Me.TB_rc.Text.IndexOf(",") > 0 Then    'non consente di inserire piu di una virgola
+            If key = 44 And Me.TB_rc.Text.IndexOf(",") >= 0 Then    'non consente di inserire piu di una virgola
                 key = 0
             End If
             e.KeyChar = Chr(key)
@@ -152,7 +152,7 @@ Public Class FRM_NI_PilastroSUP
             If Me.TB_As2.TextLength = 0 And key = 44 Then       'non parte con la virgola
                 key = 0
             End If
-            If key = 44 And Me.TB_As2.Text.IndexOf(",") > 0 Then    'non consente di inserire piu di una virgola
+            If key = 44 And Me.TB_As2.Text.IndexOf(",") >= 0 Then    'non consente di inserire piu di una virgola
                 key = 0
             End If
             e.KeyChar = Chr(key)
@@ -176,7 +176,7 @@ Public Class FRM_NI_PilastroSUP
             If Me.TB_As1.TextLength = 0 And key = 44 Then       'non parte con la virgola
                 key = 0
             End If
-            If key = 44 And Me.TB_As1.Text.IndexOf(",") > 0 Then    'non consente di inserire piu di una virgola
+            If key = 44 And Me.TB_As1.Text.IndexOf(",") >= 0 Then    'non consente di inserire piu di una virgola
                 key = 0
             End If
             e.KeyChar = Chr(key)
@@ -200,7 +200,7 @@ Public Class FRM_NI_PilastroSUP
             If Me.TB_Ast.TextLength = 0 And key = 44 Then       'non parte con la virgola
                 key = 0
             End If
-            If key = 44 And Me.TB_Ast.Text.IndexOf(",") > 0 Then    'non consente di inserire piu di una virgola
+            If key = 44 And Me.TB_Ast.Text.IndexOf(",") >= 0 Then    'non consente di inserire piu di una virgola
                 key = 0
             End If
             e.KeyChar = Chr(key)
@@ -224,7 +224,7 @@ Public Class FRM_NI_PilastroSUP
             If Me.TB_alpha.TextLength = 0 And key = 44 Then       'non parte con la virgola
                 key = 0
             End If
-            If key = 44 And Me.TB_alpha.Text.IndexOf(",") > 0 Then    'non consente di inserire piu di una virgola
+            If key = 44 And Me.TB_alpha.Text.IndexOf(",") >= 0 Then    'non consente di inserire piu di una virgola
                 key = 0
             End If
             e.KeyChar = Chr(key)
@@ -248,7 +248,7 @@ Public Class FRM_NI_PilastroSUP
             If Me.TB_Sst.TextLength = 0 And key = 44 Then       'non parte con la virgola
                 key = 0
             End If
-            If key = 44 And Me.TB_Sst.Text.IndexOf(",") > 0 Then    'non consente di inserire piu di una virgola
+            If key = 44 And Me.TB_Sst.Text.IndexOf(",") >= 0 Then    'non consente di inserire piu di una virgola
                 key = 0
             End If
             e.KeyChar = Chr(key)
@@ -272,7 +272,7 @@ Public Class FRM_NI_PilastroSUP
             If Me.TB_Nsd.TextLength = 0 And key = 44 Then       'non parte con la virgola
                 key = 0
             End If
-            If key = 44 And Me.TB_Nsd.Text.IndexOf(",") > 0 Then    'non consente di inserire piu di una virgola
+            If key = 44 And Me.TB_Nsd.Text.IndexOf(",") >= 0 Then    'non consente di inserire piu di una virgola
                 key = 0
             End If
             e.KeyChar = Chr(key)
@@ -283,6 +283,7 @@ Public Class FRM_NI_PilastroSUP
         Try
             NI_G_PS_L = Convert.ToDouble(TB_Lunghezza.Text)
         Catch ex As Exception
+            TB_Lunghezza.Text = ""
         End Try
     End Sub
     ''' <summary>
@@ -292,6 +293,7 @@ Public Class FRM_NI_PilastroSUP
         Try
             NI_G_PS_B = Convert.ToDouble(TB_Base.Text)
         Catch ex As Exception
+            TB_Base.Text = ""
         End Try
     End Sub
     ''' <summary>
@@ -301,6 +303,7 @@ Public Class FRM_NI_PilastroSUP
         Try
             NI_G_PS_H = Convert.ToDouble(TB_Altezza.Text)
         Catch ex As Exception
+            TB_Altezza.Text = ""
         End Try
     End Sub
     ''' <summary>
@@ -310,6 +313,7 @@ Public Class FRM_NI_PilastroSUP
         Try
             NI_G_PS_c = Convert.ToDouble(TB_Copriferro.Text)
         Catch ex As Exception
+            TB_Copriferro.Text = ""
         End Try
     End Sub
     ''' <summary>
@@ -319,6 +323,7 @@ Public Class FRM_NI_PilastroSUP
         Try
             NI_G_PS_rc = Convert.ToDouble(TB_rc.Text)
         Catch ex As Exception
+            TB_rc.Text = ""
         End Try
     End Sub
     ''' <summary>
@@ -328,6 +333,7 @@ Public Class FRM_NI_PilastroSUP
         Try
             NI_G_PS_As1 = Convert.ToDouble(TB_As1.Text)
         Catch ex As Exception
+            TB_As1.Text = ""
         End Try
     End Sub
     ''' <summary>
@@ -337,6 +343,7 @@ Public Class FRM_NI_PilastroSUP
         Try
             NI_G_PS_As2 = Convert.ToDouble(TB_As2.Text)
         Catch ex As Exception
+            TB_As2.Text = ""
         End Try
     End Sub
     ''' <summary>
@@ -346,6 +353,7 @@ Public Class FRM_NI_PilastroSUP
         Try
             NI_G_PS_Ast = Convert.ToDouble(TB_Ast.Text)
         Catch ex As Exception
+            TB_Ast.Text = ""
         End Try
     End Sub
     ''' <summary>
@@ -355,6 +363,7 @@ Public Class FRM_NI_PilastroSUP
         Try
             NI_G_PS_alpha = Convert.ToDouble(TB_alpha.Text)
         Catch ex As Exception
+            TB_alpha.Text = ""
         End Try
     End Sub
     ''' <summary>
@@ -364,6 +373,7 @@ Public Class FRM_NI_PilastroSUP
         Try
             NI_G_PS_Sst = Convert.ToDouble(TB_Sst.Text)
         Catch ex As Exception
+            TB_Sst.Text = ""
         End Try
     End Sub
     ''' <summary>
@@ -373,6 +383,7 @@ Public Class FRM_NI_PilastroSUP
         Try
             NI_G_PS_NSd = Convert.ToDouble(TB_Nsd.Text)
         Catch ex As Exception
+            TB_Nsd.Text = ""
         End Try
     End Sub
     ''' <summary>
