@@ -65,9 +65,10 @@ Public Class FRM_NI_Tamponatura
             ' Ridefinisco il punto con la virgola, così da accettare da un dato inserito con il punto o con la virgola
             LPannTB.Text = Replace(LPannTB.Text, ".", ",")
             ' Dots become commas so input typed with either separator is read the same way. If
-            ' conversion fails, the exception is swallowed and NI_G_PA_B keeps its previous value.
+            ' conversion fails, the box is cleared so that Save asks for it again.
             NI_G_PA_B = Convert.ToDouble(LPannTB.Text)
         Catch ex As Exception
+            LPannTB.Text = ""
 
         End Try
     End Sub
@@ -76,9 +77,10 @@ Public Class FRM_NI_Tamponatura
         Try
             ' Ridefinisco il punto con la virgola, così da accettare da un dato inserito con il punto o con la virgola
             HPannTB.Text = Replace(HPannTB.Text, ".", ",")
-            ' Same conversion as for LPannTB. A failed parse leaves NI_G_PA_H unchanged.
+            ' Same conversion as for LPannTB. A failed parse clears the box.
             NI_G_PA_H = Convert.ToDouble(HPannTB.Text)
         Catch ex As Exception
+            HPannTB.Text = ""
 
         End Try
     End Sub
@@ -87,9 +89,10 @@ Public Class FRM_NI_Tamponatura
         Try
             ' Ridefinisco il punto con la virgola, così da accettare da un dato inserito con il punto o con la virgola
             SPannTB.Text = Replace(SPannTB.Text, ".", ",")
-            ' Same conversion as for LPannTB. A failed parse leaves NI_G_PA_S unchanged.
+            ' Same conversion as for LPannTB. A failed parse clears the box.
             NI_G_PA_S = Convert.ToDouble(SPannTB.Text)
         Catch ex As Exception
+            SPannTB.Text = ""
 
         End Try
     End Sub
@@ -98,9 +101,10 @@ Public Class FRM_NI_Tamponatura
         Try
             ' Ridefinisco il punto con la virgola, così da accettare da un dato inserito con il punto o con la virgola
             tauTB.Text = Replace(tauTB.Text, ".", ",")
-            ' Same conversion as for LPannTB. A failed parse leaves NI_G_PA_tau unchanged.
+            ' Same conversion as for LPannTB. A failed parse clears the box.
             NI_G_PA_tau = Convert.ToDouble(tauTB.Text)
         Catch ex As Exception
+            tauTB.Text = ""
 
         End Try
     End Sub
@@ -109,9 +113,10 @@ Public Class FRM_NI_Tamponatura
         Try
             ' Ridefinisco il punto con la virgola, così da accettare da un dato inserito con il punto o con la virgola
             fcMurTB.Text = Replace(fcMurTB.Text, ".", ",")
-            ' Same conversion as for LPannTB. A failed parse leaves NI_G_PA_fc unchanged.
+            ' Same conversion as for LPannTB. A failed parse clears the box.
             NI_G_PA_fc = Convert.ToDouble(fcMurTB.Text)
         Catch ex As Exception
+            fcMurTB.Text = ""
 
         End Try
     End Sub
@@ -120,9 +125,10 @@ Public Class FRM_NI_Tamponatura
         Try
             ' Ridefinisco il punto con la virgola, così da accettare da un dato inserito con il punto o con la virgola
             EMurTB.Text = Replace(EMurTB.Text, ".", ",")
-            ' Same conversion as for LPannTB. A failed parse leaves NI_G_PA_EMur unchanged.
+            ' Same conversion as for LPannTB. A failed parse clears the box.
             NI_G_PA_EMur = Convert.ToDouble(EMurTB.Text)
         Catch ex As Exception
+            EMurTB.Text = ""
 
         End Try
     End Sub
@@ -247,9 +253,9 @@ Public Class FRM_NI_Tamponatura
             End If
 
             ' necessaria riga di codice che toglie l'inserimento se la casella contiene già "," e se premuto ","
-            If c = 44 And LPannTB.Text.IndexOf(",") > 0 Then
-                ' Because a comma can never sit at index 0, IndexOf > 0 matches any comma already
-                ' present, which keeps one separator per value.
+            If c = 44 And LPannTB.Text.IndexOf(",") >= 0 Then
+                ' IndexOf >= 0 matches any comma already present, wherever it sits, which keeps
+                ' one separator per value.
                 c = 0
             End If
 
@@ -287,7 +293,7 @@ Public Class FRM_NI_Tamponatura
             End If
 
             ' necessaria riga di codice che toglie l'inserimento se la casella contiene già "," e se premuto ","
-            If c = 44 And HPannTB.Text.IndexOf(",") > 0 Then
+            If c = 44 And HPannTB.Text.IndexOf(",") >= 0 Then
                 c = 0
             End If
 
@@ -325,7 +331,7 @@ Public Class FRM_NI_Tamponatura
             End If
 
             ' necessaria riga di codice che toglie l'inserimento se la casella contiene già "," e se premuto ","
-            If c = 44 And SPannTB.Text.IndexOf(",") > 0 Then
+            If c = 44 And SPannTB.Text.IndexOf(",") >= 0 Then
                 c = 0
             End If
 
@@ -363,7 +369,7 @@ Public Class FRM_NI_Tamponatura
             End If
 
             ' necessaria riga di codice che toglie l'inserimento se la casella contiene già "," e se premuto ","
-            If c = 44 And tauTB.Text.IndexOf(",") > 0 Then
+            If c = 44 And tauTB.Text.IndexOf(",") >= 0 Then
                 c = 0
             End If
 
@@ -400,7 +406,7 @@ Public Class FRM_NI_Tamponatura
             End If
 
             ' necessaria riga di codice che toglie l'inserimento se la casella contiene già "," e se premuto ","
-            If c = 44 And fcMurTB.Text.IndexOf(",") > 0 Then
+            If c = 44 And fcMurTB.Text.IndexOf(",") >= 0 Then
                 c = 0
             End If
 
@@ -437,7 +443,7 @@ Public Class FRM_NI_Tamponatura
             End If
 
             ' necessaria riga di codice che toglie l'inserimento se la casella contiene già "," e se premuto ","
-            If c = 44 And EMurTB.Text.IndexOf(",") > 0 Then
+            If c = 44 And EMurTB.Text.IndexOf(",") >= 0 Then
                 c = 0
             End If
 
