@@ -78,8 +78,8 @@ Public Class FRM_NI_Trave
             ' The count covers only the boxes placed in tb_vect; TB_rc and TB_rc2 are not in it.
             If tb_Cont = UBound(tb_vect) + 1 Then
                 ' With the copy option on, the right-beam globals are filled from the left-beam
-                ' boxes, including the corner radius from TB_rc. The right-beam boxes are not
-                ' read.
+                ' boxes, including the corner radius last stored from TB_rc. The right-beam boxes
+                ' are not read.
                 If CB_CopiaDX.Checked = True Then
 
                     'Salvataggio delle variabili in caso di copia per la trave a destra
@@ -91,7 +91,7 @@ Public Class FRM_NI_Trave
                     NI_G_T_alpha2 = Convert.ToDouble(TB_alpha.Text)
                     NI_G_T_Ast2 = Convert.ToDouble(TB_Ast.Text)
                     NI_G_T_Sst2 = Convert.ToDouble(TB_Sst.Text)
-                    NI_G_T_rc2 = Convert.ToDouble(TB_rc.Text)
+                    NI_G_T_rc2 = NI_G_T_rc
                 End If
 
                 ' Hide keeps the form instance and the typed values.
@@ -130,7 +130,7 @@ Public Class FRM_NI_Trave
             NI_G_T_B = Convert.ToDouble(TB_Base.Text)
 
         Catch tberr As Exception
-
+            TB_Base.Text = ""
         End Try
     End Sub
 
@@ -139,7 +139,7 @@ Public Class FRM_NI_Trave
             NI_G_T_H = Convert.ToDouble(TB_Altezza.Text)
 
         Catch tberr As Exception
-
+            TB_Altezza.Text = ""
         End Try
     End Sub
 
@@ -148,7 +148,7 @@ Public Class FRM_NI_Trave
             NI_G_T_c = Convert.ToDouble(TB_Copriferro.Text)
 
         Catch tberr As Exception
-
+            TB_Copriferro.Text = ""
         End Try
 
     End Sub
@@ -158,7 +158,7 @@ Public Class FRM_NI_Trave
             NI_G_T_As2 = Convert.ToDouble(TB_As2.Text)
 
         Catch tberr As Exception
-
+            TB_As2.Text = ""
         End Try
     End Sub
 
@@ -167,7 +167,7 @@ Public Class FRM_NI_Trave
             NI_G_T_As1 = Convert.ToDouble(TB_As1.Text)
 
         Catch tberr As Exception
-
+            TB_As1.Text = ""
         End Try
     End Sub
 
@@ -176,7 +176,7 @@ Public Class FRM_NI_Trave
             NI_G_T_Ast = Convert.ToDouble(TB_Ast.Text)
 
         Catch tberr As Exception
-
+            TB_Ast.Text = ""
         End Try
     End Sub
 
@@ -185,7 +185,7 @@ Public Class FRM_NI_Trave
             NI_G_T_alpha = Convert.ToDouble(TB_alpha.Text)
 
         Catch tberr As Exception
-
+            TB_alpha.Text = ""
         End Try
     End Sub
 
@@ -193,15 +193,15 @@ Public Class FRM_NI_Trave
         Try
             NI_G_T_Sst = Convert.ToDouble(TB_Sst.Text)
         Catch tberr As Exception
-
+            TB_Sst.Text = ""
         End Try
     End Sub
 
     Private Sub rcTB_Validated(sender As Object, e As EventArgs) Handles TB_rc.Validated
         Try
             ' Radii under 2 cm are refused: the box is cleared and takes focus back, and NI_G_T_rc
-            ' keeps the value it held before. Empty or unparsable text ends in the empty Catch
-            ' with no message.
+            ' keeps the value it held before. Empty or unparsable text ends in the Catch, which
+            ' clears the box with no message.
             If Convert.ToDouble(TB_rc.Text) < 2 Then
                 MessageBoxEx.ButtonsDividerVisible = False
                 MessageBoxEx.EnableGlass = False
@@ -213,7 +213,7 @@ Public Class FRM_NI_Trave
             End If
 
         Catch tberr As Exception
-
+            TB_rc.Text = ""
         End Try
     End Sub
 
@@ -238,9 +238,9 @@ Public Class FRM_NI_Trave
             If Me.TB_Base.TextLength = 0 And Key = 44 Then
                 Key = 0
             End If
-            ' A further comma is dropped when one already sits past the first position. For
-            ' example, "12,5" gives IndexOf 2, so the key is discarded.
-            If Key = 44 And Me.TB_Base.Text.IndexOf(",") > 0 Then
+            ' A further comma is dropped wherever the first one sits. For example, "12,5" gives
+            ' IndexOf 2, so the key is discarded.
+            If Key = 44 And Me.TB_Base.Text.IndexOf(",") >= 0 Then
                 Key = 0
             End If
             ' A rejected key is passed on as Chr(0) in place of the typed character.
@@ -261,10 +261,10 @@ Public Class FRM_NI_Trave
             If e.KeyChar = "." Then
                 Key = 44
             End If
-            If Me.TB_Altezza.TextLength = 0 And Key = 44 Then
+            If CType(sender, DevComponents.DotNetBar.Controls.TextBoxX).TextLength = 0 And Key = 44 Then
                 Key = 0
             End If
-            If Key = 44 And Me.TB_Altezza.Text.IndexOf(",") > 0 Then
+            If Key = 44 And CType(sender, DevComponents.DotNetBar.Controls.TextBoxX).Text.IndexOf(",") >= 0 Then
                 Key = 0
             End If
             e.KeyChar = Chr(Key)
@@ -284,10 +284,10 @@ Public Class FRM_NI_Trave
             If e.KeyChar = "." Then
                 Key = 44
             End If
-            If Me.TB_Copriferro.TextLength = 0 And Key = 44 Then
+            If CType(sender, DevComponents.DotNetBar.Controls.TextBoxX).TextLength = 0 And Key = 44 Then
                 Key = 0
             End If
-            If Key = 44 And Me.TB_Copriferro.Text.IndexOf(",") > 0 Then
+            If Key = 44 And CType(sender, DevComponents.DotNetBar.Controls.TextBoxX).Text.IndexOf(",") >= 0 Then
                 Key = 0
             End If
             e.KeyChar = Chr(Key)
@@ -307,10 +307,10 @@ Public Class FRM_NI_Trave
             If e.KeyChar = "." Then
                 Key = 44
             End If
-            If Me.TB_rc.TextLength = 0 And Key = 44 Then
+            If CType(sender, DevComponents.DotNetBar.Controls.TextBoxX).TextLength = 0 And Key = 44 Then
                 Key = 0
             End If
-            If Key = 44 And Me.TB_rc.Text.IndexOf(",") > 0 Then
+            If Key = 44 And CType(sender, DevComponents.DotNetBar.Controls.TextBoxX).Text.IndexOf(",") >= 0 Then
                 Key = 0
             End If
             e.KeyChar = Chr(Key)
@@ -333,7 +333,7 @@ Public Class FRM_NI_Trave
             If Me.TB_As2.TextLength = 0 And Key = 44 Then
                 Key = 0
             End If
-            If Key = 44 And Me.TB_As2.Text.IndexOf(",") > 0 Then
+            If Key = 44 And Me.TB_As2.Text.IndexOf(",") >= 0 Then
                 Key = 0
             End If
             e.KeyChar = Chr(Key)
@@ -353,10 +353,10 @@ Public Class FRM_NI_Trave
             If e.KeyChar = "." Then
                 Key = 44
             End If
-            If Me.TB_As1.TextLength = 0 And Key = 44 Then
+            If CType(sender, DevComponents.DotNetBar.Controls.TextBoxX).TextLength = 0 And Key = 44 Then
                 Key = 0
             End If
-            If Key = 44 And Me.TB_As1.Text.IndexOf(",") > 0 Then
+            If Key = 44 And CType(sender, DevComponents.DotNetBar.Controls.TextBoxX).Text.IndexOf(",") >= 0 Then
                 Key = 0
             End If
             e.KeyChar = Chr(Key)
@@ -376,10 +376,10 @@ Public Class FRM_NI_Trave
             If e.KeyChar = "." Then
                 Key = 44
             End If
-            If Me.TB_Ast.TextLength = 0 And Key = 44 Then
+            If CType(sender, DevComponents.DotNetBar.Controls.TextBoxX).TextLength = 0 And Key = 44 Then
                 Key = 0
             End If
-            If Key = 44 And Me.TB_Ast.Text.IndexOf(",") > 0 Then
+            If Key = 44 And CType(sender, DevComponents.DotNetBar.Controls.TextBoxX).Text.IndexOf(",") >= 0 Then
                 Key = 0
             End If
             e.KeyChar = Chr(Key)
@@ -399,10 +399,10 @@ Public Class FRM_NI_Trave
             If e.KeyChar = "." Then
                 Key = 44
             End If
-            If Me.TB_alpha.TextLength = 0 And Key = 44 Then
+            If CType(sender, DevComponents.DotNetBar.Controls.TextBoxX).TextLength = 0 And Key = 44 Then
                 Key = 0
             End If
-            If Key = 44 And Me.TB_alpha.Text.IndexOf(",") > 0 Then
+            If Key = 44 And CType(sender, DevComponents.DotNetBar.Controls.TextBoxX).Text.IndexOf(",") >= 0 Then
                 Key = 0
             End If
             e.KeyChar = Chr(Key)
@@ -422,10 +422,10 @@ Public Class FRM_NI_Trave
             If e.KeyChar = "." Then
                 Key = 44
             End If
-            If Me.TB_Sst.TextLength = 0 And Key = 44 Then
+            If CType(sender, DevComponents.DotNetBar.Controls.TextBoxX).TextLength = 0 And Key = 44 Then
                 Key = 0
             End If
-            If Key = 44 And Me.TB_Sst.Text.IndexOf(",") > 0 Then
+            If Key = 44 And CType(sender, DevComponents.DotNetBar.Controls.TextBoxX).Text.IndexOf(",") >= 0 Then
                 Key = 0
             End If
             e.KeyChar = Chr(Key)
@@ -486,7 +486,7 @@ Public Class FRM_NI_Trave
             If Me.TB_Base2.TextLength = 0 And Key = 44 Then
                 Key = 0
             End If
-            If Key = 44 And Me.TB_Base2.Text.IndexOf(",") > 0 Then
+            If Key = 44 And Me.TB_Base2.Text.IndexOf(",") >= 0 Then
                 Key = 0
             End If
             e.KeyChar = Chr(Key)
@@ -508,7 +508,7 @@ Public Class FRM_NI_Trave
             If Me.TB_Altezza2.TextLength = 0 And Key = 44 Then
                 Key = 0
             End If
-            If Key = 44 And Me.TB_Altezza2.Text.IndexOf(",") > 0 Then
+            If Key = 44 And Me.TB_Altezza2.Text.IndexOf(",") >= 0 Then
                 Key = 0
             End If
             e.KeyChar = Chr(Key)
@@ -530,7 +530,7 @@ Public Class FRM_NI_Trave
             If Me.TB_Copriferro2.TextLength = 0 And Key = 44 Then
                 Key = 0
             End If
-            If Key = 44 And Me.TB_Copriferro2.Text.IndexOf(",") > 0 Then
+            If Key = 44 And Me.TB_Copriferro2.Text.IndexOf(",") >= 0 Then
                 Key = 0
             End If
             e.KeyChar = Chr(Key)
@@ -552,7 +552,7 @@ Public Class FRM_NI_Trave
             If Me.TB_rc2.TextLength = 0 And Key = 44 Then
                 Key = 0
             End If
-            If Key = 44 And Me.TB_rc2.Text.IndexOf(",") > 0 Then
+            If Key = 44 And Me.TB_rc2.Text.IndexOf(",") >= 0 Then
                 Key = 0
             End If
             e.KeyChar = Chr(Key)
@@ -574,7 +574,7 @@ Public Class FRM_NI_Trave
             If Me.TB_As22.TextLength = 0 And Key = 44 Then
                 Key = 0
             End If
-            If Key = 44 And Me.TB_As22.Text.IndexOf(",") > 0 Then
+            If Key = 44 And Me.TB_As22.Text.IndexOf(",") >= 0 Then
                 Key = 0
             End If
             e.KeyChar = Chr(Key)
@@ -593,10 +593,10 @@ Public Class FRM_NI_Trave
             If e.KeyChar = "." Then
                 Key = 44
             End If
-            If Me.TB_As12.TextLength = 0 And Key = 44 Then
+            If CType(sender, DevComponents.DotNetBar.Controls.TextBoxX).TextLength = 0 And Key = 44 Then
                 Key = 0
             End If
-            If Key = 44 And Me.TB_As12.Text.IndexOf(",") > 0 Then
+            If Key = 44 And CType(sender, DevComponents.DotNetBar.Controls.TextBoxX).Text.IndexOf(",") >= 0 Then
                 Key = 0
             End If
             e.KeyChar = Chr(Key)
@@ -618,7 +618,7 @@ Public Class FRM_NI_Trave
             If Me.TB_ASt2.TextLength = 0 And Key = 44 Then
                 Key = 0
             End If
-            If Key = 44 And Me.TB_ASt2.Text.IndexOf(",") > 0 Then
+            If Key = 44 And Me.TB_ASt2.Text.IndexOf(",") >= 0 Then
                 Key = 0
             End If
             e.KeyChar = Chr(Key)
@@ -640,7 +640,7 @@ Public Class FRM_NI_Trave
             If Me.TB_alpha2.TextLength = 0 And Key = 44 Then
                 Key = 0
             End If
-            If Key = 44 And Me.TB_alpha2.Text.IndexOf(",") > 0 Then
+            If Key = 44 And Me.TB_alpha2.Text.IndexOf(",") >= 0 Then
                 Key = 0
             End If
             e.KeyChar = Chr(Key)
@@ -662,7 +662,7 @@ Public Class FRM_NI_Trave
             If Me.TB_Sst2.TextLength = 0 And Key = 44 Then
                 Key = 0
             End If
-            If Key = 44 And Me.TB_Sst2.Text.IndexOf(",") > 0 Then
+            If Key = 44 And Me.TB_Sst2.Text.IndexOf(",") >= 0 Then
                 Key = 0
             End If
             e.KeyChar = Chr(Key)
@@ -680,7 +680,7 @@ Public Class FRM_NI_Trave
             NI_G_T_B2 = Convert.ToDouble(TB_Base2.Text)
 
         Catch tberr As Exception
-
+            TB_Base2.Text = ""
         End Try
     End Sub
     Private Sub TB_Altezza2_Validated(sender As Object, e As EventArgs) Handles TB_Altezza2.Validated
@@ -688,7 +688,7 @@ Public Class FRM_NI_Trave
             NI_G_T_H2 = Convert.ToDouble(TB_Altezza2.Text)
 
         Catch tberr As Exception
-
+            TB_Altezza2.Text = ""
         End Try
     End Sub
     Private Sub TB_Copriferro2_Validated(sender As Object, e As EventArgs) Handles TB_Copriferro2.Validated
@@ -696,7 +696,7 @@ Public Class FRM_NI_Trave
             NI_G_T_c2 = Convert.ToDouble(TB_Copriferro2.Text)
 
         Catch tberr As Exception
-
+            TB_Copriferro2.Text = ""
         End Try
     End Sub
     Private Sub TB_As22_Validated(sender As Object, e As EventArgs) Handles TB_As22.Validated
@@ -704,7 +704,7 @@ Public Class FRM_NI_Trave
             NI_G_T_As22 = Convert.ToDouble(TB_As22.Text)
 
         Catch tberr As Exception
-
+            TB_As22.Text = ""
         End Try
     End Sub
     Private Sub TB_As12_Validated(sender As Object, e As EventArgs) Handles TB_As12.Validated
@@ -712,7 +712,7 @@ Public Class FRM_NI_Trave
             NI_G_T_As12 = Convert.ToDouble(TB_As12.Text)
 
         Catch tberr As Exception
-
+            TB_As12.Text = ""
         End Try
     End Sub
     Private Sub TB_Ast2_Validated(sender As Object, e As EventArgs) Handles TB_ASt2.Validated
@@ -720,7 +720,7 @@ Public Class FRM_NI_Trave
             NI_G_T_Ast2 = Convert.ToDouble(TB_ASt2.Text)
 
         Catch tberr As Exception
-
+            TB_ASt2.Text = ""
         End Try
     End Sub
     Private Sub TB_alpha2_Validated(sender As Object, e As EventArgs) Handles TB_alpha2.Validated
@@ -728,22 +728,17 @@ Public Class FRM_NI_Trave
             NI_G_T_alpha2 = Convert.ToDouble(TB_alpha2.Text)
 
         Catch tberr As Exception
-
+            TB_alpha2.Text = ""
         End Try
     End Sub
     Private Sub TB_Sst2_Validated(sender As Object, e As EventArgs) Handles TB_Sst2.Validated
         Try
             NI_G_T_Sst2 = Convert.ToDouble(TB_Sst2.Text)
         Catch tberr As Exception
-
+            TB_Sst2.Text = ""
         End Try
     End Sub
     Private Sub TB_rc2_Validated(sender As Object, e As EventArgs) Handles TB_rc2.Validated
-        Try
-            NI_G_T_rc2 = Convert.ToDouble(TB_rc2.Text)
-        Catch tberr As Exception
-
-        End Try
         Try
             ' Same 2 cm lower bound as for the left beam; the box is cleared and refocused.
             If Convert.ToDouble(TB_rc2.Text) < 2 Then
@@ -753,11 +748,11 @@ Public Class FRM_NI_Trave
                 TB_rc2.Text = ""
                 TB_rc2.Focus()
             Else
-
+                NI_G_T_rc2 = Convert.ToDouble(TB_rc2.Text)
             End If
 
         Catch tberr As Exception
-
+            TB_rc2.Text = ""
         End Try
     End Sub
 
