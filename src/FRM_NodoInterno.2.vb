@@ -16,11 +16,11 @@ Partial Public Class FRM_NodoInterno
         Epsi_s2 = Epsi_c * ((xn - c) / xn)
         Dim sigma_S1 As Double
         Dim sigma_S2 As Double
-        ' Only the upper side is capped at fyd. Example: xn = 100, d = 450, c = 50, Es = 200000
+        ' Both sides are capped at fyd in magnitude. Example: xn = 100, d = 450, c = 50, Es = 200000
         ' gives strains of 0.01225 and 0.00175, so with fyd = 391.3 the stresses are 391.3 and
         ' 350.
-        sigma_S1 = Math.Min(fyd, Epsi_s1 * Es)
-        sigma_S2 = Math.Min(fyd, Epsi_s2 * Es)
+        sigma_S1 = Math.Max(-fyd, Math.Min(fyd, Epsi_s1 * Es))
+        sigma_S2 = Math.Max(-fyd, Math.Min(fyd, Epsi_s2 * Es))
 
         Dim f As Double
         ' 0.8 * xn is the depth of the rectangular stress block.
@@ -29,9 +29,9 @@ Partial Public Class FRM_NodoInterno
         If xn < h / 2.0 Then
             ' Moments are taken about mid-height, so the concrete arm is (h - 0.8 * xn) / 2. With
             ' lengths in mm and stresses in N/mm², dividing by 1,000,000 turns N·mm into kN·m.
-            MRd = (((0.8 * xn * b * sigmacd) * ((h - (0.8 * xn)) / 2.0)) + (fyd * As1 * ((h / 2.0) - c)) + (fyd * As2 * ((h / 2.0) - c))) / 1000000
+            MRd = (((0.8 * xn * b * sigmacd) * ((h - (0.8 * xn)) / 2.0)) + (sigma_S1 * As1 * ((h / 2.0) - c)) + (sigma_S2 * As2 * ((h / 2.0) - c))) / 1000000
         Else
-            MRd = (((0.8 * xn * b * sigmacd) * ((h - (0.8 * xn)) / 2.0)) + (fyd * As1 * ((h / 2.0) - c)) + (fyd * As2 * ((h / 2.0) - c))) / 1000000
+            MRd = (((0.8 * xn * b * sigmacd) * ((h - (0.8 * xn)) / 2.0)) + (sigma_S1 * As1 * ((h / 2.0) - c)) + (sigma_S2 * As2 * ((h / 2.0) - c))) / 1000000
         End If
         x_Def = xn
         Mrd_Def = MRd
@@ -50,18 +50,18 @@ Partial Public Class FRM_NodoInterno
         Epsi_s2 = Epsi_c * ((xn - c) / xn)
         Dim sigma_S1 As Double
         Dim sigma_S2 As Double
-        sigma_S1 = Math.Min(fyd, Epsi_s1 * Es)
-        sigma_S2 = Math.Min(fyd, Epsi_s2 * Es)
+        sigma_S1 = Math.Max(-fyd, Math.Min(fyd, Epsi_s1 * Es))
+        sigma_S2 = Math.Max(-fyd, Math.Min(fyd, Epsi_s2 * Es))
 
         Dim f As Double
         Dim MT As Double
         ' If xn is NaN, neither branch runs, so f and MT stay 0.
         If xn <= h / 2 Then
             f = (0.8 * xn * b * sigmacd) - As1 * sigma_S1 + As2 * sigma_S2
-            MT = ((0.8 * xn * b * sigmacd * (xn - ((0.8 * xn) / 2.0))) + (fyd * As1 * (d - xn)) + (fyd * As2 * (xn - c))) / 1000000
+            MT = ((0.8 * xn * b * sigmacd * (xn - ((0.8 * xn) / 2.0))) + (sigma_S1 * As1 * (d - xn)) + (sigma_S2 * As2 * (xn - c))) / 1000000
         ElseIf xn > h / 2 Then
             f = (0.8 * xn * b * sigmacd) - As1 * sigma_S1 + As2 * sigma_S2
-            MT = (((h / 2.0) * b * sigmacd * (h / 4.0)) - (((0.8 * xn) - (h / 2.0)) * b * sigmacd * (xn - ((0.8 * xn) / 2.0))) + (fyd * As1 * (d - xn)) + (fyd * As2 * (xn - c))) / 1000000
+            MT = (((h / 2.0) * b * sigmacd * (h / 4.0)) - (((0.8 * xn) - (h / 2.0)) * b * sigmacd * (xn - ((0.8 * xn) / 2.0))) + (sigma_S1 * As1 * (d - xn)) + (sigma_S2 * As2 * (xn - c))) / 1000000
 
         End If
 

@@ -9,20 +9,29 @@ Imports System.Math
 Module VerificheNodi
 
     ''' <summary>
-    ''' The neutral-axis search of RinforzoPilastro.FlessioneBT: chords from the fixed end x1 until
-    ''' the residual f is within 0.05 N, at most 10000 steps. f keeps the moment of the last x.
+    ''' The neutral-axis search: chords between x1 and x2, each new x taking the place of the end
+    ''' whose residual has its sign, so that the root stays between them, until the residual f is
+    ''' within 0.05 N, at most 10000 steps. f keeps the moment of the last x.
     ''' </summary>
     Public Sub CercaAsseNeutro(f As Func(Of Double, Double), x1 As Double, x2 As Double)
         Dim f1 As Double = f(x1)
         Dim f2 As Double = f(x2)
         Dim iter As Integer = 0
         If f1 * f2 < 0 Then
+            Dim x, fx As Double
             Do
-                x2 = x1 - (x2 - x1) / (f2 - f1) * f1
-                f2 = f(x2)
+                x = x1 - (x2 - x1) / (f2 - f1) * f1
+                fx = f(x)
+                If fx * f1 < 0 Then
+                    x2 = x
+                    f2 = fx
+                Else
+                    x1 = x
+                    f1 = fx
+                End If
                 iter += 1
                 If iter > 10000 Then Exit Do
-            Loop Until Abs(f2) <= 0.05
+            Loop Until Abs(fx) <= 0.05
         End If
     End Sub
 

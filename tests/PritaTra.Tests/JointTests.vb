@@ -191,22 +191,23 @@ Public Class JointTests
     ''' <summary>
     ''' The larger pair, left top + right bottom = 942 + 402 mm², pulls with 1344·275,36 = 370,08 kN
     ''' (one beam alone would give 942·275,36 = 259,39). Left beam bent by its top steel, the 402 mm²
-    ''' below it still elastic (700·(x − 40)/x MPa): 3333,6x² + (402·700 − 942·275,36)x −
-    ''' 402·700·40 = 0, x = 54,90, M = [3333,6x·0,6x + 275,36·(942·(460 − x) + 402·(x − 40))]/1e6 =
-    ''' 112,76 kN·m; right beam by its bottom steel: 3333,6x² + (628·700 − 402·275,36)x −
-    ''' 628·700·40 = 0, x = 38,47, M = 49,36. Mb = 162,11 kN·m is below the columns' Mc =
+    ''' below it still elastic (σ = 700·(x − 40)/x MPa): 3333,6x² + (402·700 − 942·275,36)x −
+    ''' 402·700·40 = 0, x = 54,90, σ = 189,98, M = [3333,6x·0,6x + 275,36·942·(460 − x) +
+    ''' 189,98·402·(x − 40)]/1e6 = 112,25 kN·m; right beam by its bottom steel: 3333,6x² + (628·700 −
+    ''' 402·275,36)x − 628·700·40 = 0, x = 38,47, so the 628 mm² sit just below the axis at σ =
+    ''' −27,92, M = 49,65. Mb = 161,89 kN·m is below the columns' Mc =
     ''' [700000·(400 − 0,8·209,98)/2 + 275,36·402·320]/1e6 + [500000·(400 − 0,8·149,99)/2 +
-    ''' 275,36·226·320]/1e6 = 116,63 + 89,92, so Vc = 2·162,11/6 = 54,04 kN and Vn = 316,05 kN.
-    ''' Ag = 300·400, N = 500 kN: N/2Ag = 2,083, Vn/Ag = 2,634, √(2,083² + 2,634²) = 3,358.
+    ''' 275,36·226·320]/1e6 = 116,63 + 89,92, so Vc = 2·161,89/6 = 53,96 kN and Vn = 316,12 kN.
+    ''' Ag = 300·400, N = 500 kN: N/2Ag = 2,083, Vn/Ag = 2,634, √(2,083² + 2,634²) = 3,359.
     ''' </summary>
     <Fact>
     Public Sub InternalExampleIsPulledByBothBeams()
         WithInternal(Sub(joint)
                          joint.NodoN1ToolStripMenuItem.PerformClick()
                          joint.VerifBT.PerformClick()
-                         Assert.Equal(54.04, Vc_Global, 2)
-                         ' σnt = 3,358 − 2,083 = 1,27 > 0,3·√13,89 = 1,12; σnc = 5,44 ≤ 6,95.
-                         Assert.Equal(1.27, NI_G_pt, 2)
+                         Assert.Equal(53.96, Vc_Global, 2)
+                         ' σnt = 3,359 − 2,083 = 1,275 > 0,3·√13,89 = 1,12; σnc = 5,44 ≤ 6,95.
+                         Assert.Equal(1.28, NI_G_pt, 2)
                          Assert.Equal(5.44, NI_G_pc, 2)
                          ' ΓFd = 0,037/1,2·√(25·2,56) = 0,2467: the panel's 2 × 0,053 mm debond at
                          ' (1/1,2)·√(2·230000·0,2467/0,106) = 862,2 MPa, 2·0,106·862,2·0,4878/300 =
@@ -222,7 +223,7 @@ Public Class JointTests
                          Assert.Equal("VERIFICHE SODDISFATTE", joint.VerLBL.Text)
                          joint.DetailsVerificheNodiBT.PerformClick()
                          Dim details = My.Forms.FRM_NI_DettagliVerificheNodi
-                         Assert.Equal({"1,27", "5,44", "1,42", "71,4", "84,0"}, {details.TB_NR_pt.Text, details.TB_pc.Text, details.TB_R_ptr.Text, details.HxTB.Text, details.HrdTB.Text})
+                         Assert.Equal({"1,28", "5,44", "1,42", "71,4", "84,0"}, {details.TB_NR_pt.Text, details.TB_pc.Text, details.TB_R_ptr.Text, details.HxTB.Text, details.HrdTB.Text})
                          details.Close()
                      End Sub)
     End Sub
@@ -232,7 +233,7 @@ Public Class JointTests
         WithInternal(Sub(joint)
                          joint.NodoN1ToolStripMenuItem.PerformClick()
                          ' The beams' top bars swapped: right top + left bottom = 942 + 402 is now
-                         ' the larger pair, the mirror of the example, so the same 1,27 MPa.
+                         ' the larger pair, the mirror of the example, so the same 1,28 MPa.
                          joint.BTN_CTrave.PerformClick()
                          Dim beams = My.Forms.FRM_NI_Trave
                          beams.TB_As2.Text = "628"
@@ -242,8 +243,8 @@ Public Class JointTests
                          beams.BT_Save.PerformClick()
                          Assert.Equal(942, NI_G_T_As22)
                          joint.VerifBT.PerformClick()
-                         Assert.Equal(54.04, Vc_Global, 2)
-                         Assert.Equal(1.27, NI_G_pt, 2)
+                         Assert.Equal(53.96, Vc_Global, 2)
+                         Assert.Equal(1.28, NI_G_pt, 2)
                      End Sub)
     End Sub
 
@@ -278,8 +279,9 @@ Public Class JointTests
                          panel.SaveRinfBT.PerformClick()
                          joint.VerifBT.PerformClick()
                          ' 8 × 0,053 mm debond at (1/1,2)·√(2·230000·0,2460/0,424) = 430,5 MPa: 2·0,424·430,5·
-                         ' sin·cos(30,96°)/300 = 0,537, vjh = 1,095 + 0,537 = 1,632 ≥ σnt = 1,624.
-                         Assert.Equal(1.624, NI_G_pt, 3)
+                         ' sin·cos(30,96°)/300 = 0,537, vjh = 1,095 + 0,537 = 1,632 ≥ σnt = 1,625, the
+                         ' copied right beam's 1257 mm² counted at their elastic stress, not at fyd.
+                         Assert.Equal(1.625, NI_G_pt, 3)
                          Assert.Equal(1.632, NI_G_vjh, 3)
                          Assert.Equal("VERIFICHE SODDISFATTE", joint.VerLBL.Text)
                          ' The report's right beam is the copied left one, as in the check.
