@@ -19,9 +19,9 @@ Partial Public Class RinforzoNodi
         ' that is 1400, so fsy is capped at fyd.
         ecs = Ecu * ((d - xn) / xn)
         ecc = Ecu * ((xn - c) / xn)
-        ' Stress is capped at fyd from above only, so a negative strain passes through uncapped.
-        fsy = Math.Min(fyd, ecs * Es)
-        fsc = Math.Min(fyd, ecc * Es)
+        ' Stress is capped at fyd in both directions, so a negative strain also stays within yield.
+        fsy = Math.Max(-fyd, Math.Min(fyd, ecs * Es))
+        fsc = Math.Max(-fyd, Math.Min(fyd, ecc * Es))
 
         ' 0.8*xn is the depth of the rectangular compression block.
         ris = 0.8 * xn * b * sigmacd - As1 * fsy + As2 * fsc - Nsd
@@ -29,9 +29,9 @@ Partial Public Class RinforzoNodi
         Dim Mrd As Double
         If xn < (h / 2) Then   'SEZONE PARZIALMENTE COMPRESA
             ' Divided by 1e6; with lengths in mm and stresses in N/mm² this yields kN·m.
-            Mrd = (0.8 * xn * b * sigmacd * ((h - 0.8 * xn) / 2) + (fyd * As1) * ((h / 2) - c) + (fyd * As2) * ((h / 2) - c)) / 1000000
+            Mrd = (0.8 * xn * b * sigmacd * ((h - 0.8 * xn) / 2) + (fsy * As1) * ((h / 2) - c) + (fsc * As2) * ((h / 2) - c)) / 1000000
         Else
-            Mrd = (0.8 * xn * b * sigmacd * ((h - 0.8 * xn) / 2) + (fyd * As1) * ((h / 2) - c) + (fyd * As2) * ((h / 2) - c)) / 1000000
+            Mrd = (0.8 * xn * b * sigmacd * ((h - 0.8 * xn) / 2) + (fsy * As1) * ((h / 2) - c) + (fsc * As2) * ((h / 2) - c)) / 1000000
         End If
         ' Every call overwrites these shared values, so they hold the results of the last xn
         ' tried.
@@ -47,17 +47,17 @@ Partial Public Class RinforzoNodi
         Dim Ecu As Double = 0.0035
         ecs = Ecu * ((d - xn) / xn)
         ecc = Ecu * ((xn - c) / xn)
-        fsy = Math.Min(fyd, ecs * Es)
-        fsc = Math.Min(fyd, ecc * Es)
+        fsy = Math.Max(-fyd, Math.Min(fyd, ecs * Es))
+        fsc = Math.Max(-fyd, Math.Min(fyd, ecc * Es))
 
         Dim Mrd As Double = 0
         ' If xn is NaN, neither branch runs, so Mrd stays 0 and Ris keeps its default of 0.
         If xn <= h / 2 Then
             Ris = 0.8 * xn * b * sigmacd - As1 * fsy + As2 * fsc
-            Mrd = (((0.8 * xn * b * sigmacd) * (xn - (0.8 * xn) / 2)) + fyd * As1 * (d - xn) + fyd * As2 * (xn - c)) / 1000000
+            Mrd = (((0.8 * xn * b * sigmacd) * (xn - (0.8 * xn) / 2)) + fsy * As1 * (d - xn) + fsc * As2 * (xn - c)) / 1000000
         ElseIf xn > h / 2 Then
             Ris = 0.8 * xn * b * sigmacd - As1 * fsy + As2 * fsc
-            Mrd = (((h / 2 * b * sigmacd * (h / 4) - (0.8 * xn - h / 2) * b * sigmacd * (xn - (0.8 * xn) / 2)) + fyd * As1 * (d - xn) + fyd * As2 * (xn - c)) / 1000000)
+            Mrd = (((h / 2 * b * sigmacd * (h / 4) - (0.8 * xn - h / 2) * b * sigmacd * (xn - (0.8 * xn) / 2)) + fsy * As1 * (d - xn) + fsc * As2 * (xn - c)) / 1000000)
         End If
         MrdT_Def = Mrd
         xT_Def = xn

@@ -113,7 +113,10 @@ Public Class JointTests
                          panel.nsTB.Text = "3"
                          panel.SaveRinfBT.PerformClick()
                          joint.VerifBT.PerformClick()
-                         Assert.Equal(1.1681, NE_G_pt, 4)
+                         ' Beam 600 / 400 mm²: x = 47,75 mm leaves the 400 mm² at 700·7,75/47,75 = 113,6
+                         ' MPa, Mb = 86,46 kN·m < Mc = 112,19: Vn = 600·330,43 − 2·86,46/3 = 140,62 kN,
+                         ' σnt = 140620/120000.
+                         Assert.Equal(1.1718, NE_G_pt, 4)
                          ' fcd = 20/1,5: 0,3·√13,33 = 1,0954. ΓFd = 0,037·√(20·2,21) = 0,2460, 3 × 0,053 mm
                          ' debond at (1/1,2)·√(2·230000·0,2460/0,159) = 703,1 MPa: 2·0,159·703,1·sin·cos
                          ' (38,66°)/300 = 0,3635, vjh = 1,4588 ≥ σnt.
