@@ -39,7 +39,7 @@ Public Class RinforzoNodo2
                     ElseIf oTaglioPannelloNodoI Then
                         ProdCB.SelectedItem = ProdCB.Items(0)
                     End If
-                ElseIf MatRinfCB.SelectedItem = "Aramide" Then
+                ElseIf MatRinfCB.SelectedItem = "Aramide" OrElse MatRinfCB.SelectedItem = "Vetro" Then
                     ProdCB.SelectedItem = ProdCB.Items(0)
                 End If
             End If
