@@ -124,8 +124,8 @@ Partial Public Class RinforzoPilastro
                 ' gamma_s divides both the concrete and the steel terms. With stresses in MPa and
                 ' areas in mm², dividing by 1000 turns N into kN.
                 NsdSLU = (1 / gamma_s) * (fcdr * Ar + Asl * VariabiliGlobali.Pfyd_Global) / 1000
-                ' Parsing can throw here. Any exception in this handler shows the same
-                ' empty-fields message, even when every field is filled.
+                ' Parsing can throw here. Any exception in this handler says that the check could
+                ' not be run and hides the previous result.
                 VariabiliGlobali.PCNsd_Global = Convert.ToDouble(Replace(NsdTB.Text, ".", ","))
                 VariabiliGlobali.PCNrd_Global = NsdSLU
 
@@ -181,9 +181,12 @@ Partial Public Class RinforzoPilastro
                 End If
             End If
         Catch ex As Exception
+            ConfinLBL.Visible = False
+            DetailsConfinBT.Visible = False
+            RelazioneBT.Enabled = False
             DevComponents.DotNetBar.MessageBoxEx.EnableGlass = False
             DevComponents.DotNetBar.MessageBoxEx.ButtonsDividerVisible = False
-            DevComponents.DotNetBar.MessageBoxEx.Show("Compilare i campi vuoti.", "ATTENZIONE")
+            DevComponents.DotNetBar.MessageBoxEx.Show("Impossibile eseguire la verifica. Controllare i dati immessi.", "ATTENZIONE")
         End Try
     End Sub
     Private Sub BaseConfTB_Validated(sender As Object, e As EventArgs) Handles BaseConfTB.Validated
@@ -192,7 +195,7 @@ Partial Public Class RinforzoPilastro
             VariabiliGlobali.PCBase_Global = Convert.ToDouble(BaseConfTB.Text)
             VariabiliGlobali.Pbase_Global = Convert.ToDouble(BaseConfTB.Text)
         Catch ex As Exception
-
+            BaseConfTB.Text = ""
         End Try
     End Sub
     Private Sub HConfTB_Validated(sender As Object, e As EventArgs) Handles HConfTB.Validated
@@ -201,13 +204,13 @@ Partial Public Class RinforzoPilastro
             VariabiliGlobali.PCH_Global = Convert.ToDouble(HConfTB.Text)
             VariabiliGlobali.Ph_Global = Convert.ToDouble(HConfTB.Text)
         Catch ex As Exception
-
+            HConfTB.Text = ""
         End Try
     End Sub
     Private Sub RCurvConfinTB_Validated(sender As Object, e As EventArgs) Handles RCurvConfinTB.Validated
         Try
             ' Radii under 2 cm are rejected and the box is cleared. Non-numeric text throws in
-            ' this comparison, so it stays in the box and PCrc_Global keeps its old value.
+            ' this comparison and is cleared too.
             If Convert.ToDouble(Replace(RCurvConfinTB.Text, ".", ",")) >= 2 Then
                 RCurvConfinTB.Text = Replace(RCurvConfinTB.Text, ".", ",")
                 VariabiliGlobali.PCrc_Global = Convert.ToDouble(RCurvConfinTB.Text)
@@ -219,7 +222,7 @@ Partial Public Class RinforzoPilastro
                 RCurvConfinTB.Focus()
             End If
         Catch ex As Exception
-
+            RCurvConfinTB.Text = ""
         End Try
     End Sub
     Private Sub AreaArmLongTB_TextChanged(sender As Object, e As EventArgs)
@@ -288,6 +291,7 @@ Partial Public Class RinforzoPilastro
             VariabiliGlobali.PCCAc_Global = Math.PI * VariabiliGlobali.PCDiam_Global ^ 2 / 4
             AcTB.Text = VariabiliGlobali.PCCAc_Global.ToString("N2")
         Catch ex As Exception
+            DiamTB.Text = ""
         End Try
     End Sub
 
