@@ -22,82 +22,85 @@ Partial Public Class RinforzoPilastro
                     Console.WriteLine(percorsoFile)
                     Dim s As StreamWriter
                     s = New StreamWriter(percorsoFile)
+                    Try
 
-                    s.WriteLine(LvLConCB.SelectedItem)
-                    s.WriteLine(GeomSezCB.SelectedItem)
-                    s.WriteLine(NsdTB.Text)
-                    s.WriteLine(MsdTB.Text)
-                    s.WriteLine(VsdTB.Text)
-                    s.WriteLine(BaseConfTB.Text)
-                    s.WriteLine(HConfTB.Text)
-                    s.WriteLine(RCurvConfinTB.Text)
-                    s.WriteLine(CopTB.Text)
-                    s.WriteLine(DiamTB.Text)
-                    s.WriteLine(fcmTB.Text)
-                    s.WriteLine(AreaArmSupTB.Text)
-                    s.WriteLine(AreaArmInfTB.Text)
-                    s.WriteLine(AStaffeTB.Text)
-                    s.WriteLine(alphaTB.Text)
-                    s.WriteLine(sTB.Text)
-                    s.WriteLine(fymTB.Text)
-                    s.WriteLine(EsTB.Text)
-                    s.WriteLine(SelRinfFlessione.CheckState)
-                    s.WriteLine(SelRinfTaglio.CheckState)
-                    s.WriteLine(SelRinfConfin.CheckState)
+                        s.WriteLine(LvLConCB.SelectedItem)
+                        s.WriteLine(GeomSezCB.SelectedItem)
+                        s.WriteLine(NsdTB.Text)
+                        s.WriteLine(MsdTB.Text)
+                        s.WriteLine(VsdTB.Text)
+                        s.WriteLine(BaseConfTB.Text)
+                        s.WriteLine(HConfTB.Text)
+                        s.WriteLine(RCurvConfinTB.Text)
+                        s.WriteLine(CopTB.Text)
+                        s.WriteLine(DiamTB.Text)
+                        s.WriteLine(fcmTB.Text)
+                        s.WriteLine(AreaArmSupTB.Text)
+                        s.WriteLine(AreaArmInfTB.Text)
+                        s.WriteLine(AStaffeTB.Text)
+                        s.WriteLine(alphaTB.Text)
+                        s.WriteLine(sTB.Text)
+                        s.WriteLine(fymTB.Text)
+                        s.WriteLine(EsTB.Text)
+                        s.WriteLine(SelRinfFlessione.CheckState)
+                        s.WriteLine(SelRinfTaglio.CheckState)
+                        s.WriteLine(SelRinfConfin.CheckState)
 
-                    ' An unticked reinforcement writes no lines at all, not empty ones. Block
-                    ' sizes are 7 lines for flexure, 12 for shear and 9 for confinement.
-                    If SelRinfFlessione.Checked = True Then
+                        ' An unticked reinforcement writes no lines at all, not empty ones. Block
+                        ' sizes are 7 lines for flexure, 12 for shear and 9 for confinement.
+                        If SelRinfFlessione.Checked = True Then
 
-                        s.WriteLine(RinforzoFlessione.TipRinfCB.SelectedItem)
-                        s.WriteLine(RinforzoFlessione.MatRinfCB.SelectedItem)
-                        s.WriteLine(RinforzoFlessione.ProdCB.SelectedItem)
-                        s.WriteLine(RinforzoFlessione.EsposCB.SelectedItem)
-                        s.WriteLine(RinforzoFlessione.bfTB.Text)
-                        s.WriteLine(RinforzoFlessione.nsTB.Text)
-                        s.WriteLine(RinforzoFlessione.lbTB.Text)
+                            s.WriteLine(RinforzoFlessione.TipRinfCB.SelectedItem)
+                            s.WriteLine(RinforzoFlessione.MatRinfCB.SelectedItem)
+                            s.WriteLine(RinforzoFlessione.ProdCB.SelectedItem)
+                            s.WriteLine(RinforzoFlessione.EsposCB.SelectedItem)
+                            s.WriteLine(RinforzoFlessione.bfTB.Text)
+                            s.WriteLine(RinforzoFlessione.nsTB.Text)
+                            s.WriteLine(RinforzoFlessione.lbTB.Text)
 
-                    End If
-
-
-                    If SelRinfTaglio.Checked = True Then
+                        End If
 
 
-                        s.WriteLine(RinforzoTaglio.TipRinfCB.SelectedItem)
-                        s.WriteLine(RinforzoTaglio.MatRinfCB.SelectedItem)
-                        s.WriteLine(RinforzoTaglio.ProdCB.SelectedItem)
-                        s.WriteLine(RinforzoTaglio.EsposCB.SelectedItem)
-                        s.WriteLine(RinforzoTaglio.DisposCB.SelectedItem)
-                        s.WriteLine(RinforzoTaglio.Dispos2CB.SelectedItem)
-                        s.WriteLine(RinforzoTaglio.bfTB.Text)
-                        s.WriteLine(RinforzoTaglio.nsTB.Text)
-                        s.WriteLine(RinforzoTaglio.lbTB.Text)
-                        s.WriteLine(RinforzoTaglio.betaTB.Text)
-                        s.WriteLine(RinforzoTaglio.hwTBB.Text)
-                        s.WriteLine(RinforzoTaglio.PassoTB.Text)
-
-                    End If
-
-                    If SelRinfConfin.Checked = True Then
-
-                        s.WriteLine(RinforzoConfinamento.TipRinfCB.SelectedItem)
-                        s.WriteLine(RinforzoConfinamento.MatRinfCB.SelectedItem)
-                        s.WriteLine(RinforzoConfinamento.ProdCB.SelectedItem)
-                        s.WriteLine(RinforzoConfinamento.EsposCB.SelectedItem)
-                        s.WriteLine(RinforzoConfinamento.DisposCB.SelectedItem)
-                        s.WriteLine(RinforzoConfinamento.bfTB.Text)
-                        s.WriteLine(RinforzoConfinamento.nsTB.Text)
-                        s.WriteLine(RinforzoConfinamento.PassoTB.Text)
-                        s.WriteLine(RinforzoConfinamento.IncTB.Text)
-
-                    End If
+                        If SelRinfTaglio.Checked = True Then
 
 
-                    ' Written last so the loader can find it with UBound, whatever blocks come
-                    ' before it.
-                    s.WriteLine(AslTB.Text)
+                            s.WriteLine(RinforzoTaglio.TipRinfCB.SelectedItem)
+                            s.WriteLine(RinforzoTaglio.MatRinfCB.SelectedItem)
+                            s.WriteLine(RinforzoTaglio.ProdCB.SelectedItem)
+                            s.WriteLine(RinforzoTaglio.EsposCB.SelectedItem)
+                            s.WriteLine(RinforzoTaglio.DisposCB.SelectedItem)
+                            s.WriteLine(RinforzoTaglio.Dispos2CB.SelectedItem)
+                            s.WriteLine(RinforzoTaglio.bfTB.Text)
+                            s.WriteLine(RinforzoTaglio.nsTB.Text)
+                            s.WriteLine(RinforzoTaglio.lbTB.Text)
+                            s.WriteLine(RinforzoTaglio.betaTB.Text)
+                            s.WriteLine(RinforzoTaglio.hwTBB.Text)
+                            s.WriteLine(RinforzoTaglio.PassoTB.Text)
 
-                    s.Close()
+                        End If
+
+                        If SelRinfConfin.Checked = True Then
+
+                            s.WriteLine(RinforzoConfinamento.TipRinfCB.SelectedItem)
+                            s.WriteLine(RinforzoConfinamento.MatRinfCB.SelectedItem)
+                            s.WriteLine(RinforzoConfinamento.ProdCB.SelectedItem)
+                            s.WriteLine(RinforzoConfinamento.EsposCB.SelectedItem)
+                            s.WriteLine(RinforzoConfinamento.DisposCB.SelectedItem)
+                            s.WriteLine(RinforzoConfinamento.bfTB.Text)
+                            s.WriteLine(RinforzoConfinamento.nsTB.Text)
+                            s.WriteLine(RinforzoConfinamento.PassoTB.Text)
+                            s.WriteLine(RinforzoConfinamento.IncTB.Text)
+
+                        End If
+
+
+                        ' Written last so the loader can find it with UBound, whatever blocks come
+                        ' before it.
+                        s.WriteLine(AslTB.Text)
+
+                    Finally
+                        s.Close()
+                    End Try
 
                 End If
             End If
@@ -123,10 +126,6 @@ Partial Public Class RinforzoPilastro
     Private Sub ApriToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ApriToolStripMenuItem.Click
         Try
 
-            ' The New command runs first, so that reinforcements left out of the file do not keep
-            ' values from the previous column.
-            NuovoToolStripMenuItem.PerformClick()
-
             If Not System.IO.Directory.Exists(My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Minoza\Velvodor Concrete\Salvataggi") Then
                 System.IO.Directory.CreateDirectory(My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Minoza\Velvodor Concrete\Salvataggi")
             End If
@@ -138,18 +137,25 @@ Partial Public Class RinforzoPilastro
             If MyOpenFileDialog.ShowDialog = DialogResult.OK Then
                 If Not MyOpenFileDialog.FileName = "" Then ' se il file non è "" allora...
 
+                    ' The New command runs first, so that reinforcements left out of the file do not
+                    ' keep values from the previous column.
+                    NuovoToolStripMenuItem.PerformClick()
+
                     Dim percorsoFile As String = System.IO.Path.GetFullPath(MyOpenFileDialog.FileName)
                     Dim f As StreamReader ' file di testo aperto in lettura
                     f = New StreamReader(percorsoFile)
-                    ' Reads every line into matAppoggio, which grows by one element per line. If
-                    ' the file is empty, matAppoggio stays Nothing.
-                    While f.Peek <> -1 ' f.Peek restituisce -1 se non ci sono più caratteri da leggere
-                        stringaAppoggio = f.ReadLine()   ' legge la linea successiva del file
-                        ReDim Preserve matAppoggio(i)
-                        matAppoggio(i) = stringaAppoggio
-                        i += 1
-                    End While
-                    f.Close() ' chiudo il file
+                    Try
+                        ' Reads every line into matAppoggio, which grows by one element per line. If
+                        ' the file is empty, matAppoggio stays Nothing.
+                        While f.Peek <> -1 ' f.Peek restituisce -1 se non ci sono più caratteri da leggere
+                            stringaAppoggio = f.ReadLine()   ' legge la linea successiva del file
+                            ReDim Preserve matAppoggio(i)
+                            matAppoggio(i) = stringaAppoggio
+                            i += 1
+                        End While
+                    Finally
+                        f.Close() ' chiudo il file
+                    End Try
 
 
                     ' On an empty file, UBound of Nothing throws here. The catch at the end then
