@@ -53,7 +53,7 @@ Partial Public Class RinforzoSolaio
         sigmas2 = CDbl(Math.Min(Sfyd_Global, eps2 * SEs_Global))
 
 
-        If xn < Shs_Global * 10 Then
+        If 0.8 * xn < Shs_Global * 10 Then
             'SLU flessione valido per armatura compressa  <= 0.45Xc/d===> verificato da delta <1.5
             fsa = CDbl(0.8 * xn * Sbs_Local * Fcd - SAs1_Global * sigmas1 + SAs2_Global * sigmas2 - afrp * sigmaf)
 
@@ -125,10 +125,10 @@ Partial Public Class RinforzoSolaio
         Fcd = Sfcd_Global
         sigmaf = Math.Min(SFffk_Global, epsf * SFEf_Global)
         sigmas1 = Math.Min(Sfyd_Global, eps1 * SEs_Global)
-        ' Math.Abs keeps this stress positive even when xn < c and eps2 is negative.
-        sigmas2 = Math.Min(Sfyd_Global, Math.Abs(eps2 * SEs_Global))
+        ' The stress keeps the sign of eps2, so it turns tensile when xn < c, limited to Sfyd_Global either way.
+        sigmas2 = Math.Max(-Sfyd_Global, Math.Min(Sfyd_Global, eps2 * SEs_Global))
 
-        ' Unlike f, the flange test here uses the stress block depth 0.8 * xn rather than xn.
+        ' As in f, the flange test here uses the stress block depth 0.8 * xn rather than xn.
         If 0.8 * xn < Shs_Global * 10 Then
             ''SLU flessione valido per armatura compressa  <= 0.45Xc/d===> verificato da delta <1.5
             fsa = CDbl(0.8 * xn * Sbs_Local * Fcd - (SAs1_Global * sigmas1) + SAs2_Global * sigmas2 - afrp * sigmaf)
@@ -263,7 +263,10 @@ Partial Public Class RinforzoSolaio
                 Gk2TB.Text = Replace(Gk2TB.Text, ".", ",")
                 QkTB.Text = Replace(QkTB.Text, ".", ",")
                 ' Example: Gk1 = 3, Gk2 = 2, Qk = 2 gives 3.9 + 3 + 3 = 9,90.
-                QSLUTB.Text = ((Convert.ToDouble(Gk1TB.Text) * 1.3) + (Convert.ToDouble(Gk2TB.Text) * 1.5) + (Convert.ToDouble(QkTB.Text) * 1.5)).ToString("N2")
+                Try
+                    QSLUTB.Text = ((Convert.ToDouble(Gk1TB.Text) * 1.3) + (Convert.ToDouble(Gk2TB.Text) * 1.5) + (Convert.ToDouble(QkTB.Text) * 1.5)).ToString("N2")
+                Catch ex As Exception
+                End Try
             End If
         End If
 
@@ -282,7 +285,10 @@ Partial Public Class RinforzoSolaio
                 Gk1TB.Text = Replace(Gk1TB.Text, ".", ",")
                 Gk2TB.Text = Replace(Gk2TB.Text, ".", ",")
                 QkTB.Text = Replace(QkTB.Text, ".", ",")
-                QSLUTB.Text = ((Convert.ToDouble(Gk1TB.Text) * 1.3) + (Convert.ToDouble(Gk2TB.Text) * 1.5) + (Convert.ToDouble(QkTB.Text) * 1.5)).ToString("N2")
+                Try
+                    QSLUTB.Text = ((Convert.ToDouble(Gk1TB.Text) * 1.3) + (Convert.ToDouble(Gk2TB.Text) * 1.5) + (Convert.ToDouble(QkTB.Text) * 1.5)).ToString("N2")
+                Catch ex As Exception
+                End Try
             End If
         End If
 
@@ -299,7 +305,10 @@ Partial Public Class RinforzoSolaio
                 Gk1TB.Text = Replace(Gk1TB.Text, ".", ",")
                 Gk2TB.Text = Replace(Gk2TB.Text, ".", ",")
                 QkTB.Text = Replace(QkTB.Text, ".", ",")
-                QSLUTB.Text = ((Convert.ToDouble(Gk1TB.Text) * 1.3) + (Convert.ToDouble(Gk2TB.Text) * 1.5) + (Convert.ToDouble(QkTB.Text) * 1.5)).ToString("N2")
+                Try
+                    QSLUTB.Text = ((Convert.ToDouble(Gk1TB.Text) * 1.3) + (Convert.ToDouble(Gk2TB.Text) * 1.5) + (Convert.ToDouble(QkTB.Text) * 1.5)).ToString("N2")
+                Catch ex As Exception
+                End Try
             End If
         Else
             ' Always true here, since this is the Else of the same test.
@@ -317,7 +326,9 @@ Partial Public Class RinforzoSolaio
     Private Sub fcmTB_TextChanged(sender As Object, e As EventArgs) Handles fcmTB.TextChanged
         Try
             ' Aggiorna ftmTB
+            Dim pos As Integer = fcmTB.SelectionStart
             fcmTB.Text = Replace(fcmTB.Text, ".", ",")
+            fcmTB.SelectionStart = pos
             Dim fcm As Double = Convert.ToDouble(fcmTB.Text)
             ' Example: fcm = 30 gives 0.3 * 9.655 = 2,90.
             Dim ftm As Double = 0.3 * Math.Pow(fcm, 2 / 3)
