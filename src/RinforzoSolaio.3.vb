@@ -44,6 +44,9 @@ Partial Public Class RinforzoSolaio
                 Sfyd_Global = fydValore
             End If
         Catch ex As Exception
+            MessageBoxEx.EnableGlass = False
+            MessageBoxEx.ButtonsDividerVisible = False
+            MessageBoxEx.Show("Verificare i dati immessi e controllare le unità di misura", "ATTENZIONE")
 
         End Try
         FattConfTB.Text = FC.ToString("N2")
@@ -58,7 +61,9 @@ Partial Public Class RinforzoSolaio
         Try
             ' Writing Text back re-enters this handler. On that pass no dot is left, so the text
             ' stays as it is.
+            Dim pos As Integer = fymTB.SelectionStart
             fymTB.Text = Replace(fymTB.Text, ".", ",")
+            fymTB.SelectionStart = pos
             Dim fykValore As Double = Convert.ToDouble(fymTB.Text)
             Dim fydValore As Double = fykValore / FC
             fydTB.Text = fydValore.ToString("N2")
@@ -80,7 +85,7 @@ Partial Public Class RinforzoSolaio
             BTravettoTB.Text = Replace(BTravettoTB.Text, ".", ",")
             Sbt_Global = Convert.ToDouble(BTravettoTB.Text)
         Catch ex As Exception
-
+            BTravettoTB.Text = ""
         End Try
     End Sub
 
@@ -92,7 +97,7 @@ Partial Public Class RinforzoSolaio
             ' decimals.
             Sfctm_Global = Convert.ToDouble(ftmTB.Text)
         Catch ex As Exception
-
+            fcmTB.Text = ""
         End Try
     End Sub
 
@@ -224,7 +229,7 @@ Partial Public Class RinforzoSolaio
                 Dim f2A, f2B, x2A, x2B As Double
                 Dim iter1 As Double = 0
                 ' The search runs only if f changes sign between 0 and Happ - 1. Otherwise iter1
-                ' stays 0 and the verdict below is still shown.
+                ' is set to 10001 and no verdict is shown.
                 If fA * fB < 0 Then
                     Do
                         ' Secant step with bA kept fixed: the new bB is where the line through
@@ -238,6 +243,8 @@ Partial Public Class RinforzoSolaio
                             Exit Do
                         End If
                     Loop Until Math.Abs(fB) <= 0.05
+                Else
+                    iter1 = 10001
                 End If
                 x2A = 0.1
                 x2B = Happ
@@ -298,6 +305,9 @@ Partial Public Class RinforzoSolaio
                 Next
             End If
         Catch ex As Exception
+            MessageBoxEx.EnableGlass = False
+            MessageBoxEx.ButtonsDividerVisible = False
+            MessageBoxEx.Show("Verificare i dati immessi e controllare le unità di misura", "ATTENZIONE")
 
         End Try
     End Sub
@@ -307,7 +317,7 @@ Partial Public Class RinforzoSolaio
             HTravettoTB.Text = Replace(HTravettoTB.Text, ".", ",")
             Sht_Global = Convert.ToDouble(HTravettoTB.Text)
         Catch ex As Exception
-
+            HTravettoTB.Text = ""
         End Try
     End Sub
 
@@ -316,7 +326,7 @@ Partial Public Class RinforzoSolaio
             HsolettaTB.Text = Replace(HsolettaTB.Text, ".", ",")
             Shs_Global = Convert.ToDouble(HsolettaTB.Text)
         Catch ex As Exception
-
+            HsolettaTB.Text = ""
         End Try
     End Sub
 
@@ -325,7 +335,7 @@ Partial Public Class RinforzoSolaio
             LsolaioTB.Text = Replace(LsolaioTB.Text, ".", ",")
             Sl_Global = Convert.ToDouble(LsolaioTB.Text)
         Catch ex As Exception
-
+            LsolaioTB.Text = ""
         End Try
     End Sub
 
@@ -334,7 +344,7 @@ Partial Public Class RinforzoSolaio
             AreaArmSUPTB.Text = Replace(AreaArmSUPTB.Text, ".", ",")
             SAs2_Global = Convert.ToDouble(AreaArmSUPTB.Text)
         Catch ex As Exception
-
+            AreaArmSUPTB.Text = ""
         End Try
     End Sub
 
@@ -343,7 +353,7 @@ Partial Public Class RinforzoSolaio
             AreaArmInfTB.Text = Replace(AreaArmInfTB.Text, ".", ",")
             SAs1_Global = Convert.ToDouble(AreaArmInfTB.Text)
         Catch ex As Exception
-
+            AreaArmInfTB.Text = ""
         End Try
     End Sub
 
@@ -352,13 +362,15 @@ Partial Public Class RinforzoSolaio
             CopriferroTB.Text = Replace(CopriferroTB.Text, ".", ",")
             Scop_Global = Convert.ToDouble(CopriferroTB.Text)
         Catch ex As Exception
-
+            CopriferroTB.Text = ""
         End Try
     End Sub
 
     Private Sub EsTB_TextChanged(sender As Object, e As EventArgs) Handles EsTB.TextChanged
         Try
+            Dim pos As Integer = EsTB.SelectionStart
             EsTB.Text = Replace(EsTB.Text, ".", ",")
+            EsTB.SelectionStart = pos
             SEs_Global = Convert.ToDouble(EsTB.Text)
             DetailsFlessione.Visible = False
             FlessioneLBL.Visible = False
