@@ -53,7 +53,7 @@ Partial Public Class RinforzoSolaio
             ITravettiTB.Text = Replace(ITravettiTB.Text, ".", ",")
             Sbs_Global = Convert.ToDouble(ITravettiTB.Text)
         Catch ex As Exception
-
+            ITravettiTB.Text = ""
         End Try
     End Sub
 
@@ -96,7 +96,7 @@ Partial Public Class RinforzoSolaio
 
     ''' <summary>
     ''' Saving is allowed only when SelRinforzo's caption reads "Modifica". Any exception during the
-    ''' save is dropped without a message.
+    ''' save shows an error message.
     ''' </summary>
     Private Sub SalvaConNomeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SalvaConNomeToolStripMenuItem.Click
         Try
@@ -115,33 +115,33 @@ Partial Public Class RinforzoSolaio
                         ' The file holds one value per line, 25 lines in all. The readers below
                         ' rely on this exact order by index, so a line added or moved here must be
                         ' matched in all three loaders.
-                        Dim objWriter As New System.IO.StreamWriter(Str1)
-                        objWriter.WriteLine(Gk1TB.Text)
-                        objWriter.WriteLine(Gk2TB.Text)
-                        objWriter.WriteLine(QkTB.Text)
-                        objWriter.WriteLine(QSLUTB.Text)
-                        objWriter.WriteLine(AutoQSLU.CheckState)
-                        objWriter.WriteLine(LsolaioTB.Text)
-                        objWriter.WriteLine(HTravettoTB.Text)
-                        objWriter.WriteLine(BTravettoTB.Text)
-                        objWriter.WriteLine(HsolettaTB.Text)
-                        objWriter.WriteLine(ITravettiTB.Text)
-                        objWriter.WriteLine(CopriferroTB.Text)
-                        objWriter.WriteLine(LvLConCB.SelectedItem)
-                        objWriter.WriteLine(fcmTB.Text)
-                        objWriter.WriteLine(AreaArmInfTB.Text)
-                        objWriter.WriteLine(AreaArmSUPTB.Text)
-                        objWriter.WriteLine(fymTB.Text)
-                        objWriter.WriteLine(EsTB.Text)
-                        objWriter.WriteLine(RinforzoFlessione.TipRinfCB.SelectedItem)
-                        objWriter.WriteLine(RinforzoFlessione.MatRinfCB.SelectedItem)
-                        objWriter.WriteLine(RinforzoFlessione.ProdCB.SelectedItem)
-                        objWriter.WriteLine(RinforzoFlessione.EsposCB.SelectedItem)
-                        objWriter.WriteLine(RinforzoFlessione.bfTB.Text)
-                        objWriter.WriteLine(RinforzoFlessione.tfTB.Text)
-                        objWriter.WriteLine(RinforzoFlessione.nsTB.Text)
-                        objWriter.WriteLine(RinforzoFlessione.lbTB.Text)
-                        objWriter.Close()
+                        Using objWriter As New System.IO.StreamWriter(Str1)
+                            objWriter.WriteLine(Gk1TB.Text)
+                            objWriter.WriteLine(Gk2TB.Text)
+                            objWriter.WriteLine(QkTB.Text)
+                            objWriter.WriteLine(QSLUTB.Text)
+                            objWriter.WriteLine(AutoQSLU.CheckState)
+                            objWriter.WriteLine(LsolaioTB.Text)
+                            objWriter.WriteLine(HTravettoTB.Text)
+                            objWriter.WriteLine(BTravettoTB.Text)
+                            objWriter.WriteLine(HsolettaTB.Text)
+                            objWriter.WriteLine(ITravettiTB.Text)
+                            objWriter.WriteLine(CopriferroTB.Text)
+                            objWriter.WriteLine(LvLConCB.SelectedItem)
+                            objWriter.WriteLine(fcmTB.Text)
+                            objWriter.WriteLine(AreaArmInfTB.Text)
+                            objWriter.WriteLine(AreaArmSUPTB.Text)
+                            objWriter.WriteLine(fymTB.Text)
+                            objWriter.WriteLine(EsTB.Text)
+                            objWriter.WriteLine(RinforzoFlessione.TipRinfCB.SelectedItem)
+                            objWriter.WriteLine(RinforzoFlessione.MatRinfCB.SelectedItem)
+                            objWriter.WriteLine(RinforzoFlessione.ProdCB.SelectedItem)
+                            objWriter.WriteLine(RinforzoFlessione.EsposCB.SelectedItem)
+                            objWriter.WriteLine(RinforzoFlessione.bfTB.Text)
+                            objWriter.WriteLine(RinforzoFlessione.tfTB.Text)
+                            objWriter.WriteLine(RinforzoFlessione.nsTB.Text)
+                            objWriter.WriteLine(RinforzoFlessione.lbTB.Text)
+                        End Using
                     End If
                 End If
             Else
@@ -151,6 +151,9 @@ Partial Public Class RinforzoSolaio
                 Exit Sub
             End If
         Catch ex As Exception
+            MessageBoxEx.EnableGlass = False
+            MessageBoxEx.ButtonsDividerVisible = False
+            MessageBoxEx.Show("Impossibile salvare il file.", "ATTENZIONE", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -179,16 +182,16 @@ Partial Public Class RinforzoSolaio
                     RinforzoFlessione.nsTB.Text = "0"
                     RinforzoFlessione.lbTB.Text = "0"
                     RinforzoFlessione.SaveFlessBT.PerformClick()
-                    Dim objReader As New IO.StreamReader(Str1)
-                    ' Lines are collected in file order. For an empty file arr stays Nothing, so
-                    ' UBound throws and the "not valid" message appears.
-                    Do While objReader.Peek() <> -1
-                        strLine = objReader.ReadLine()
-                        ReDim Preserve arr(i)
-                        arr(i) = strLine
-                        i += 1
-                    Loop
-                    objReader.Close()
+                    Using objReader As New IO.StreamReader(Str1)
+                        ' Lines are collected in file order. For an empty file arr stays Nothing, so
+                        ' UBound throws and the "not valid" message appears.
+                        Do While objReader.Peek() <> -1
+                            strLine = objReader.ReadLine()
+                            ReDim Preserve arr(i)
+                            arr(i) = strLine
+                            i += 1
+                        Loop
+                    End Using
                     For i = 0 To UBound(arr)
                         Console.WriteLine(arr(i))
                     Next i
