@@ -33,11 +33,10 @@ Public Class RinforzoTaglio
             Try
 
                 If TipRinfCB.SelectedItem = "Tessuto" Then
-                    bfTB.Text = Replace(bfTB.Text, ".", ",")
-                    Dim tipb = bfTB.Text
+                    Dim tipb = Replace(bfTB.Text, ".", ",")
                     TT_bf = Convert.ToDouble(tipb)
                 ElseIf TipRinfCB.SelectedItem = "Pultruso" Then
-                    Dim tipb = bfTB.Text
+                    Dim tipb = Replace(bfTB.Text, ".", ",")
                     TT_bf = Convert.ToDouble(tipb)
                 End If
 
@@ -141,11 +140,10 @@ Public Class RinforzoTaglio
             Try
 
                 If TipRinfCB.SelectedItem = "Tessuto" Then
-                    bfTB.Text = Replace(bfTB.Text, ".", ",")
-                    Dim tipb = bfTB.Text
+                    Dim tipb = Replace(bfTB.Text, ".", ",")
                     P_bf = Convert.ToDouble(tipb)
                 ElseIf TipRinfCB.SelectedItem = "Pultruso" Then
-                    Dim tipb = bfTB.Text
+                    Dim tipb = Replace(bfTB.Text, ".", ",")
                     P_bf = Convert.ToDouble(tipb)
                 End If
 
@@ -252,7 +250,7 @@ Public Class RinforzoTaglio
                 ' product is selected.
                 If MatRinfCB.SelectedItem = "Carbonio" Then
                     ProdCB.SelectedItem = ProdCB.Items(1)
-                ElseIf MatRinfCB.SelectedItem = "Aramide" Then
+                ElseIf MatRinfCB.SelectedItem = "Aramide" OrElse MatRinfCB.SelectedItem = "Vetro" Then
                     ProdCB.SelectedItem = ProdCB.Items(0)
                 End If
 
@@ -578,7 +576,7 @@ Public Class RinforzoTaglio
                             TTadU_Global = False
                         End If
 
-                        If EsposCB.Text = "NO" Then
+                        If ProtettiviCB.Text = "NO" Then
                             TTEspNO_Global = True
                         Else
                             TTEspNO_Global = False
@@ -677,7 +675,7 @@ Public Class RinforzoTaglio
                         TTadU_Global = False
                     End If
 
-                    If EsposCB.Text = "NO" Then
+                    If ProtettiviCB.Text = "NO" Then
                         TTEspNO_Global = True
                     Else
                         TTEspNO_Global = False
@@ -762,7 +760,7 @@ Public Class RinforzoTaglio
                             PTadU_Global = False
                         End If
 
-                        If EsposCB.Text = "NO" Then
+                        If ProtettiviCB.Text = "NO" Then
                             PTEspNO_Global = True
                         Else
                             PTEspNO_Global = False
@@ -847,7 +845,7 @@ Public Class RinforzoTaglio
                         PTadU_Global = False
                     End If
 
-                    If EsposCB.Text = "NO" Then
+                    If ProtettiviCB.Text = "NO" Then
                         PTEspNO_Global = True
                     Else
                         PTEspNO_Global = False
