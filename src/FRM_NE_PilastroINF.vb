@@ -24,8 +24,8 @@ Public Class FRM_NE_PilastroINF
             If TB_Base.TextLength = 0 And kC = 44 Then
                 kC = 0
             End If
-            ' A second separator is refused once a comma stands after the first character.
-            If kC = 44 And TB_Base.Text.IndexOf(",") > 0 Then
+            ' A second separator is refused wherever the first comma stands.
+            If kC = 44 And TB_Base.Text.IndexOf(",") >= 0 Then
                 kC = 0
             End If
             ' Code 0 is written back for refused keys, so no character is inserted.
@@ -52,7 +52,7 @@ Public Class FRM_NE_PilastroINF
             If TB_Altezza.TextLength = 0 And kC = 44 Then
                 kC = 0
             End If
-            If kC = 44 And TB_Altezza.Text.IndexOf(",") > 0 Then
+            If kC = 44 And TB_Altezza.Text.IndexOf(",") >= 0 Then
                 kC = 0
             End If
             e.KeyChar = Chr(kC)
@@ -79,7 +79,7 @@ Public Class FRM_NE_PilastroINF
             If TB_Copriferro.TextLength = 0 And kC = 44 Then
                 kC = 0
             End If
-            If kC = 44 And TB_Copriferro.Text.IndexOf(",") > 0 Then
+            If kC = 44 And TB_Copriferro.Text.IndexOf(",") >= 0 Then
                 kC = 0
             End If
             e.KeyChar = Chr(kC)
@@ -106,7 +106,7 @@ Public Class FRM_NE_PilastroINF
             If TB_rc.TextLength = 0 And kC = 44 Then
                 kC = 0
             End If
-            If kC = 44 And TB_rc.Text.IndexOf(",") > 0 Then
+            If kC = 44 And TB_rc.Text.IndexOf(",") >= 0 Then
                 kC = 0
             End If
             e.KeyChar = Chr(kC)
@@ -133,7 +133,7 @@ Public Class FRM_NE_PilastroINF
             If TB_As2.TextLength = 0 And kC = 44 Then
                 kC = 0
             End If
-            If kC = 44 And TB_As2.Text.IndexOf(",") > 0 Then
+            If kC = 44 And TB_As2.Text.IndexOf(",") >= 0 Then
                 kC = 0
             End If
             e.KeyChar = Chr(kC)
@@ -160,7 +160,7 @@ Public Class FRM_NE_PilastroINF
             If TB_As1.TextLength = 0 And kC = 44 Then
                 kC = 0
             End If
-            If kC = 44 And TB_As1.Text.IndexOf(",") > 0 Then
+            If kC = 44 And TB_As1.Text.IndexOf(",") >= 0 Then
                 kC = 0
             End If
             e.KeyChar = Chr(kC)
@@ -187,7 +187,7 @@ Public Class FRM_NE_PilastroINF
             If TB_Ast.TextLength = 0 And kC = 44 Then
                 kC = 0
             End If
-            If kC = 44 And TB_Ast.Text.IndexOf(",") > 0 Then
+            If kC = 44 And TB_Ast.Text.IndexOf(",") >= 0 Then
                 kC = 0
             End If
             e.KeyChar = Chr(kC)
@@ -214,7 +214,7 @@ Public Class FRM_NE_PilastroINF
             If TB_alpha.TextLength = 0 And kC = 44 Then
                 kC = 0
             End If
-            If kC = 44 And TB_alpha.Text.IndexOf(",") > 0 Then
+            If kC = 44 And TB_alpha.Text.IndexOf(",") >= 0 Then
                 kC = 0
             End If
             e.KeyChar = Chr(kC)
@@ -241,7 +241,7 @@ Public Class FRM_NE_PilastroINF
             If TB_Sst.TextLength = 0 And kC = 44 Then
                 kC = 0
             End If
-            If kC = 44 And TB_Sst.Text.IndexOf(",") > 0 Then
+            If kC = 44 And TB_Sst.Text.IndexOf(",") >= 0 Then
                 kC = 0
             End If
             e.KeyChar = Chr(kC)
@@ -253,7 +253,7 @@ Public Class FRM_NE_PilastroINF
         Try
             NE_G_PI_B = Convert.ToDouble(TB_Base.Text)
         Catch ex As Exception
-
+            TB_Base.Text = ""
         End Try
     End Sub
 
@@ -262,7 +262,7 @@ Public Class FRM_NE_PilastroINF
             ' Empty text leaves NE_G_PI_H unchanged.
             NE_G_PI_H = Convert.ToDouble(TB_Altezza.Text)
         Catch ex As Exception
-
+            TB_Altezza.Text = ""
         End Try
     End Sub
 
@@ -271,7 +271,7 @@ Public Class FRM_NE_PilastroINF
             ' Empty text leaves NE_G_PI_c unchanged.
             NE_G_PI_c = Convert.ToDouble(TB_Copriferro.Text)
         Catch ex As Exception
-
+            TB_Copriferro.Text = ""
         End Try
     End Sub
 
@@ -280,7 +280,7 @@ Public Class FRM_NE_PilastroINF
             ' Empty text leaves NE_G_PI_rc unchanged.
             NE_G_PI_rc = Convert.ToDouble(TB_rc.Text)
         Catch ex As Exception
-
+            TB_rc.Text = ""
         End Try
     End Sub
 
@@ -290,7 +290,7 @@ Public Class FRM_NE_PilastroINF
             ' Empty text leaves NE_G_PI_As1 unchanged.
             NE_G_PI_As1 = Convert.ToDouble(TB_As1.Text)
         Catch ex As Exception
-
+            TB_As1.Text = ""
         End Try
     End Sub
 
@@ -299,7 +299,7 @@ Public Class FRM_NE_PilastroINF
             ' Empty text leaves NE_G_PI_As2 unchanged.
             NE_G_PI_As2 = Convert.ToDouble(TB_As2.Text)
         Catch ex As Exception
-
+            TB_As2.Text = ""
         End Try
     End Sub
 
@@ -308,7 +308,7 @@ Public Class FRM_NE_PilastroINF
             ' Empty text leaves NE_G_PI_Ast unchanged.
             NE_G_PI_Ast = Convert.ToDouble(TB_Ast.Text)
         Catch ex As Exception
-
+            TB_Ast.Text = ""
         End Try
     End Sub
 
@@ -317,7 +317,7 @@ Public Class FRM_NE_PilastroINF
             ' Empty text leaves NE_G_PI_alpha unchanged.
             NE_G_PI_alpha = Convert.ToDouble(TB_alpha.Text)
         Catch ex As Exception
-
+            TB_alpha.Text = ""
         End Try
     End Sub
 
@@ -326,7 +326,7 @@ Public Class FRM_NE_PilastroINF
             ' Empty text leaves NE_G_PI_Sst unchanged.
             NE_G_PI_Sst = Convert.ToDouble(TB_Sst.Text)
         Catch ex As Exception
-
+            TB_Sst.Text = ""
         End Try
     End Sub
 
@@ -334,7 +334,7 @@ Public Class FRM_NE_PilastroINF
         Try
             ' Only the boxes in this array are focused and checked on save. Its items are typed as
             ' Object, so Focus and Text are resolved late, at run time.
-            Dim list As Array = {TB_Base, TB_Altezza, TB_Copriferro, TB_rc, TB_As1, TB_As2, TB_Ast, TB_alpha, TB_Sst, TB_Nsd}
+            Dim list As Array = {TB_Base, TB_Altezza, TB_Copriferro, TB_rc, TB_As1, TB_As2, TB_Ast, TB_alpha, TB_Sst, TB_Nsd, TB_Lunghezza}
             Dim counter As Int32
             For i As Integer = 0 To UBound(list)
                 ' Moving focus to each box in turn raises Validated on the box that held it
@@ -342,13 +342,13 @@ Public Class FRM_NE_PilastroINF
                 list(i).focus()
                 If String.IsNullOrEmpty(list(i).Text) Then
                     ' An empty box counts minus one and a filled one plus one, so only a full list
-                    ' reaches ten; with one empty box the total is 9 - 1 = 8.
+                    ' reaches eleven; with one empty box the total is 10 - 1 = 9.
                     counter -= 1
                 Else
                     counter += 1
                 End If
             Next
-            ' UBound is 9 for ten boxes, hence the + 1.
+            ' UBound is 10 for eleven boxes, hence the + 1.
             If counter = UBound(list) + 1 Then
                 ' Hide leaves the form and its texts in place rather than disposing them.
                 Me.Hide()
@@ -393,7 +393,7 @@ Public Class FRM_NE_PilastroINF
             If TB_Nsd.TextLength = 0 And kC = 44 Then
                 kC = 0
             End If
-            If kC = 44 And TB_Nsd.Text.IndexOf(",") > 0 Then
+            If kC = 44 And TB_Nsd.Text.IndexOf(",") >= 0 Then
                 kC = 0
             End If
             e.KeyChar = Chr(kC)
@@ -406,7 +406,7 @@ Public Class FRM_NE_PilastroINF
             ' Empty text leaves NE_G_PI_Nsd unchanged.
             NE_G_PI_Nsd = Convert.ToDouble(TB_Nsd.Text)
         Catch ex As Exception
-
+            TB_Nsd.Text = ""
         End Try
     End Sub
 
@@ -415,7 +415,7 @@ Public Class FRM_NE_PilastroINF
             ' Empty text leaves NE_G_PI_L unchanged.
             NE_G_PI_L = Convert.ToDouble(TB_Lunghezza.Text)
         Catch ex As Exception
-
+            TB_Lunghezza.Text = ""
         End Try
     End Sub
 
@@ -437,7 +437,7 @@ Public Class FRM_NE_PilastroINF
             If TB_Lunghezza.TextLength = 0 And kC = 44 Then
                 kC = 0
             End If
-            If kC = 44 And TB_Lunghezza.Text.IndexOf(",") > 0 Then
+            If kC = 44 And TB_Lunghezza.Text.IndexOf(",") >= 0 Then
                 kC = 0
             End If
             e.KeyChar = Chr(kC)
