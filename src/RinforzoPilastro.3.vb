@@ -9,6 +9,7 @@ Partial Public Class RinforzoPilastro
             NsdTB.Text = Replace(NsdTB.Text, ".", ",")
             VariabiliGlobali.PNsd_Global = Convert.ToDouble(NsdTB.Text)
         Catch ex As Exception
+            NsdTB.Text = ""
         End Try
     End Sub
 
@@ -17,6 +18,7 @@ Partial Public Class RinforzoPilastro
             MsdTB.Text = Replace(MsdTB.Text, ".", ",")
             VariabiliGlobali.PMsd_Global = Convert.ToDouble(MsdTB.Text)
         Catch ex As Exception
+            MsdTB.Text = ""
         End Try
     End Sub
 
@@ -25,6 +27,7 @@ Partial Public Class RinforzoPilastro
             VsdTB.Text = Replace(VsdTB.Text, ".", ",")
             VariabiliGlobali.PVsd_Global = Convert.ToDouble(VsdTB.Text)
         Catch ex As Exception
+            VsdTB.Text = ""
         End Try
     End Sub
 
@@ -33,6 +36,7 @@ Partial Public Class RinforzoPilastro
             CopTB.Text = Replace(CopTB.Text, ".", ",")
             VariabiliGlobali.PCop_Global = Convert.ToDouble(CopTB.Text)
         Catch ex As Exception
+            CopTB.Text = ""
         End Try
     End Sub
 
@@ -44,6 +48,7 @@ Partial Public Class RinforzoPilastro
             ' always follows the latest typed fcm.
             VariabiliGlobali.Pfctm_Global = Convert.ToDouble(ftmTB.Text)
         Catch ex As Exception
+            fcmTB.Text = ""
         End Try
     End Sub
 
@@ -390,6 +395,7 @@ Partial Public Class RinforzoPilastro
             AreaArmSupTB.Text = Replace(AreaArmSupTB.Text, ".", ",")
             VariabiliGlobali.PAs2_Global = Convert.ToDouble(AreaArmSupTB.Text)
         Catch ex As Exception
+            AreaArmSupTB.Text = ""
         End Try
     End Sub
 
@@ -398,6 +404,7 @@ Partial Public Class RinforzoPilastro
             AreaArmInfTB.Text = Replace(AreaArmInfTB.Text, ".", ",")
             VariabiliGlobali.PAs1_Global = Convert.ToDouble(AreaArmInfTB.Text)
         Catch ex As Exception
+            AreaArmInfTB.Text = ""
         End Try
     End Sub
 
@@ -415,6 +422,7 @@ Partial Public Class RinforzoPilastro
             AStaffeTB.Text = Replace(AStaffeTB.Text, ".", ",")
             VariabiliGlobali.PTAs_Global = CDbl(AStaffeTB.Text)
         Catch ex As Exception
+            AStaffeTB.Text = ""
         End Try
     End Sub
 
@@ -432,6 +440,7 @@ Partial Public Class RinforzoPilastro
             alphaTB.Text = Replace(alphaTB.Text, ".", ",")
             VariabiliGlobali.PTalpha_Global = Convert.ToDouble(alphaTB.Text)
         Catch ex As Exception
+            alphaTB.Text = ""
         End Try
     End Sub
 
@@ -449,6 +458,7 @@ Partial Public Class RinforzoPilastro
             sTB.Text = Replace(sTB.Text, ".", ",")
             VariabiliGlobali.PTs_Global = Convert.ToDouble(sTB.Text)
         Catch ex As Exception
+            sTB.Text = ""
         End Try
     End Sub
 

@@ -131,6 +131,7 @@ Partial Public Class RinforzoTrave
             LtraveTB.Text = Replace(LtraveTB.Text, ".", ",")
             Tl_Global = Convert.ToDouble(LtraveTB.Text)
         Catch ex As Exception
+            LtraveTB.Text = ""
         End Try
     End Sub
 
@@ -141,6 +142,7 @@ Partial Public Class RinforzoTrave
             ' kb depends on the width of the FRP over the base.
             AggiornaAncoraggi()
         Catch ex As Exception
+            BaseTB.Text = ""
         End Try
     End Sub
 
@@ -149,6 +151,7 @@ Partial Public Class RinforzoTrave
             AltezzaTB.Text = Replace(AltezzaTB.Text, ".", ",")
             Th_Global = Convert.ToDouble(AltezzaTB.Text)
         Catch ex As Exception
+            AltezzaTB.Text = ""
         End Try
     End Sub
 
@@ -157,6 +160,7 @@ Partial Public Class RinforzoTrave
             CopriferroTB.Text = Replace(CopriferroTB.Text, ".", ",")
             Tcop_Global = Convert.ToDouble(CopriferroTB.Text)
         Catch ex As Exception
+            CopriferroTB.Text = ""
         End Try
     End Sub
 
@@ -212,6 +216,7 @@ Partial Public Class RinforzoTrave
             Tfctm_Global = Convert.ToDouble(ftmTB.Text)
             AggiornaAncoraggi()
         Catch ex As Exception
+            fcmTB.Text = ""
         End Try
     End Sub
 
@@ -239,6 +244,7 @@ Partial Public Class RinforzoTrave
             AreaArmSUPTB.Text = Replace(AreaArmSUPTB.Text, ".", ",")
             TAs2_Global = Convert.ToDouble(AreaArmSUPTB.Text)
         Catch ex As Exception
+            AreaArmSUPTB.Text = ""
         End Try
     End Sub
 
@@ -247,6 +253,7 @@ Partial Public Class RinforzoTrave
             AreaArmInfTB.Text = Replace(AreaArmInfTB.Text, ".", ",")
             TAs1_Global = Convert.ToDouble(AreaArmInfTB.Text)
         Catch ex As Exception
+            AreaArmInfTB.Text = ""
         End Try
     End Sub
 
@@ -255,6 +262,7 @@ Partial Public Class RinforzoTrave
             AStaffeTB.Text = Replace(AStaffeTB.Text, ".", ",")
             TTAs_Global = Convert.ToDouble(AStaffeTB.Text)
         Catch ex As Exception
+            AStaffeTB.Text = ""
         End Try
     End Sub
 
@@ -263,6 +271,7 @@ Partial Public Class RinforzoTrave
             alphaTB.Text = Replace(alphaTB.Text, ".", ",")
             TTalpha_Global = Convert.ToDouble(alphaTB.Text)
         Catch ex As Exception
+            alphaTB.Text = ""
         End Try
     End Sub
 
@@ -271,6 +280,7 @@ Partial Public Class RinforzoTrave
             SStaffeTB.Text = Replace(SStaffeTB.Text, ".", ",")
             TTs_Global = Convert.ToDouble(SStaffeTB.Text)
         Catch ex As Exception
+            SStaffeTB.Text = ""
         End Try
     End Sub
 
