@@ -112,7 +112,9 @@ Partial Public Class RinforzoPilastro
         Try
             ' Setting Text here raises TextChanged again; on that second pass no dot is left to
             ' replace.
+            Dim pos As Integer = EsTB.SelectionStart
             EsTB.Text = Replace(EsTB.Text, ".", ",")
+            EsTB.SelectionStart = pos
             VariabiliGlobali.PEs_Global = Convert.ToDouble(EsTB.Text)
         Catch ex As Exception
         End Try

@@ -195,7 +195,9 @@ Partial Public Class RinforzoTrave
 
     Private Sub fcmTB_TextChanged(sender As Object, e As EventArgs) Handles fcmTB.TextChanged
         Try
+            Dim pos As Integer = fcmTB.SelectionStart
             fcmTB.Text = Replace(fcmTB.Text, ".", ",")
+            fcmTB.SelectionStart = pos
             Dim fcm As Double = Convert.ToDouble(fcmTB.Text)
             ' fctm = 0,3·fcm^(2/3) and Ecm = 22000·((fcm + 8)/10)^0,3 (NTC 2008 §11.2.10.2,
             ' §11.2.10.3); fcm = 30 gives 2,90 and 32837.
@@ -222,7 +224,9 @@ Partial Public Class RinforzoTrave
 
     Private Sub fymTB_TextChanged(sender As Object, e As EventArgs) Handles fymTB.TextChanged
         Try
+            Dim pos As Integer = fymTB.SelectionStart
             fymTB.Text = Replace(fymTB.Text, ".", ",")
+            fymTB.SelectionStart = pos
             Tfyd_Global = Convert.ToDouble(fymTB.Text) / TFC_Global
             fydTB.Text = Tfyd_Global.ToString("N2")
         Catch ex As Exception
@@ -232,7 +236,9 @@ Partial Public Class RinforzoTrave
 
     Private Sub EsTB_TextChanged(sender As Object, e As EventArgs) Handles EsTB.TextChanged
         Try
+            Dim pos As Integer = EsTB.SelectionStart
             EsTB.Text = Replace(EsTB.Text, ".", ",")
+            EsTB.SelectionStart = pos
             TEs_Global = Convert.ToDouble(EsTB.Text)
         Catch ex As Exception
         End Try
