@@ -33,7 +33,7 @@ Public Class RinforzoNodo
                     ElseIf oTamponaturaI = True Then
                         ProdCB.SelectedItem = ProdCB.Items(1)
                     End If
-                ElseIf MatRinfCB.SelectedItem = "Aramide" Then
+                ElseIf MatRinfCB.SelectedItem = "Aramide" OrElse MatRinfCB.SelectedItem = "Vetro" Then
                     ProdCB.SelectedItem = ProdCB.Items(0)
                 End If
 
