@@ -17,31 +17,31 @@ Partial Public Class FRM_NodoInterno
                 .InitialDirectory = CartellaSalvataggi()
             }
             If dlg.ShowDialog = DialogResult.OK AndAlso dlg.FileName <> "" Then
-                Dim s As New StreamWriter(Path.GetFullPath(dlg.FileName))
-                ScriviCaselle(s, LvLConCB, CB_Piano, AzTampCB, TagPannNodoCB)
-                With FRM_NI_Materiali
-                    ScriviCaselle(s, .TB_fcm, .TB_fym, .TB_Es)
-                End With
-                With FRM_NI_Trave
-                    ScriviCaselle(s, .TB_Base, .TB_Altezza, .TB_Copriferro, .TB_rc, .TB_As2, .TB_As1, .TB_Ast, .TB_alpha, .TB_Sst, .CB_CopiaDX,
-                                  .TB_Base2, .TB_Altezza2, .TB_Copriferro2, .TB_rc2, .TB_As22, .TB_As12, .TB_ASt2, .TB_alpha2, .TB_Sst2)
-                End With
-                With FRM_NI_PilastroINF
-                    ScriviCaselle(s, .TB_Lunghezza, .TB_Base, .TB_Altezza, .TB_Copriferro, .TB_rc, .TB_As1, .TB_As2, .TB_Ast, .TB_alpha, .TB_Sst, .TB_Nsd)
-                End With
-                With FRM_NI_PilastroSUP
-                    ScriviCaselle(s, .TB_Lunghezza, .TB_Base, .TB_Altezza, .TB_Copriferro, .TB_rc, .TB_As1, .TB_As2, .TB_Ast, .TB_alpha, .TB_Sst, .TB_Nsd)
-                End With
-                With FRM_NI_Tamponatura
-                    ScriviCaselle(s, .LPannTB, .HPannTB, .SPannTB, .tauTB, .fcMurTB, .EMurTB)
-                End With
-                If AzTampCB.Checked Then
-                    ScriviCaselle(s, RinforzoNodo.TipRinfCB, RinforzoNodo.MatRinfCB, RinforzoNodo.ProdCB, RinforzoNodo.EsposCB, RinforzoNodo.bfTB, RinforzoNodo.nsTB)
-                End If
-                If TagPannNodoCB.Checked Then
-                    ScriviCaselle(s, RinforzoNodo2.TipRinfCB, RinforzoNodo2.MatRinfCB, RinforzoNodo2.ProdCB, RinforzoNodo2.EsposCB, RinforzoNodo2.bfTB, RinforzoNodo2.nsTB)
-                End If
-                s.Close()
+                Using s As New StreamWriter(Path.GetFullPath(dlg.FileName))
+                    ScriviCaselle(s, LvLConCB, CB_Piano, AzTampCB, TagPannNodoCB)
+                    With FRM_NI_Materiali
+                        ScriviCaselle(s, .TB_fcm, .TB_fym, .TB_Es)
+                    End With
+                    With FRM_NI_Trave
+                        ScriviCaselle(s, .TB_Base, .TB_Altezza, .TB_Copriferro, .TB_rc, .TB_As2, .TB_As1, .TB_Ast, .TB_alpha, .TB_Sst, .CB_CopiaDX,
+                                      .TB_Base2, .TB_Altezza2, .TB_Copriferro2, .TB_rc2, .TB_As22, .TB_As12, .TB_ASt2, .TB_alpha2, .TB_Sst2)
+                    End With
+                    With FRM_NI_PilastroINF
+                        ScriviCaselle(s, .TB_Lunghezza, .TB_Base, .TB_Altezza, .TB_Copriferro, .TB_rc, .TB_As1, .TB_As2, .TB_Ast, .TB_alpha, .TB_Sst, .TB_Nsd)
+                    End With
+                    With FRM_NI_PilastroSUP
+                        ScriviCaselle(s, .TB_Lunghezza, .TB_Base, .TB_Altezza, .TB_Copriferro, .TB_rc, .TB_As1, .TB_As2, .TB_Ast, .TB_alpha, .TB_Sst, .TB_Nsd)
+                    End With
+                    With FRM_NI_Tamponatura
+                        ScriviCaselle(s, .LPannTB, .HPannTB, .SPannTB, .tauTB, .fcMurTB, .EMurTB)
+                    End With
+                    If AzTampCB.Checked Then
+                        ScriviCaselle(s, RinforzoNodo.TipRinfCB, RinforzoNodo.MatRinfCB, RinforzoNodo.ProdCB, RinforzoNodo.EsposCB, RinforzoNodo.bfTB, RinforzoNodo.nsTB)
+                    End If
+                    If TagPannNodoCB.Checked Then
+                        ScriviCaselle(s, RinforzoNodo2.TipRinfCB, RinforzoNodo2.MatRinfCB, RinforzoNodo2.ProdCB, RinforzoNodo2.EsposCB, RinforzoNodo2.bfTB, RinforzoNodo2.nsTB)
+                    End If
+                End Using
             End If
         Catch ex As Exception
             MessageBoxEx.EnableGlass = False

@@ -17,30 +17,30 @@ Partial Public Class RinforzoNodi
                 .InitialDirectory = CartellaSalvataggi()
             }
             If dlg.ShowDialog = DialogResult.OK AndAlso dlg.FileName <> "" Then
-                Dim s As New StreamWriter(Path.GetFullPath(dlg.FileName))
-                ScriviCaselle(s, LvLConCB, CB_Piano, AzTampCB, TagPannNodoCB)
-                With FRM_NE_Materiali
-                    ScriviCaselle(s, .TB_fcm, .TB_fym, .TB_Es)
-                End With
-                With FRM_NE_Trave
-                    ScriviCaselle(s, .TB_Base, .TB_Altezza, .TB_Copriferro, .TB_rc, .TB_As2, .TB_As1, .TB_Ast, .TB_alpha, .TB_Sst)
-                End With
-                With FRM_NE_PilastroINF
-                    ScriviCaselle(s, .TB_Lunghezza, .TB_Base, .TB_Altezza, .TB_Copriferro, .TB_rc, .TB_As1, .TB_As2, .TB_Ast, .TB_alpha, .TB_Sst, .TB_Nsd)
-                End With
-                With FRM_NE_PilastroSUP
-                    ScriviCaselle(s, .TB_Lunghezza, .TB_Base, .TB_Altezza, .TB_Copriferro, .TB_rc, .TB_As1, .TB_As2, .TB_Ast, .TB_alpha, .TB_Sst, .TB_Nsd)
-                End With
-                With FRM_NE_Tamponatura
-                    ScriviCaselle(s, .LPannTB, .HPannTB, .SPannTB, .tauTB, .fcMurTB, .EMurTB)
-                End With
-                If AzTampCB.Checked Then
-                    ScriviCaselle(s, RinforzoNodo.TipRinfCB, RinforzoNodo.MatRinfCB, RinforzoNodo.ProdCB, RinforzoNodo.EsposCB, RinforzoNodo.bfTB, RinforzoNodo.nsTB)
-                End If
-                If TagPannNodoCB.Checked Then
-                    ScriviCaselle(s, RinforzoNodo2.TipRinfCB, RinforzoNodo2.MatRinfCB, RinforzoNodo2.ProdCB, RinforzoNodo2.EsposCB, RinforzoNodo2.bfTB, RinforzoNodo2.nsTB)
-                End If
-                s.Close()
+                Using s As New StreamWriter(Path.GetFullPath(dlg.FileName))
+                    ScriviCaselle(s, LvLConCB, CB_Piano, AzTampCB, TagPannNodoCB)
+                    With FRM_NE_Materiali
+                        ScriviCaselle(s, .TB_fcm, .TB_fym, .TB_Es)
+                    End With
+                    With FRM_NE_Trave
+                        ScriviCaselle(s, .TB_Base, .TB_Altezza, .TB_Copriferro, .TB_rc, .TB_As2, .TB_As1, .TB_Ast, .TB_alpha, .TB_Sst)
+                    End With
+                    With FRM_NE_PilastroINF
+                        ScriviCaselle(s, .TB_Lunghezza, .TB_Base, .TB_Altezza, .TB_Copriferro, .TB_rc, .TB_As1, .TB_As2, .TB_Ast, .TB_alpha, .TB_Sst, .TB_Nsd)
+                    End With
+                    With FRM_NE_PilastroSUP
+                        ScriviCaselle(s, .TB_Lunghezza, .TB_Base, .TB_Altezza, .TB_Copriferro, .TB_rc, .TB_As1, .TB_As2, .TB_Ast, .TB_alpha, .TB_Sst, .TB_Nsd)
+                    End With
+                    With FRM_NE_Tamponatura
+                        ScriviCaselle(s, .LPannTB, .HPannTB, .SPannTB, .tauTB, .fcMurTB, .EMurTB)
+                    End With
+                    If AzTampCB.Checked Then
+                        ScriviCaselle(s, RinforzoNodo.TipRinfCB, RinforzoNodo.MatRinfCB, RinforzoNodo.ProdCB, RinforzoNodo.EsposCB, RinforzoNodo.bfTB, RinforzoNodo.nsTB)
+                    End If
+                    If TagPannNodoCB.Checked Then
+                        ScriviCaselle(s, RinforzoNodo2.TipRinfCB, RinforzoNodo2.MatRinfCB, RinforzoNodo2.ProdCB, RinforzoNodo2.EsposCB, RinforzoNodo2.bfTB, RinforzoNodo2.nsTB)
+                    End If
+                End Using
             End If
         Catch ex As Exception
             MessageBoxEx.EnableGlass = False
