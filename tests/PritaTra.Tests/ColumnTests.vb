@@ -190,6 +190,10 @@ Public Class ColumnTests
                        Assert.Equal({50.0, 100.5, 20, 200, 300}, {Ph_Global, PTAs_Global, PTs_Global, PTpf_Global, PCpf_Global})
                        column.TaglioBT.PerformClick()
                        Assert.Equal(124.41, PTVrd_Global, 2)
+
+                       ' Apri cancelled in its dialog leaves the column as it was.
+                       column.ApriToolStripMenuItem.PerformClick()
+                       Assert.Equal({"50", "True"}, {column.HConfTB.Text, column.SelRinfTaglio.Checked.ToString()})
                    End Sub)
         IO.File.Delete(file)
     End Sub

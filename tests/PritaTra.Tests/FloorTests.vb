@@ -24,13 +24,33 @@ Public Class FloorTests
                       Assert.Equal(13.890625, SFMsd_Global, 6)
                       ' Slab 50 × 4 cm, fcd = 25/1,35: x ≈ 0,8·x·500·18,5 balancing As1·fyd =
                       ' 226·318,5 ≈ 72 kN and the FRP (100 × 0,166 mm at εfd ≈ 0,0063, ≈ 24 kN):
-                      ' Mrd ≈ 72·0,21 + 24·0,235 ≈ 20,8 kN·m > Msd.
-                      Assert.InRange(SFMrd_Global, 19.0, 22.0)
+                      ' Mrd ≈ 72·0,21 + 24·0,235 ≈ 20,8 kN·m > Msd. On the concrete side the axis
+                      ' (17 mm) lies above the top bars (25 mm), which pull: 21,1 kN·m, so the FRP
+                      ' side governs.
+                      Assert.Equal(20.82, SFMrd_Global, 2)
                       Assert.Equal("VERIFICA SODDISFATTA", floor.FlessioneLBL.Text)
                       Assert.True(floor.RelazioneBT.Enabled)
                       floor.DetailsFlessione.PerformClick()
                       Assert.Equal("13,9", My.Forms.DettagliFlessioneSolaio.MsdTB.Text)
                       My.Forms.DettagliFlessioneSolaio.Close()
+
+                      ' 900 mm² below: the axis (40,6 mm) passes the 40 mm slab, the stress block
+                      ' (0,8·x = 32,4 mm) does not, so the section works as a 500 mm rectangle.
+                      floor.AreaArmInfTB.Focus()
+                      floor.AreaArmInfTB.Text = "900"
+                      floor.FlessioneBT.Focus()
+                      floor.FlessioneBT.PerformClick()
+                      Assert.Equal(62.2, SFMrd_Global, 1)
+                      Assert.Equal("VERIFICA SODDISFATTA", floor.FlessioneLBL.Text)
+
+                      ' A height that does not parse is cleared when left, and the check asks for it.
+                      floor.HTravettoTB.Focus()
+                      floor.HTravettoTB.Text = "2O"
+                      floor.FlessioneBT.Focus()
+                      Assert.Equal("", floor.HTravettoTB.Text)
+                      Assert.Equal(20.0, Sht_Global)
+                      floor.FlessioneBT.PerformClick()
+                      Assert.Equal("Compilare i campi vuoti.", Ui.Messages.Last())
 
                       floor.SolaioN2ToolStripMenuItem.PerformClick()
                       ' LC2: FC = 1,2 reaches the check, fcd = 25 / 1,2.

@@ -308,6 +308,25 @@ Public Class JointTests
                          joint.VerifBT.PerformClick()
                          Assert.Equal("Compilare i campi vuoti.", Ui.Messages.Last())
                          Assert.False(joint.VerLBL.Visible)
+
+                         ' The lower column is not saved without its length, which the checks use.
+                         joint.BTN_CPilINF.PerformClick()
+                         With My.Forms.FRM_NI_PilastroINF
+                             LeggiCaselle({"", "30", "40", "4", "2", "402", "402", "100", "90", "20", "700"}, 0, .TB_Lunghezza, .TB_Base, .TB_Altezza, .TB_Copriferro, .TB_rc, .TB_As1, .TB_As2, .TB_Ast, .TB_alpha, .TB_Sst, .TB_Nsd)
+                             .BN_SaveEdit.PerformClick()
+                             Assert.True(.TB_Lunghezza.Focused)
+                         End With
+                         Assert.Equal("Compilare i campi vuoti.", Ui.Messages.Last())
+                         Assert.NotEqual("Modifica", joint.BTN_CPilINF.Text)
+
+                         ' A right-beam box takes its decimal comma whatever the left one holds.
+                         joint.BTN_CTrave.PerformClick()
+                         Dim beams = My.Forms.FRM_NI_Trave
+                         beams.TB_Altezza.Text = ""
+                         beams.TB_Altezza2.Text = "50"
+                         Dim comma As New KeyPressEventArgs(","c)
+                         GetType(TextBox).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(beams.TB_Altezza2, {comma})
+                         Assert.Equal(","c, comma.KeyChar)
                      End Sub)
     End Sub
 
@@ -332,6 +351,12 @@ Public Class JointTests
                          Assert.Equal("LC2", joint.LvLConCB.SelectedItem)
                          joint.VerifBT.PerformClick()
                          Assert.Equal("VERIFICHE SODDISFATTE", joint.VerLBL.Text)
+
+                         ' Glass for the panel: its one quadriaxial fabric is chosen and read.
+                         joint.TaglioPannNodoBT.PerformClick()
+                         My.Forms.RinforzoNodo2.MatRinfCB.SelectedItem = "Vetro"
+                         Assert.Equal("Tessuto quadriassiale vetro 900 g/m2", My.Forms.RinforzoNodo2.ProdCB.SelectedItem)
+                         Assert.Equal({73000, 0.087}, {NI_G_RN_Ef, NI_G_RN_tf})
                      End Sub)
         File.Delete(saved)
     End Sub
