@@ -4,7 +4,7 @@ Public Class FRM_NE_DettagliVerificheNodi
     ''' Values and verdicts are read once, when the form loads, from VariabiliGlobali and the check
     ''' boxes on My.Forms.RinforzoNodi.
     ''' </summary>
-    Private Sub DettagliVericheNodi_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub DettagliVerificheNodi_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         'valori di resistenza e sollecitazione
         If My.Forms.RinforzoNodi.AzTampCB.Checked = True Then

@@ -6,7 +6,7 @@ Imports DevComponents.DotNetBar
 ''' </summary>
 Public Class FRM_NE_Tamponatura
 
-    Private Sub SaveElemX_Click(sender As Object, e As EventArgs) Handles BT_Save.Click
+    Private Sub BT_Save_Click(sender As Object, e As EventArgs) Handles BT_Save.Click
 
         Dim DatiTB() As DevComponents.DotNetBar.Controls.TextBoxX = {LPannTB, HPannTB, SPannTB, tauTB, fcMurTB, EMurTB}
         Dim CountBoxLength As Integer
@@ -136,7 +136,7 @@ Public Class FRM_NE_Tamponatura
         InfoPannello.Show()
     End Sub
 
-    Private Sub ElemDirX_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FRM_NE_Tamponatura_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         BalloonTip1.ShowAlways = True
         BalloonTip1.ShowCloseButton = False

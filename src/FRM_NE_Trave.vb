@@ -1,7 +1,7 @@
 Imports DevComponents.DotNetBar
 Imports DevComponents.DotNetBar.Controls
 Public Class FRM_NE_Trave
-    Private Sub SaveElemY_Click(sender As Object, e As EventArgs) Handles BT_Save.Click
+    Private Sub BT_Save_Click(sender As Object, e As EventArgs) Handles BT_Save.Click
         Try
             ' TB_rc is not in this list, so saving succeeds even with the corner radius empty.
             Dim txt As Array = New TextBoxX() {TB_Base, TB_Altezza, TB_Copriferro, TB_As2, TB_As1, TB_Ast, TB_alpha, TB_Sst}

@@ -9,7 +9,7 @@ Public Class FRM_NI_DettagliVerificheNodi
     ''' <summary>
     ''' Everything is set once here, so the window shows the results as they stood when it opened.
     ''' </summary>
-    Private Sub DettagliVericheNodi_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub DettagliVerificheNodi_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         If FRM_NodoInterno.AzTampCB.Checked = True Then
             ' "N1"/"N2" follow the current culture, so 1234.56 shows as "1.234,6" under Italian

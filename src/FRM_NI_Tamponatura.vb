@@ -199,7 +199,7 @@ Public Class FRM_NI_Tamponatura
     ''' On load, the balloon tips are attached to the "?" labels. The dimension tips point to
     ''' InfoPannello, and the strength tips to where tau0 and fm can be taken from.
     ''' </summary>
-    Private Sub ElemDirX_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FRM_NI_Tamponatura_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' BalloonTip degli info-button L, H , S
         BalloonTip1.ShowAlways = True

@@ -21,7 +21,7 @@ Public Class FRM_NI_Trave
     '*************************************************************************************************************
     '*************************************************************************************************************
 
-    Private Sub SaveElemY_Click(sender As Object, e As EventArgs) Handles BT_Save.Click
+    Private Sub BT_Save_Click(sender As Object, e As EventArgs) Handles BT_Save.Click
         Dim tb_vect() As DevComponents.DotNetBar.Controls.TextBoxX, tb_Cont As Integer
         ' Any exception here, such as a failed conversion, is caught and dropped. The dialog then
         ' stays open with no message, and globals assigned before the failing line keep their new
@@ -560,7 +560,7 @@ Public Class FRM_NI_Trave
 
         End Try
     End Sub
-    Private Sub TB_As12_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TB_As22.KeyPress
+    Private Sub TB_As22_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TB_As22.KeyPress
         Try
             Dim Key As Int16 = Asc(e.KeyChar)
             If Key <> 24 And Key <> 8 And e.KeyChar <> "." And e.KeyChar <> "," And Key < 48 Then
@@ -582,7 +582,7 @@ Public Class FRM_NI_Trave
 
         End Try
     End Sub
-    Private Sub TB_As22_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TB_As12.KeyPress, TB_As22.KeyPress
+    Private Sub TB_As12_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TB_As12.KeyPress, TB_As22.KeyPress
         Try
             Dim Key As Int16 = Asc(e.KeyChar)
             If Key <> 24 And Key <> 8 And e.KeyChar <> "." And e.KeyChar <> "," And Key < 48 Then

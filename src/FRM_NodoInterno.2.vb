@@ -80,7 +80,7 @@ Partial Public Class FRM_NodoInterno
         FRM_NI_Trave.Show()
     End Sub
 
-    Private Sub RinforzoNodi_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FRM_NodoInterno_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         oNodoInterno = True
 
         LvLConCB.Items.Add("LC1")

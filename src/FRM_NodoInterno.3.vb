@@ -3,7 +3,7 @@ Imports DevComponents.DotNetBar
 Partial Public Class FRM_NodoInterno
     Inherits DevComponents.DotNetBar.Office2007Form
 
-    Private Sub RinforzoNodi_Closed(sender As Object, e As EventArgs) Handles Me.Closed
+    Private Sub FRM_NodoInterno_Closed(sender As Object, e As EventArgs) Handles Me.Closed
         oNodoInterno = False
         Try
             oDoc = Nothing

@@ -196,7 +196,7 @@ Public Class RinforzoNodo
 
     End Sub
 
-    Private Sub SaveFlessBT_Click(sender As Object, e As EventArgs) Handles SaveRinfBT.Click
+    Private Sub SaveRinfBT_Click(sender As Object, e As EventArgs) Handles SaveRinfBT.Click
         Try
             If oRinforzoNodi = True Then
 

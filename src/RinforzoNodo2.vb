@@ -184,7 +184,7 @@ Public Class RinforzoNodo2
 
     End Sub
 
-    Private Sub SaveFlessBT_Click(sender As Object, e As EventArgs) Handles SaveRinfBT.Click
+    Private Sub SaveRinfBT_Click(sender As Object, e As EventArgs) Handles SaveRinfBT.Click
         Try
             If oTamponatura = True Then
                 ' Dots become commas before parsing with the current culture, and the box keeps

@@ -384,19 +384,19 @@ Partial Public Class RinforzoSolaio
         DettagliFlessioneSolaio.Show()
     End Sub
 
-    Private Sub LabelX59_Click(sender As Object, e As EventArgs) Handles Infoht.Click
+    Private Sub Infoht_Click(sender As Object, e As EventArgs) Handles Infoht.Click
         InfoSolaio.Show()
     End Sub
 
-    Private Sub LabelX60_Click(sender As Object, e As EventArgs) Handles Infobt.Click
+    Private Sub Infobt_Click(sender As Object, e As EventArgs) Handles Infobt.Click
         InfoSolaio.Show()
     End Sub
 
-    Private Sub LabelX63_Click(sender As Object, e As EventArgs) Handles Infohs.Click
+    Private Sub Infohs_Click(sender As Object, e As EventArgs) Handles Infohs.Click
         InfoSolaio.Show()
     End Sub
 
-    Private Sub LabelX71_Click(sender As Object, e As EventArgs) Handles Infoi.Click
+    Private Sub Infoi_Click(sender As Object, e As EventArgs) Handles Infoi.Click
         InfoSolaio.Show()
     End Sub
 

@@ -288,7 +288,7 @@ Public Class RinforzoTaglio
     ''' Fills the combos from data files and fixed lists. Any exception ends loading silently, and
     ''' the combos filled after that point stay empty.
     ''' </summary>
-    Private Sub RinforzoTaglioSolaio_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub RinforzoTaglio_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         Try
 
