@@ -37,34 +37,34 @@ Partial Public Class RinforzoSolaio
 
         ' Linear strain profile with zero strain at xn and epsfd at the FRP fibre ht. Example:
         ' epsfd = 0.01, ht = 300, d = 270, xn = 60 gives eps1 = 0.01 * 210 / 240 = 0.00875.
-        eps1 = CDbl((epsfd + epsf) * ((d - xn) / (ht - xn)))
-        eps2 = CDbl((epsfd + epsf) * ((xn - c) / (ht - xn)))
+        eps1 = (epsfd + epsf) * ((d - xn) / (ht - xn))
+        eps2 = (epsfd + epsf) * ((xn - c) / (ht - xn))
 
         Dim EStemp As Double
 
         ' Top-fibre concrete strain from the same profile, capped at 0.0035 below.
         EStemp = xn * epsfd / (ht - xn)
 
-        epsf = CDbl(Math.Min(0.0035, EStemp))
+        epsf = Math.Min(0.0035, EStemp)
 
         Fcd = Sfcd_Global
-        sigmaf = CDbl(Math.Min(SFffk_Global, epsfd * SFEf_Global))
-        sigmas1 = CDbl(Math.Min(Sfyd_Global, eps1 * SEs_Global))
-        sigmas2 = CDbl(Math.Min(Sfyd_Global, eps2 * SEs_Global))
+        sigmaf = Math.Min(SFffk_Global, epsfd * SFEf_Global)
+        sigmas1 = Math.Min(Sfyd_Global, eps1 * SEs_Global)
+        sigmas2 = Math.Min(Sfyd_Global, eps2 * SEs_Global)
 
 
         If 0.8 * xn < Shs_Global * 10 Then
             'SLU flessione valido per armatura compressa  <= 0.45Xc/d===> verificato da delta <1.5
-            fsa = CDbl(0.8 * xn * Sbs_Local * Fcd - SAs1_Global * sigmas1 + SAs2_Global * sigmas2 - afrp * sigmaf)
+            fsa = 0.8 * xn * Sbs_Local * Fcd - SAs1_Global * sigmas1 + SAs2_Global * sigmas2 - afrp * sigmaf
 
             'Calcolo del momento resistente dei soli elementi in cls
-            Mfs = CDbl(((0.8 * xn * Sbs_Local * Fcd * (d - (0.4 * xn))) + (SAs2_Global * sigmas2 * (d - c)) + ((afrp * sigmaf) / gamma_F * c)) / 1000000)
+            Mfs = ((0.8 * xn * Sbs_Local * Fcd * (d - (0.4 * xn))) + (SAs2_Global * sigmas2 * (d - c)) + ((afrp * sigmaf) / gamma_F * c)) / 1000000
         Else
             ' fsa = (sigmas1 * As1 + Fcd * (0.8 * xn - hs) * Bt) - sigmas2 * As2 - sigmaf * Af
-            fsa = CDbl(((Sbs_Local * Shs_Local) + ((0.8 * xn - Shs_Local) * Sbt_Local)) * Fcd - SAs1_Global * sigmas1 + SAs2_Global * sigmas2 - afrp * sigmaf)
+            fsa = ((Sbs_Local * Shs_Local) + ((0.8 * xn - Shs_Local) * Sbt_Local)) * Fcd - SAs1_Global * sigmas1 + SAs2_Global * sigmas2 - afrp * sigmaf
 
             'calcolo del momento resistente dei soli elementi in cls
-            Mfs = CDbl((((Shs_Local * Sbs_Local * Fcd) * (d - (0.5 * Shs_Local))) + (((0.8 * xn) - Shs_Local) * Sbt_Local * Fcd * (Sht_Local - c - ((0.8 * xn) - Shs_Local) / 2)) + (SAs2_Global * sigmas2 * (d - c)) + ((afrp * sigmaf) / gamma_F * c)) / 1000000)
+            Mfs = (((Shs_Local * Sbs_Local * Fcd) * (d - (0.5 * Shs_Local))) + (((0.8 * xn) - Shs_Local) * Sbt_Local * Fcd * (Sht_Local - c - ((0.8 * xn) - Shs_Local) / 2)) + (SAs2_Global * sigmas2 * (d - c)) + ((afrp * sigmaf) / gamma_F * c)) / 1000000
         End If
         MrdFRP_Local = Mfs
         Console.WriteLine("ROTTURA LATO FRP")
@@ -131,16 +131,16 @@ Partial Public Class RinforzoSolaio
         ' As in f, the flange test here uses the stress block depth 0.8 * xn rather than xn.
         If 0.8 * xn < Shs_Global * 10 Then
             ''SLU flessione valido per armatura compressa  <= 0.45Xc/d===> verificato da delta <1.5
-            fsa = CDbl(0.8 * xn * Sbs_Local * Fcd - (SAs1_Global * sigmas1) + SAs2_Global * sigmas2 - afrp * sigmaf)
+            fsa = 0.8 * xn * Sbs_Local * Fcd - (SAs1_Global * sigmas1) + SAs2_Global * sigmas2 - afrp * sigmaf
 
             'Calcolo del momento resistente dei soli elementi in cls
-            Mfs = CDbl(((0.8 * xn * Sbs_Local * Fcd * (d - (0.4 * xn))) + (SAs2_Global * sigmas2 * (d - c)) + ((afrp * sigmaf) / gamma_F * c)) / 1000000)
+            Mfs = ((0.8 * xn * Sbs_Local * Fcd * (d - (0.4 * xn))) + (SAs2_Global * sigmas2 * (d - c)) + ((afrp * sigmaf) / gamma_F * c)) / 1000000
         Else
             ' fsa = (sigmas1 * As1 + Fcd * (0.8 * xn - hs) * Bt) - sigmas2 * As2 - sigmaf * Af
-            fsa = CDbl(((Sbs_Local * Shs_Local) + ((0.8 * xn - Shs_Local) * Sbt_Local)) * Fcd - SAs1_Global * sigmas1 + SAs2_Global * sigmas2 - afrp * sigmaf)
+            fsa = ((Sbs_Local * Shs_Local) + ((0.8 * xn - Shs_Local) * Sbt_Local)) * Fcd - SAs1_Global * sigmas1 + SAs2_Global * sigmas2 - afrp * sigmaf
 
             'calcolo del momento resistente dei soli elementi in cls
-            Mfs = CDbl((((Shs_Local * Sbs_Local * Fcd) * (d - (0.5 * Shs_Local))) + (((0.8 * xn) - Shs_Local) * Sbt_Local * Fcd * (Sht_Local - c - ((0.8 * xn) - Shs_Local) / 2)) + (SAs2_Global * sigmas2 * (d - c)) + ((afrp * sigmaf) / gamma_F * c)) / 1000000)
+            Mfs = (((Shs_Local * Sbs_Local * Fcd) * (d - (0.5 * Shs_Local))) + (((0.8 * xn) - Shs_Local) * Sbt_Local * Fcd * (Sht_Local - c - ((0.8 * xn) - Shs_Local) / 2)) + (SAs2_Global * sigmas2 * (d - c)) + ((afrp * sigmaf) / gamma_F * c)) / 1000000
         End If
 
         MrdCLS_Local = Mfs

@@ -33,11 +33,9 @@ Public Class RinforzoTaglio
             Try
 
                 If TipRinfCB.SelectedItem = "Tessuto" Then
-                    Dim tipb = Replace(bfTB.Text, ".", ",")
-                    TT_bf = Convert.ToDouble(tipb)
+                    TT_bf = Convert.ToDouble(Replace(bfTB.Text, ".", ","))
                 ElseIf TipRinfCB.SelectedItem = "Pultruso" Then
-                    Dim tipb = Replace(bfTB.Text, ".", ",")
-                    TT_bf = Convert.ToDouble(tipb)
+                    TT_bf = Convert.ToDouble(Replace(bfTB.Text, ".", ","))
                 End If
 
 
@@ -140,11 +138,9 @@ Public Class RinforzoTaglio
             Try
 
                 If TipRinfCB.SelectedItem = "Tessuto" Then
-                    Dim tipb = Replace(bfTB.Text, ".", ",")
-                    P_bf = Convert.ToDouble(tipb)
+                    P_bf = Convert.ToDouble(Replace(bfTB.Text, ".", ","))
                 ElseIf TipRinfCB.SelectedItem = "Pultruso" Then
-                    Dim tipb = Replace(bfTB.Text, ".", ",")
-                    P_bf = Convert.ToDouble(tipb)
+                    P_bf = Convert.ToDouble(Replace(bfTB.Text, ".", ","))
                 End If
 
                 If Dispos2CB.SelectedItem = "Continuo" Then

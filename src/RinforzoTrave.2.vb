@@ -249,10 +249,10 @@ Partial Public Class RinforzoTrave
                 Dim GFdFRPN As Double = ebdFRPN / gammac * Math.Sqrt(VariabiliGlobali.TFEf_Global / VariabiliGlobali.TFtf_Global * (2 * VariabiliGlobali.TFkb_Global * GF_TLV / VariabiliGlobali.TFC_Global) * Math.Sqrt(VariabiliGlobali.Tfcm_Global * VariabiliGlobali.Tfctm_Global))
 
                 'Deformazione di progetto del rinforzo.
-                Dim epsfdLim As Object = GFdFRPN / VariabiliGlobali.TFEf_Global
+                Dim epsfdLim As Double = GFdFRPN / VariabiliGlobali.TFEf_Global
                 ' The design strain is the smaller of the material limit eta*epsfk/gammac and the
                 ' debonding limit GFd/Ef.
-                Dim epsfdFRPN As Double = Math.Min(VariabiliGlobali.TFeta_Global * VariabiliGlobali.TFepsfk_Global / gammac, CDbl(epsfdLim))
+                Dim epsfdFRPN As Double = Math.Min(VariabiliGlobali.TFeta_Global * VariabiliGlobali.TFepsfk_Global / gammac, epsfdLim)
                 ' This is stored globally before the neutral-axis searches below run.
                 VariabiliGlobali.TFepsfd_Global = epsfdFRPN
 
