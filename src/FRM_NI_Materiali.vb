@@ -26,7 +26,7 @@ Public Class FRM_NI_Materiali
             ' Stores fyd as shown, rounded to two decimals.
             NI_G_M_fyd = Convert.ToDouble(TB_fyd.Text)
         Catch ex As Exception
-            TB_fym.Clear()
+            TB_fym.Text = ""
         End Try
     End Sub
     Private Sub TB_Es_Validated(sender As Object, e As EventArgs) Handles TB_Es.Validated
