@@ -351,6 +351,7 @@ Partial Public Class RinforzoPilastro
         Catch ex As Exception
         End Try
 
+        DetailsConfinBT.Visible = False
         ConfinLBL.Visible = False
         RelazioneBT.Enabled = False
     End Sub

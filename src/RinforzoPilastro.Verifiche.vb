@@ -392,12 +392,21 @@ Partial Public Class RinforzoPilastro
         End Try
     End Sub
 
-    Private Sub AreaArmSupTB_Validated(sender As Object, e As EventArgs) Handles AreaArmSupTB.Validated, AslTB.Validated
+    Private Sub AreaArmSupTB_Validated(sender As Object, e As EventArgs) Handles AreaArmSupTB.Validated
         Try
             AreaArmSupTB.Text = Replace(AreaArmSupTB.Text, ".", ",")
             VariabiliGlobali.PAs2_Global = Convert.ToDouble(AreaArmSupTB.Text)
         Catch ex As Exception
             AreaArmSupTB.Text = ""
+        End Try
+    End Sub
+
+    Private Sub AslTB_Validated(sender As Object, e As EventArgs) Handles AslTB.Validated
+        Try
+            AslTB.Text = Replace(AslTB.Text, ".", ",")
+            VariabiliGlobali.PCAs_Global = Convert.ToDouble(AslTB.Text)
+        Catch ex As Exception
+            AslTB.Text = ""
         End Try
     End Sub
 

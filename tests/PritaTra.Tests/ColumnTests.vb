@@ -112,7 +112,7 @@ Public Class ColumnTests
     End Sub
 
     <Fact>
-    Public Sub AnEmptyFieldStopsTheShearCheck()
+    Public Sub AnEmptyOrUnparsableFieldStopsTheChecks()
         WithColumn(Sub(column)
                        column.PilastroN1ToolStripMenuItem.PerformClick()
                        column.VsdTB.Text = ""
@@ -121,6 +121,21 @@ Public Class ColumnTests
                        Assert.True(column.VsdTB.Focused)
                        Assert.False(column.TaglioLBL.Visible)
                        Assert.False(column.RelazioneBT.Enabled)
+
+                       ' The circular section's steel area that does not parse is cleared when left, so
+                       ' the confinement check asks for it instead of using the last parsed value; an edit
+                       ' hides the details button that covers the check button.
+                       column.PilastroN2ToolStripMenuItem.PerformClick()
+                       column.VerConfinBT.PerformClick()
+                       column.AslTB.Text = "12a"
+                       Assert.False(column.DetailsConfinBT.Visible)
+                       column.AslTB.Focus()
+                       column.CopTB.Focus()
+                       Assert.Equal("", column.AslTB.Text)
+                       Ui.Messages.Clear()
+                       column.VerConfinBT.PerformClick()
+                       Assert.Equal({"Compilare i campi vuoti."}, Ui.Messages)
+                       Assert.True(column.AslTB.Focused)
                    End Sub)
     End Sub
 
